@@ -77,7 +77,7 @@ namespace webservice
             try
             {
                 OracleConnection cn = this.Classe.ConexaoBanco();
-                OracleCommand command = this.Classe.ConexaoComando(" select " + "to_char(sysdate, 'ddmmyyyy') data_geracao" + ", rpad(a.cnpj,14,' ') cnpj" + ", to_char(sysdate, 'hhmmss') horario from sist_empresa a" + "  where a.empresa = " + this._empresa + " and a.filial = " + this._filial);
+                OracleCommand command = this.Classe.ConexaoComando(" select " + "to_char(sysdate, 'ddmmyyyy') data_geracao" + ", rpad(a.cnpj,14,' ') cnpj" + ", to_char(sysdate, 'hh24miss') horario from sist_empresa a" + "  where a.empresa = " + this._empresa + " and a.filial = " + this._filial);
                 command.Connection = cn;
                 command.CommandType = CommandType.Text;
                 try
@@ -240,7 +240,7 @@ namespace webservice
             try
             {
                 OracleConnection cn = this.Classe.ConexaoBanco();
-                OracleCommand command = this.Classe.ConexaoComando(" select " + "to_char(sysdate, 'ddmmyyyy') data_geracao" + ", rpad(a.cnpj,14,' ') cnpj" + ", to_char(sysdate, 'hhmmss') horario from sist_empresa a" + "  where a.empresa = " + this._empresa + " and a.filial = " + this._filial);
+                OracleCommand command = this.Classe.ConexaoComando(" select " + "to_char(sysdate, 'ddmmyyyy') data_geracao" + ", rpad(a.cnpj,14,' ') cnpj" + ", to_char(sysdate, 'hh24miss') horario from sist_empresa a" + "  where a.empresa = " + this._empresa + " and a.filial = " + this._filial);
                 command.Connection = cn;
                 command.CommandType = CommandType.Text;
                 try
@@ -768,11 +768,10 @@ namespace webservice
                 string valorTotal = num.ToString("N2");
                 valorTotal = valorTotal.Replace(".", "");
                 valorTotal = valorTotal.Replace(",", ".");
-                // This lookup matches filial 0, while the item and title queries below use
-                // _filial. rownum keeps at most one row, and the outer join keeps orders that have
-                // no nota. If no row matches, the opening dav block is not written but the closing
-                // tags still are.
-                str = string.Concat(new object[] { "select a.cliente, c.nome, c.cpf_cnpj, d.nome vendedor, a.repres" + ", nvl(a.obs,'.') obs" + ", e.placa" + ", e.km" + " from coml_pedido a, v_coml_cliente c, v_coml_repres d, coml_nota e" + " where a.empresa = ", this._empresa, " and a.filial = 0 and a.pedido = :pedido" + " and c.codigo = a.cliente and d.codigo = a.repres" + " and e.pedido(+) = A.PEDIDO and e.empresa(+) = A.EMPRESA" + " and e.filial(+) = a.filial " + " and rownum = 1" });
+                // rownum keeps at most one row, and the outer join keeps orders that have no nota.
+                // If no row matches, the opening dav block is not written but the closing tags
+                // still are.
+                str = string.Concat(new object[] { "select a.cliente, c.nome, c.cpf_cnpj, d.nome vendedor, a.repres" + ", nvl(a.obs,'.') obs" + ", e.placa" + ", e.km" + " from coml_pedido a, v_coml_cliente c, v_coml_repres d, coml_nota e" + " where a.empresa = ", this._empresa, " and a.filial = ", this._filial, " and a.pedido = :pedido" + " and c.codigo = a.cliente and d.codigo = a.repres" + " and e.pedido(+) = A.PEDIDO and e.empresa(+) = A.EMPRESA" + " and e.filial(+) = a.filial " + " and rownum = 1" });
                 OracleConnection cn = this.Classe.ConexaoBanco();
                 OracleCommand command = this.Classe.ConexaoComando(str);
                 command.Parameters.AddWithValue("pedido", this.v_codigo_pedido);
@@ -974,7 +973,7 @@ namespace webservice
                 string valorTotal = num.ToString("N2");
                 valorTotal = valorTotal.Replace(".", "");
                 valorTotal = valorTotal.Replace(",", ".");
-                str = string.Concat(new object[] { "select a.cliente, c.nome, c.cpf_cnpj, d.nome vendedor, a.repres" + ", nvl(a.obs,'.') obs" + ", e.placa" + ", e.km" + " from coml_pedido a, v_coml_cliente c, v_coml_repres d, coml_nota e" + " where a.empresa = ", this._empresa, " and a.filial = 0 and a.pedido = :pedido" + " and c.codigo = a.cliente and d.codigo = a.repres" + " and e.pedido(+) = A.PEDIDO and e.empresa(+) = A.EMPRESA" + " and e.filial(+) = a.filial " + " and rownum = 1" });
+                str = string.Concat(new object[] { "select a.cliente, c.nome, c.cpf_cnpj, d.nome vendedor, a.repres" + ", nvl(a.obs,'.') obs" + ", e.placa" + ", e.km" + " from coml_pedido a, v_coml_cliente c, v_coml_repres d, coml_nota e" + " where a.empresa = ", this._empresa, " and a.filial = ", this._filial, " and a.pedido = :pedido" + " and c.codigo = a.cliente and d.codigo = a.repres" + " and e.pedido(+) = A.PEDIDO and e.empresa(+) = A.EMPRESA" + " and e.filial(+) = a.filial " + " and rownum = 1" });
                 OracleConnection cn = this.Classe.ConexaoBanco();
                 OracleCommand command = this.Classe.ConexaoComando(str);
                 command.Parameters.AddWithValue("pedido", this.v_codigo_pedido);
@@ -1219,13 +1218,13 @@ namespace webservice
             // stays open for the buttons.
             if (this.v_codigo_pedido.Length != 0)
             {
-                this.gerar_retorno();
-                this.gerar_remessa();
-                Thread.Sleep(0x1b58);
                 if (this.v_tipo_cupom.Length == 0)
                 {
                     this.v_tipo_cupom = "D";
                 }
+                this.gerar_retorno();
+                this.gerar_remessa();
+                Thread.Sleep(0x1b58);
                 // "D", or an empty -y, sends a DAV; any other value sends a pre-sale.
                 if (this.v_tipo_cupom == "D")
                 {
@@ -1267,7 +1266,7 @@ namespace webservice
             try
             {
                 OracleConnection cn = this.Classe.ConexaoBanco();
-                OracleCommand command = this.Classe.ConexaoComando(" select " + "to_char(sysdate, 'ddmmyyyy') data_geracao" + ", rpad(a.cnpj,14,' ') cnpj" + ", to_char(sysdate, 'hhmmss') horario from sist_empresa a" + "  where a.empresa = " + this._empresa + " and a.filial = " + this._filial);
+                OracleCommand command = this.Classe.ConexaoComando(" select " + "to_char(sysdate, 'ddmmyyyy') data_geracao" + ", rpad(a.cnpj,14,' ') cnpj" + ", to_char(sysdate, 'hh24miss') horario from sist_empresa a" + "  where a.empresa = " + this._empresa + " and a.filial = " + this._filial);
                 command.Connection = cn;
                 command.CommandType = CommandType.Text;
                 try

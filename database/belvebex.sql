@@ -1,0 +1,100 @@
+-- The ERP's Oracle schema, written for the database stand-in (PostgreSQL 15 + orafce, run with
+-- search_path "<user>", public, oracle, pg_catalog: "date" is orafce's Oracle date with time).
+
+-- Empresas, usuários, parâmetros
+create table sist_empresa (
+  empresa numeric(3) not null, filial numeric(3) not null, fantasia varchar(60), razao_social varchar(100),
+  cnpj varchar(18), primary key (empresa, filial));
+create table sist_usuario (
+  codigo numeric(6) primary key, login varchar(30) not null, nome varchar(60), senha varchar(30));
+create table sist_empresa_usuario (
+  empresa numeric(3) not null, filial numeric(3) not null, usuario numeric(6) not null,
+  primary key (empresa, filial, usuario));
+create table sist_parametro (
+  empresa numeric(3) not null, filial numeric(3) not null, parametro numeric(6) not null, valor varchar(200),
+  primary key (empresa, filial, parametro));
+create table sist_programas (
+  codigo numeric(6) primary key, descricao varchar(100));
+
+-- Correntistas (clientes e representantes)
+create table sist_correntista (
+  codigo numeric(10) primary key, nome varchar(100) not null, fantasia varchar(60), cpf_cnpj varchar(18));
+create table coml_cliente (codigo numeric(10) primary key references sist_correntista);
+create table coml_repres (codigo numeric(10) primary key references sist_correntista);
+create view v_coml_cliente as
+  select c.codigo, s.nome, s.fantasia, s.cpf_cnpj from coml_cliente c, sist_correntista s where s.codigo = c.codigo;
+create view v_coml_repres as
+  select r.codigo, s.nome, s.fantasia, s.cpf_cnpj from coml_repres r, sist_correntista s where s.codigo = r.codigo;
+
+-- Produtos
+create table fisc_classificacao_fiscal (codigo numeric(6) primary key, ncm varchar(12), descricao varchar(100));
+create table enge_produto (
+  empresa numeric(3) not null, produto varchar(20) not null, desc_produto varchar(100) not null,
+  unidade_uso varchar(3), desc_complementar varchar(100), data_inativo date, situacao_tributaria numeric(3),
+  classif_fiscal numeric(6), tipo_produto varchar(1) default 'P', primary key (empresa, produto));
+create view v_enge_produto_cadastro as
+  select empresa, produto, desc_produto, unidade_uso, desc_complementar, data_inativo, situacao_tributaria,
+         classif_fiscal, tipo_produto from enge_produto;
+create table cust_produto_venda (
+  empresa numeric(3) not null, filial numeric(3) not null, produto varchar(20) not null,
+  codigo_tabela numeric(4), preco_vista numeric(14,4));
+create table cust_produto_compra (
+  empresa numeric(3) not null, filial numeric(3) not null, produto varchar(20) not null,
+  custo_medio numeric(14,4), ultima_atualizacao date);
+
+-- Pedidos e cupom fiscal
+create table coml_condicoes_pagto (
+  empresa numeric(3) not null, codigo numeric(4) not null, descricao varchar(60), cond_pagto_cupom numeric(4),
+  primary key (empresa, codigo));
+create table coml_pedido (
+  empresa numeric(3) not null, filial numeric(3) not null, pedido numeric(10) not null, cliente numeric(10),
+  repres numeric(10), obs varchar(200), desconto numeric(14,2) default 0, condicao_pagto numeric(4),
+  data_sistema date default sysdate(), cupom_fiscal numeric(10), gerado_arquivo_ecf varchar(1) default 'N',
+  primary key (empresa, filial, pedido));
+create table coml_pedido_itens (
+  empresa numeric(3) not null, filial numeric(3) not null, pedido numeric(10) not null, produto varchar(20) not null,
+  qtde numeric(14,3), preco_unitario numeric(14,4), valor_item numeric(14,2));
+create table coml_pedido_titulo (
+  empresa numeric(3) not null, filial numeric(3) not null, pedido numeric(10) not null, valor_titulo numeric(14,2),
+  vencto date, condicao_pagto numeric(4));
+create table coml_nota (
+  empresa numeric(3) not null, filial numeric(3) not null, pedido numeric(10), placa varchar(8), km numeric(10));
+create table coml_arquivo_ecf (
+  codigo numeric(10) not null, sequencia numeric(4) not null, arquivo varchar(60), data_geracao date,
+  tipo_arquivo varchar(3) not null, empresa numeric(3) not null, filial numeric(3) not null, pedido numeric(10));
+create table coml_cupom_cond_pagto (
+  empresa numeric(3) not null, filial numeric(3) not null, codigo numeric(4) not null, descricao varchar(30),
+  tipo varchar(1), vista_prazo varchar(1), tipo_tef varchar(1), ativo varchar(1), limite_troco numeric(14,2),
+  valida_credito varchar(1), cliente_vinculado varchar(1), cliente_cadastrado varchar(1), cliente_ativo varchar(1));
+create table coml_cupom_cond_pagto_det (
+  empresa numeric(3) not null, filial numeric(3) not null, codigo numeric(4) not null, descricao varchar(30),
+  valor_minimo numeric(14,2), prazos varchar(200), perc_desc_padrao numeric(14,2), perc_acresc_padrao numeric(14,2),
+  perc_desc_max_oper numeric(14,2), perc_desc_max_super numeric(14,2), limite_alter_dias numeric(3),
+  codigo_cond_pagto numeric(4), tipo_juros varchar(1), status varchar(1));
+create table coml_cupom (
+  empresa numeric(3) not null, filial numeric(3) not null, sequencia numeric(10) not null, cliente numeric(10),
+  valor_pagar numeric(14,2), valor_pago numeric(14,2), troco numeric(14,2), nome_maquina varchar(30),
+  numero_serie_impressora varchar(30), numero_cupom numeric(10), login numeric(6), situacao numeric(1),
+  desconto numeric(14,2), acrescimo numeric(14,2), emissao date, pedido numeric(10), apresentacao_cupom varchar(1),
+  primary key (empresa, filial, sequencia));
+create table coml_cupom_itens (
+  empresa numeric(3) not null, filial numeric(3) not null, sequencia_cupom numeric(10) not null,
+  produto varchar(20), desc_produto varchar(100), codigo_barra varchar(20), qtde numeric(14,3),
+  valor_unitario numeric(14,4), valor_item numeric(14,2), desconto numeric(14,2), sequencia numeric(6),
+  situacao numeric(1), valor_desconto numeric(14,2));
+create table coml_cupom_forma_pagto (
+  empresa numeric(3) not null, filial numeric(3) not null, sequencia_cupom numeric(10) not null,
+  forma_pagto varchar(2), valor_pago numeric(14,2), sequencia numeric(4), vencimento date);
+
+-- Funções
+create or replace function f_sist_translate(p_texto text) returns text language sql immutable as $$
+  select translate(p_texto, 'ÁÀÃÂÄÉÈÊËÍÌÎÏÓÒÕÔÖÚÙÛÜÇÑáàãâäéèêëíìîïóòõôöúùûüçñºª',
+                            'AAAAAEEEEIIIIOOOOOUUUUCNaaaaaeeeeiiiiooooouuuucnoa') $$;
+create or replace function f_sist_tira_char(p_texto text) returns text language sql immutable as $$
+  select nullif(regexp_replace(p_texto, '[^0-9]', '', 'g'), '') $$;
+create or replace function f_fisc_ncm(p_classif numeric) returns text language sql stable as $$
+  select ncm::text from fisc_classificacao_fiscal where codigo = p_classif $$;
+create or replace function f_sist_valor_parametrodef(p_empresa numeric, p_filial numeric, p_parametro numeric, p_padrao text)
+  returns text language sql stable as $$
+  select coalesce((select valor::text from sist_parametro
+                    where empresa = p_empresa and filial = p_filial and parametro = p_parametro), p_padrao) $$;

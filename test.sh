@@ -1,0 +1,22 @@
+#!/bin/bash
+# Builds every part and runs every test assembly under Mono in Xvfb, after (re)loading the database
+# stand-in. Ends with "N passed, N failed" and a non-zero exit on any failure.
+set -u
+cd "$(dirname "$0")"
+database/carrega.sh || exit 1
+dotnet build Belvebex.slnx -nologo -v q -clp:ErrorsOnly || exit 1
+pacotes=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')
+runner="$pacotes/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
+passou=0; falhou=0; erro=0
+for dll in tests/*/bin/Debug/*.Tests.dll; do
+  xml=$(mktemp)
+  xvfb-run -a -s "-screen 0 1280x1024x24" env LANG=pt_BR.UTF-8 mono "$runner" "$dll" -parallel none -noshadow -xml "$xml" || erro=1
+  p=$(grep -o '<assembly [^>]*' "$xml" | grep -o ' passed="[0-9]*"' | grep -o '[0-9]*' | paste -sd+ | bc)
+  f=$(grep -o '<assembly [^>]*' "$xml" | grep -o ' failed="[0-9]*"' | grep -o '[0-9]*' | paste -sd+ | bc)
+  [ -n "$p" ] || { p=0; erro=1; }
+  [ -n "$f" ] || f=0
+  passou=$((passou + p)); falhou=$((falhou + f))
+  rm -f "$xml"
+done
+echo "$passou passed, $falhou failed"
+[ "$falhou" -eq 0 ] && [ "$erro" -eq 0 ]
