@@ -64,40 +64,17 @@ namespace System.Data.OracleClient
             return "";
         }
 
-        // Host, port and database of a TNS alias or of a (DESCRIPTION=...) descriptor.
-        internal static string[] ResolveServico(string fonte)
-        {
-            string nome = fonte.Trim(), host = "127.0.0.1", porta = "5432";
-            Match d = Regex.Match(fonte, @"SERVICE_NAME\s*=\s*([^\)\s]+)", RegexOptions.IgnoreCase);
-            if (d.Success)
-            {
-                nome = d.Groups[1].Value;
-                Match h = Regex.Match(fonte, @"HOST\s*=\s*([^\)\s]+)", RegexOptions.IgnoreCase);
-                Match p = Regex.Match(fonte, @"PORT\s*=\s*(\d+)", RegexOptions.IgnoreCase);
-                if (h.Success) host = h.Groups[1].Value;
-                if (p.Success) porta = p.Groups[1].Value;
-            }
-            string arquivo = Path.Combine(Path.GetDirectoryName(typeof(OracleConnection).Assembly.Location), "OracleClient.xml");
-            var ds = new DataSet();
-            if (File.Exists(arquivo)) ds.ReadXml(arquivo);
-            if (ds.Tables.Count > 0)
-                foreach (DataRow r in ds.Tables[0].Rows)
-                    if (string.Equals(r["Nome"].ToString(), nome, StringComparison.OrdinalIgnoreCase))
-                        return new[] { r["Host"].ToString(), r["Porta"].ToString(), r["Banco"].ToString() };
-            return new[] { host, porta, nome.ToLower() };
-        }
-
         public override void Open()
         {
             if (State == ConnectionState.Open) return;
-            string[] servico = ResolveServico(Valor("data source"));
+            string[] servico = Servicos.Resolve(Valor("data source"), Path.GetDirectoryName(typeof(OracleConnection).Assembly.Location));
             string usuario = Valor("user id").ToLower();
             var b = new NpgsqlConnectionStringBuilder
             {
                 Host = servico[0], Port = int.Parse(servico[1]), Database = servico[2],
                 Username = usuario, Password = Valor("password"),
                 SearchPath = "\"" + usuario + "\", public, oracle, pg_catalog",
-                Enlist = false
+                Enlist = false, Pooling = false
             };
             conexao = new NpgsqlConnection(b.ConnectionString);
             try { conexao.Open(); }

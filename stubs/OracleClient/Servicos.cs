@@ -1,0 +1,34 @@
+// Stand-in for Oracle's name resolution (tnsnames.ora): a TNS alias, or the SERVICE_NAME of a
+// (DESCRIPTION=...) descriptor, is looked up in OracleClient.xml in the given folder and gives the
+// host, port and PostgreSQL database that serve it. Shared by the client and the exp/imp stand-ins.
+using System.Data;
+using System.IO;
+using System.Text.RegularExpressions;
+
+namespace System.Data.OracleClient
+{
+    internal static class Servicos
+    {
+        public static string[] Resolve(string fonte, string pasta)
+        {
+            string nome = fonte.Trim(), host = "127.0.0.1", porta = "5432";
+            Match d = Regex.Match(fonte, @"SERVICE_NAME\s*=\s*([^\)\s]+)", RegexOptions.IgnoreCase);
+            if (d.Success)
+            {
+                nome = d.Groups[1].Value;
+                Match h = Regex.Match(fonte, @"HOST\s*=\s*([^\)\s]+)", RegexOptions.IgnoreCase);
+                Match p = Regex.Match(fonte, @"PORT\s*=\s*(\d+)", RegexOptions.IgnoreCase);
+                if (h.Success) host = h.Groups[1].Value;
+                if (p.Success) porta = p.Groups[1].Value;
+            }
+            string arquivo = Path.Combine(pasta, "OracleClient.xml");
+            var ds = new DataSet();
+            if (File.Exists(arquivo)) ds.ReadXml(arquivo);
+            if (ds.Tables.Count > 0)
+                foreach (DataRow r in ds.Tables[0].Rows)
+                    if (string.Equals(r["Nome"].ToString(), nome, StringComparison.OrdinalIgnoreCase))
+                        return new[] { r["Host"].ToString(), r["Porta"].ToString(), r["Banco"].ToString() };
+            return new[] { host, porta, nome.ToLower() };
+        }
+    }
+}
