@@ -98,3 +98,13 @@ create or replace function f_sist_valor_parametrodef(p_empresa numeric, p_filial
   returns text language sql stable as $$
   select coalesce((select valor::text from sist_parametro
                     where empresa = p_empresa and filial = p_filial and parametro = p_parametro), p_padrao) $$;
+
+-- Atualização automática (005)
+create table sist_solrotec (cnpj_contrato varchar(18), chave varchar(100));
+create table sist_chat_contatos (
+  contato varchar(100) primary key, usuario_proxy varchar(60), senha_proxy varchar(60), ip_proxy varchar(60), porta_proxy varchar(10));
+create table sist_log_atualizacao (objeto varchar(200) not null, data date, ip varchar(40), maquina varchar(60));
+-- Called by the update scripts through SQL*Plus: records that a script ran here.
+create or replace procedure p_sist_grava_atualizacao(p_objeto text, p_data text, p_ip text, p_maquina text)
+  language sql as $$
+  insert into sist_log_atualizacao (objeto, data, ip, maquina) values (lower(p_objeto), sysdate(), p_ip, p_maquina) $$;

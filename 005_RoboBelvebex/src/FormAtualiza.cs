@@ -176,6 +176,7 @@ namespace RoboBelvebex
                     {
                         GravarLogArquivo("Erro: Sua conexão proxy falhou. http://" + updateServer
                             + " Usuario proxy: " + userProxy + " Senha proxy: *****" + " Ip proxy: " + addressProxy + " Porta proxy: " + portProxy + " " + ex.ToString());
+                        atualizando = false;
                         return;
                     }
                 }
@@ -219,6 +220,7 @@ namespace RoboBelvebex
                     myConnection.Dispose();
                     GravarLogArquivo("ERRO: Não foi possível conectar ao banco de dados da Belvebex Tecnologia. Mensagem: " + ex.ToString());
                     codigoErroAtualizacao = 11;
+                    atualizando = false;
                     return;
                 }
 
@@ -286,7 +288,6 @@ namespace RoboBelvebex
                                         try
                                         {
                                             MoverArquivos(NomeDoArquivo);
-                                            codigoErroAtualizacao = 1; //Sucesso
                                             GravarLogBelvebex(NomeDoArquivo, codigo_arquivo, appDirectory + "\\baixados\\", dataarquivo);
 
                                         }
@@ -320,7 +321,6 @@ namespace RoboBelvebex
                                         try
                                         {
                                             MoverArquivos(NomeDoArquivo);
-                                            codigoErroAtualizacao = 1; //Sucesso
                                             GravarLogBelvebex(NomeDoArquivo, codigo_arquivo, appDirectory + "\\baixados\\", dataarquivo);
 
                                         }
@@ -463,6 +463,7 @@ namespace RoboBelvebex
                 {
                     GravarLogArquivo("ERRO: Não foi possível ler tabela de dados de arquivo. Mensagem: " + Exc.ToString());
                     MessageBox.Show(Exc.ToString(), "ERRO: ", MessageBoxButtons.OK, MessageBoxIcon.Error);
+                    atualizando = false;
                     return;
                 }
 
@@ -510,18 +511,21 @@ namespace RoboBelvebex
                 System.Windows.Forms.MessageBox.Show("Favor informar a sessão com o parâmetro -s");
                 base.Dispose();
                 System.Windows.Forms.Application.Exit();
+                return;
             }
             if (usuarioAmbiente.ToString().Length < 1)
             {
                 System.Windows.Forms.MessageBox.Show("Favor informar o usuário com o parâmetro -u");
                 base.Dispose();
                 System.Windows.Forms.Application.Exit();
+                return;
             }
             if (EmailContatoChat.ToString().Length < 1)
             {
                 System.Windows.Forms.MessageBox.Show("Favor informar o e-mail de contato com o parâmetro -e");
                 base.Dispose();
                 System.Windows.Forms.Application.Exit();
+                return;
             }
 
             versaoRoboBelvebex = Application.ProductVersion.Trim().ToString();
@@ -531,6 +535,7 @@ namespace RoboBelvebex
             DataSet ArquivoAtualiza = new DataSet();
             appFullName = Application.ExecutablePath.ToString();
             appDirectory = Application.StartupPath.ToString() + "\\";
+            ArquivoLog = appDirectory + @"Belvebex.log";
             NomeArquivo.Text = "";
             this.Update();
 

@@ -5,7 +5,7 @@ using System.IO;
 using System.Threading;
 using Xunit;
 
-namespace webservice.Tests
+namespace Testes
 {
     /// <summary>Runs a program of this folder under mono on the test's display and acts on its windows with xdotool.</summary>
     internal static class Programa
@@ -79,9 +79,18 @@ namespace webservice.Tests
             for (int i = 0; i < 20 && Xdotool("search --onlyvisible --name \"^OK$\"").Length > 0; i++) Thread.Sleep(250);
         }
 
+        /// <summary>A symbolic link: one file under two names.</summary>
+        public static void Liga(string alvo, string nome)
+        {
+            if (symlink(alvo, nome) != 0) throw new IOException("symlink " + nome);
+        }
+
+        [System.Runtime.InteropServices.DllImport("libc")]
+        static extern int symlink(string alvo, string nome);
+
         public static string NovaPasta()
         {
-            string pasta = Path.Combine(Path.GetTempPath(), "webservice-" + Guid.NewGuid().ToString("N"));
+            string pasta = Path.Combine(Path.GetTempPath(), "teste-" + Guid.NewGuid().ToString("N"));
             Directory.CreateDirectory(pasta);
             return pasta;
         }
@@ -112,9 +121,9 @@ namespace webservice.Tests
             }
         }
 
-        public static void CarregaDados()
+        public static void CarregaDados(string arquivo = "dados.sql")
         {
-            Executa(File.ReadAllText(Path.Combine(Programa.Pasta, "dados.sql")));
+            Executa(File.ReadAllText(Path.Combine(Programa.Pasta, arquivo)));
         }
     }
 }

@@ -1,0 +1,84 @@
+Imports System.Data.OracleClient
+
+''' <summary>
+''' The ERP's main form: after the connect step (BelvebexConecta) its menu opens the screens. The
+''' screens read the program being opened (DescricaoPrograma, PathPrograma), fill their combos through
+''' PreencherCbo/PreencherC1Combo and give the reports StringConexao.
+''' </summary>
+Public Class Belvebex
+    Inherits Form
+
+    Private Shared defaultInstance As Belvebex
+    Private WithEvents MenuPrincipal As MenuStrip
+
+    ''' <summary>user/password@service of the connected session, as the Oracle tools take it.</summary>
+    Public Shared StringConexao As String = ""
+    Public Shared DescricaoPrograma As String = ""
+    Public Shared PathPrograma As String = ""
+
+    Public Shared ReadOnly Property [Default]() As Belvebex
+        Get
+            If defaultInstance Is Nothing OrElse defaultInstance.IsDisposed Then
+                defaultInstance = New Belvebex()
+            End If
+            Return defaultInstance
+        End Get
+    End Property
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    <STAThread()>
+    Public Shared Sub Main()
+        Application.EnableVisualStyles()
+        If BelvebexConecta.Default.ShowDialog() = DialogResult.OK Then
+            Application.Run(Belvebex.Default)
+        End If
+    End Sub
+
+    Private Sub InitializeComponent()
+        Me.MenuPrincipal = New MenuStrip()
+        Me.MenuPrincipal.Name = "MenuPrincipal"
+        Me.MainMenuStrip = Me.MenuPrincipal
+        Me.Controls.Add(Me.MenuPrincipal)
+        Me.ClientSize = New Size(800, 500)
+        Me.IsMdiContainer = True
+        Me.Name = "Belvebex"
+        Me.StartPosition = FormStartPosition.CenterScreen
+        Me.Text = "Belvebex ERP"
+    End Sub
+
+    Private Sub Belvebex_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
+        Me.Text = "Belvebex ERP - " & BelvebexConecta.Sessao & " - " & BelvebexConecta.DescricaoEmpresa & ". Versão " & ProductVersion
+        PathPrograma = Application.StartupPath
+    End Sub
+
+    ''' <summary>Fills a combo with the value and display columns of sql on the connected session.</summary>
+    Public Shared Sub PreencherCbo(ByVal combo As ComboBox, ByVal valueMember As String, ByVal displayMember As String, ByVal sql As String)
+        combo.DisplayMember = displayMember
+        combo.ValueMember = valueMember
+        combo.DataSource = Consulta(sql)
+    End Sub
+
+    ''' <summary>Rows of sql on the connected session; whole numbers as Int32, so a value such as -1 selects its row.</summary>
+    Friend Shared Function Consulta(ByVal sql As String) As DataTable
+        Dim classe As New Global.ClasseBelvebex.ClasseBelvebex()
+        classe.Sessao = BelvebexConecta.Sessao
+        Dim lida As New DataTable()
+        Using cn As OracleConnection = classe.ConexaoBanco()
+            Dim adapter As New OracleDataAdapter(New OracleCommand(sql, cn))
+            adapter.Fill(lida)
+        End Using
+        Dim tabela As DataTable = lida.Clone()
+        For Each coluna As DataColumn In tabela.Columns
+            If coluna.DataType Is GetType(Decimal) AndAlso lida.AsEnumerable().All(Function(r) IsDBNull(r(coluna.Ordinal)) OrElse Decimal.Truncate(r(coluna.Ordinal)) = r(coluna.Ordinal)) Then
+                coluna.DataType = GetType(Int32)
+            End If
+        Next
+        For Each linha As DataRow In lida.Rows
+            tabela.ImportRow(linha)
+        Next
+        Return tabela
+    End Function
+End Class
