@@ -10,7 +10,7 @@ runner="$pacotes/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 passou=0; falhou=0; erro=0
 for dll in tests/*/bin/Debug/*.Tests.dll; do
   xml=$(mktemp)
-  xvfb-run -a -s "-screen 0 1280x1024x24" env LANG=pt_BR.UTF-8 mono "$runner" "$dll" -parallel none -noshadow -xml "$xml" || erro=1
+  timeout 1200 xvfb-run -a -s "-screen 0 1280x1024x24" env LANG=pt_BR.UTF-8 mono "$runner" "$dll" -parallel none -noshadow -xml "$xml" || erro=1
   p=$(grep -o '<assembly [^>]*' "$xml" | grep -o ' passed="[0-9]*"' | grep -o '[0-9]*' | paste -sd+ | bc)
   f=$(grep -o '<assembly [^>]*' "$xml" | grep -o ' failed="[0-9]*"' | grep -o '[0-9]*' | paste -sd+ | bc)
   [ -n "$p" ] || { p=0; erro=1; }

@@ -108,3 +108,34 @@ create table sist_log_atualizacao (objeto varchar(200) not null, data date, ip v
 create or replace procedure p_sist_grava_atualizacao(p_objeto text, p_data text, p_ip text, p_maquina text)
   language sql as $$
   insert into sist_log_atualizacao (objeto, data, ip, maquina) values (lower(p_objeto), sysdate(), p_ip, p_maquina) $$;
+
+-- Estados e cidades
+create table sist_pais (codigo numeric(4) primary key, descricao varchar(60) not null, sigla varchar(3), codigo_siscomex numeric(5));
+create table sist_estado (
+  codigo numeric(4) primary key, pais numeric(4), descricao varchar(60) not null, sigla varchar(2) not null,
+  perc_icms numeric(7,2), desconto numeric(7,2), perc_icms_entrada numeric(7,2), codigo_ibge numeric(4), retem_st varchar(1) default 'N');
+create table sist_cidade (
+  codigo numeric(7) primary key, descricao varchar(60) not null, estado numeric(4), ibge numeric(8), codigo_dipj numeric(6),
+  regiao varchar(4), num_lojas numeric(6), previsao_venda numeric(14,2), ddd numeric(3), pib numeric(16,2), pop_urbana numeric(10),
+  pop_rural numeric(10), latitude numeric(10,6), longitude numeric(10,6), area numeric(12,2), altitude numeric(6), ano_criacao numeric(4));
+alter table sist_correntista add column cidade numeric(7);
+alter table coml_cliente add column tabela_preco numeric(4);
+
+-- Pedidos da loja virtual (003)
+create table coml_pedido_online (
+  empresa numeric(3) not null, pedido numeric(10) not null, origem varchar(1), repres numeric(10), data_emissao date,
+  data_cadastro date, codigo_cliente numeric(10), razao_social varchar(60), tipo_frete varchar(3), condicao_pagto varchar(10),
+  usuario numeric(10), situacao numeric(2), obs varchar(2000), pedido_cliente varchar(30), prazo varchar(30),
+  primary key (empresa, pedido));
+create table coml_pedido_online_itens (
+  empresa numeric(3) not null, pedido numeric(10) not null, produto varchar(30), descricao_produto varchar(60),
+  nm_fantasia_produto varchar(60), tamanho varchar(10), cor_fundo varchar(10), cor_impressao varchar(10), modelo varchar(10),
+  qtde numeric(14,3), preco_unitario numeric(14,4), valor_item numeric(14,2), sequencia numeric(6), perc_desconto numeric(7,2));
+
+-- Contas a receber
+create table crec_titulo (
+  empresa numeric(3) not null, filial numeric(3) not null, titulo varchar(20) not null, emissao date, vencto date,
+  cliente numeric(10), repres numeric(10), moeda numeric(3), valor_titulo numeric(14,2), saldo numeric(14,2),
+  conta_banco numeric(6), filial_conta numeric(3), nosso_numero varchar(30), nota_fiscal numeric(10), serie varchar(3),
+  pedido numeric(10), cobranca numeric(4), situacao numeric(2), data_cancto date, data_pagto date,
+  comissao numeric(7,2), comissao_2 numeric(7,2), valor_comissao numeric(14,2), primary key (empresa, filial, titulo));

@@ -1,5 +1,6 @@
 #!/bin/bash
-# Starts PostgreSQL 15 where it is down and (re)creates the database stand-in: the orafce setup of
+# Starts PostgreSQL 15 and MariaDB where they are down and (re)creates the web shop's database
+# taltavex1 (003, root over TCP with the password conn_mysql.vb gives) and the database stand-in: the orafce setup of
 # stubs/OracleClient in the databases "belvebex" (the server) and "notebook" (a notebook's local
 # copy, filled by 004), the DBA login "system", the role and schema "belvebex", its tables and seed.
 set -e
@@ -25,3 +26,11 @@ cat <(echo "set role belvebex; set search_path = belvebex, public, oracle, pg_ca
 # The update server of 005 (stand-in), in the same database.
 cat <(echo "set search_path = public, oracle, pg_catalog;") stubs/Atualizacao/atualizacao.sql \
   | su postgres -c "psql -q -v ON_ERROR_STOP=1 -d belvebex" >/dev/null
+# The web shop (003) on MariaDB.
+if ! mariadb-admin ping >/dev/null 2>&1; then
+  mkdir -p /run/mysqld && chown mysql:mysql /run/mysqld
+  (mysqld_safe >/dev/null 2>&1 &)
+  for i in $(seq 30); do mariadb-admin ping >/dev/null 2>&1 && break; sleep 1; done
+fi
+mariadb -e "ALTER USER root@localhost IDENTIFIED VIA unix_socket OR mysql_native_password USING PASSWORD('<password>')"
+mariadb < database/taltavex1.sql

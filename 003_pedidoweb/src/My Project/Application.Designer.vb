@@ -1,0 +1,23 @@
+Namespace My
+
+    ''' <summary>
+    ''' The application framework: Atualiza is the main form, and its default instance is the one
+    ''' the modules read (Atualiza.IpOracle, Atualiza.IpMysql, Atualiza.Retorno).
+    ''' </summary>
+    Partial Friend Class MyApplication
+
+        <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
+        Public Sub New()
+            MyBase.New(Global.Microsoft.VisualBasic.ApplicationServices.AuthenticationMode.Windows)
+            Me.IsSingleInstance = False
+            Me.EnableVisualStyles = True
+            Me.SaveMySettingsOnExit = False
+            Me.ShutDownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterMainFormCloses
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
+        Protected Overrides Sub OnCreateMainForm()
+            Me.MainForm = Global.pedidoweb.Atualiza
+        End Sub
+    End Class
+End Namespace
