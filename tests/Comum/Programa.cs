@@ -1,5 +1,4 @@
 using System;
-using System.Data.OracleClient;
 using System.Diagnostics;
 using System.IO;
 using System.Threading;
@@ -93,37 +92,6 @@ namespace Testes
             string pasta = Path.Combine(Path.GetTempPath(), "teste-" + Guid.NewGuid().ToString("N"));
             Directory.CreateDirectory(pasta);
             return pasta;
-        }
-    }
-
-    /// <summary>The session BELVEBEX of the sessions file, as the programs reach it.</summary>
-    internal static class Banco
-    {
-        static OracleConnection Conexao()
-        {
-            var classe = new ClasseBelvebex.ClasseBelvebex { Sessao = "BELVEBEX" };
-            OracleConnection cn = classe.ConexaoBanco();
-            cn.Open();
-            return cn;
-        }
-
-        public static void Executa(string sql)
-        {
-            using (OracleConnection cn = Conexao()) new OracleCommand(sql, cn).ExecuteNonQuery();
-        }
-
-        public static string Valor(string sql)
-        {
-            using (OracleConnection cn = Conexao())
-            {
-                object v = new OracleCommand(sql, cn).ExecuteScalar();
-                return v == null || v == DBNull.Value ? "" : v.ToString();
-            }
-        }
-
-        public static void CarregaDados(string arquivo = "dados.sql")
-        {
-            Executa(File.ReadAllText(Path.Combine(Programa.Pasta, arquivo)));
         }
     }
 }
