@@ -31,13 +31,16 @@ create table fisc_classificacao_fiscal (codigo numeric(6) primary key, ncm varch
 create table enge_produto (
   empresa numeric(3) not null, produto varchar(20) not null, desc_produto varchar(100) not null,
   unidade_uso varchar(3), desc_complementar varchar(100), data_inativo date, situacao_tributaria numeric(3),
-  classif_fiscal numeric(6), tipo_produto varchar(1) default 'P', primary key (empresa, produto));
+  classif_fiscal numeric(6), tipo_produto varchar(1) default 'P', complemento varchar(20), codigo_fabricante varchar(30),
+  estoque_minimo numeric(14,3), estoque_maximo numeric(14,3), grupo numeric(4), sub_grupo varchar(3), familia numeric(6),
+  primary key (empresa, produto));
 create view v_enge_produto_cadastro as
   select empresa, produto, desc_produto, unidade_uso, desc_complementar, data_inativo, situacao_tributaria,
-         classif_fiscal, tipo_produto from enge_produto;
+         classif_fiscal, tipo_produto, complemento, codigo_fabricante, estoque_minimo, estoque_maximo, grupo, sub_grupo, familia
+    from enge_produto;
 create table cust_produto_venda (
   empresa numeric(3) not null, filial numeric(3) not null, produto varchar(20) not null,
-  codigo_tabela numeric(4), preco_vista numeric(14,4));
+  codigo_tabela numeric(4), preco_vista numeric(14,4), valor_liquido numeric(14,4));
 create table cust_produto_compra (
   empresa numeric(3) not null, filial numeric(3) not null, produto varchar(20) not null,
   custo_medio numeric(14,4), ultima_atualizacao date);
@@ -139,3 +142,74 @@ create table crec_titulo (
   conta_banco numeric(6), filial_conta numeric(3), nosso_numero varchar(30), nota_fiscal numeric(10), serie varchar(3),
   pedido numeric(10), cobranca numeric(4), situacao numeric(2), data_cancto date, data_pagto date,
   comissao numeric(7,2), comissao_2 numeric(7,2), valor_comissao numeric(14,2), primary key (empresa, filial, titulo));
+
+-- Tabelas gerais (SControle)
+create table sist_ruas (codigo numeric(6) primary key, descricao varchar(60) not null);
+create table sist_bairro (codigo numeric(6) primary key, descricao varchar(60) not null);
+create table coml_regiao (regiao varchar(4) primary key, nome varchar(60) not null);
+create table sist_estado_cfop (
+  empresa numeric(3) not null, estado numeric(4) not null, cfop_seq numeric(3), cfop numeric(6), tipo_saida varchar(10) not null,
+  filial numeric(3) not null, primary key (empresa, filial, estado, tipo_saida));
+create table sist_unidade (unidade varchar(3) primary key, nome varchar(60) not null);
+create table fisc_nat_operacao (
+  empresa numeric(3) not null, cfop numeric(6) not null, sequencia numeric(3) not null, tipo_saida varchar(10), descricao varchar(60),
+  primary key (empresa, cfop, sequencia));
+create table sist_banco (codigo numeric(4) primary key, nome varchar(60) not null);
+create table ctbl_plano_contas (empresa numeric(3) not null, conta varchar(20) not null, descricao varchar(60), primary key (empresa, conta));
+-- Campos que cada programa esconde (ClasseBelvebex.EsconderCampos)
+create table sist_campo_oculto (programa numeric(6) not null, campo varchar(60) not null, primary key (programa, campo));
+
+-- Tabelas do financeiro (SFinanceiro)
+create table crec_cobranca (codigo numeric(4) primary key, nome varchar(60) not null, titulo_descontado varchar(1) default 'N');
+create table crec_titulo_situacao (codigo numeric(4) primary key, nome varchar(60) not null, permite_movto varchar(1) default 'S');
+create table crec_alinea (codigo numeric(4) primary key, nome varchar(60) not null, cheque_devolvido varchar(1) default 'S');
+create table cpag_titulo_tipo (codigo numeric(4) primary key, nome varchar(60) not null);
+create table cpag_bordero_forma_lancto (codigo numeric(4) primary key, descricao varchar(60) not null);
+
+-- Estoque
+create table esto_tipo (estoque numeric(4) primary key, nome varchar(60) not null);
+create table esto_estoque (
+  empresa numeric(3) not null, filial numeric(3) not null, estoque numeric(4) not null, produto varchar(20) not null,
+  complemento varchar(20) default ' ', qtde numeric(14,3) default 0, estoque_minimo numeric(14,3), estoque_maximo numeric(14,3),
+  primary key (empresa, filial, estoque, produto, complemento));
+create table admm_produto_fornecedor (produto varchar(20) not null, fornecedor numeric(10) not null, primary key (produto, fornecedor));
+
+-- Tabelas do PCP e do produto (SEngenharia)
+create table enge_aplicacao (codigo numeric, ativo varchar(1), descricao varchar(60), primary key (codigo));
+create table enge_tipo_protecao (codigo numeric, descricao varchar(60), primary key (codigo));
+create table enge_laudo_inspecao (empresa numeric(3), codigo numeric, descricao varchar(60), primary key (empresa, codigo));
+create table enge_medidas (codigo numeric, descricao varchar(60), primary key (codigo));
+create table enge_nao_conformidade (empresa numeric(3), codigo numeric, descricao varchar(60), primary key (empresa, codigo));
+create table enge_op_situacao (codigo numeric, descricao varchar(60), primary key (codigo));
+create table enge_parada_motivo (codigo numeric, descricao varchar(60), primary key (codigo));
+create table enge_defeito (codigo numeric, descricao varchar(60), primary key (codigo));
+create table enge_desenhista (codigo numeric, ativo varchar(1), nome varchar(60), primary key (codigo));
+create table enge_solucao (empresa numeric(3), codigo numeric, descricao varchar(60), primary key (empresa, codigo));
+create table enge_acao_preventiva (empresa numeric(3), codigo numeric, descricao varchar(60), primary key (empresa, codigo));
+create table enge_disposicao (empresa numeric(3), codigo numeric, controle varchar(1), descricao varchar(60), primary key (empresa, codigo));
+create table enge_material_tipo (empresa numeric(3), codigo numeric, descricao varchar(60), sequencia numeric, codigo_internacional varchar(60), dureza numeric, aq_c_minima numeric, aq_c_maxima numeric, aq_mn_minima numeric, aq_mn_maxima numeric, aq_si_minima numeric, aq_si_maxima numeric, aq_p_minima numeric, aq_p_maxima numeric, aq_s_minima numeric, aq_s_maxima numeric, aq_cr_minima numeric, aq_cr_maxima numeric, aq_ni_minima numeric, aq_ni_maxima numeric, aq_mo_minima numeric, aq_mo_maxima numeric, aq_v_minima numeric, aq_v_maxima numeric, dureza_01_minima numeric, dureza_01_maxima numeric, dureza_02_minima numeric, dureza_02_maxima numeric, dureza_03_minima numeric, dureza_03_maxima numeric, dureza_04_minima numeric, dureza_04_maxima numeric, dureza_05_minima numeric, dureza_05_maxima numeric, dureza_06_minima numeric, dureza_06_maxima numeric, dureza_07_minima numeric, dureza_07_maxima numeric, dureza_08_minima numeric, dureza_08_maxima numeric, dureza_09_minima numeric, dureza_09_maxima numeric, dureza_10_minima numeric, dureza_10_maxima numeric, ativo varchar(1), data_inativo date, primary key (empresa, codigo));
+create table enge_grau_dificuldade (codigo numeric, descricao varchar(60), primary key (codigo));
+create table coml_ambientes (empresa numeric(3), ambiente numeric, descricao varchar(60), primary key (empresa, ambiente));
+create table enge_produto_tipo (codigo varchar(5), descricao varchar(60), primary key (codigo));
+create table enge_produto_marca (empresa numeric(3), codigo numeric, descricao varchar(60), marca_associada numeric, primary key (empresa, codigo));
+create table enge_formato (codigo numeric, nome varchar(60), pecas_caixa numeric, m2_caixas numeric, peso_bruto numeric, peso_liquido numeric, caixa_palet numeric, kg_m2 numeric, primary key (codigo));
+create table enge_tamanho (codigo varchar(10), descricao varchar(60), primary key (codigo));
+create table enge_produto_cor (empresa numeric(3), cor varchar(10), descricao varchar(60), ativo varchar(1), primary key (empresa, cor));
+create table admm_familia_produto (empresa numeric(3), codigo numeric, nome varchar(60), codigo_barras varchar(20), conta_contabil varchar(20), pontos_fidelidade numeric, codigo_pai varchar(10), primary key (empresa, codigo));
+create table admm_grupo (empresa numeric(3), codigo numeric, nome varchar(60), codigo_barra varchar(20), descricao_tabela_preco varchar(60), gerar_codigo varchar(1), ativo varchar(1), primary key (empresa, codigo));
+create table admm_sub_grupo (empresa numeric(3), grupo numeric, sub_grupo varchar(3), nome varchar(60), permite_desconto varchar(1), conta_contabil varchar(20), ativo varchar(1), primary key (empresa, grupo, sub_grupo));
+create table enge_colecao (codigo numeric, nome varchar(60), primary key (codigo));
+create table enge_linha (colecao numeric, linha varchar(10), descricao varchar(60), primary key (colecao, linha));
+create table enge_produto_tipo_estoque (tipo varchar(5), estoque numeric(4), primary key (tipo, estoque));
+
+-- Quantidade em estoque de um produto: filial -1 todas; estoque -1 todos, -2 os de venda (estoque 1).
+create or replace function f_esto_qtde(p_empresa numeric, p_filial numeric, p_estoque numeric, p_produto text) returns numeric
+  language sql stable as $$
+  select coalesce(sum(qtde), 0) from esto_estoque
+   where empresa = p_empresa and (p_filial = -1 or filial = p_filial) and produto = p_produto
+     and (p_estoque = -1 or (p_estoque = -2 and estoque = 1) or estoque = p_estoque) $$;
+-- Último custo de compra do produto na filial.
+create or replace function f_cust_preco_compra(p_empresa numeric, p_filial numeric, p_produto text) returns numeric
+  language sql stable as $$
+  select custo_medio from cust_produto_compra where empresa = p_empresa and filial = p_filial and produto = p_produto
+   order by ultima_atualizacao desc nulls last limit 1 $$;

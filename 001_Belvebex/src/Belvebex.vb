@@ -40,6 +40,16 @@ Public Class Belvebex
     Private Sub InitializeComponent()
         Me.MenuPrincipal = New MenuStrip()
         Me.MenuPrincipal.Name = "MenuPrincipal"
+        Dim cadastros As New ToolStripMenuItem("Cadastros")
+        cadastros.DropDownItems.Add(Programa("Ruas, Bairros, Cidades, Regiões, UF e paises", Function() New Form0031()))
+        cadastros.DropDownItems.Add(Programa("Cadastro de tabelas básicas do financeiro", Function() New Form0273()))
+        cadastros.DropDownItems.Add(Programa("Tabelas do PCP", Function() FormTabelasPCP.Default))
+        cadastros.DropDownItems.Add(Programa("Tabelas do Produto", Function() New FormTabelasProduto()))
+        Dim consultas As New ToolStripMenuItem("Consultas")
+        consultas.DropDownItems.Add(Programa("Consulta de Estoque", Function() FormConsultaEstoque.Default))
+        Dim comercial As New ToolStripMenuItem("Comercial")
+        comercial.DropDownItems.Add(Programa("Cálculo Planos e Comissões - Multinivel", Function() New FormMultiCalculo()))
+        Me.MenuPrincipal.Items.AddRange(New ToolStripItem() {cadastros, consultas, comercial})
         Me.MainMenuStrip = Me.MenuPrincipal
         Me.Controls.Add(Me.MenuPrincipal)
         Me.ClientSize = New Size(800, 500)
@@ -48,6 +58,19 @@ Public Class Belvebex
         Me.StartPosition = FormStartPosition.CenterScreen
         Me.Text = "Belvebex ERP"
     End Sub
+
+    ''' <summary>A menu entry that opens its screen inside the main form, with its title as DescricaoPrograma.</summary>
+    Private Function Programa(ByVal titulo As String, ByVal tela As Func(Of Form)) As ToolStripMenuItem
+        Dim item As New ToolStripMenuItem(titulo)
+        AddHandler item.Click, Sub()
+                                   DescricaoPrograma = titulo
+                                   Dim f As Form = tela()
+                                   f.MdiParent = Me
+                                   f.Show()
+                                   f.Activate()
+                               End Sub
+        Return item
+    End Function
 
     Private Sub Belvebex_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
         Me.Text = "Belvebex ERP - " & BelvebexConecta.Sessao & " - " & BelvebexConecta.DescricaoEmpresa & ". Versão " & ProductVersion
@@ -59,6 +82,11 @@ Public Class Belvebex
         combo.DisplayMember = displayMember
         combo.ValueMember = valueMember
         combo.DataSource = Consulta(sql)
+    End Sub
+
+    ''' <summary>Fills a ComponentOne combo with the value and display columns of sql on the connected session, none selected.</summary>
+    Public Shared Sub PreencherC1Combo(ByVal combo As C1.Win.C1List.C1Combo, ByVal valueMember As String, ByVal displayMember As String, ByVal sql As String)
+        PreencherCbo(combo, valueMember, displayMember, sql)
     End Sub
 
     ''' <summary>Rows of sql on the connected session; whole numbers as Int32, so a value such as -1 selects its row.</summary>

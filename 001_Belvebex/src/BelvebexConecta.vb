@@ -11,12 +11,12 @@ Public Class BelvebexConecta
     Private Shared defaultInstance As BelvebexConecta
     Private ReadOnly Classe As New Global.ClasseBelvebex.ClasseBelvebex()
 
-    Public Shared Sessao As String = ""
-    Public Shared CodigoEmpresa As Integer
-    Public Shared CodigoFilial As Integer
-    Public Shared CodigoUsuario As Integer
-    Public Shared MeuEstilo As Decimal = 1
-    Public Shared DescricaoEmpresa As String = ""
+    Public Shared Property Sessao As String = ""
+    Public Shared Property CodigoEmpresa As Integer
+    Public Shared Property CodigoFilial As Integer
+    Public Shared Property CodigoUsuario As Integer
+    Public Shared Property MeuEstilo As Decimal = 1
+    Public Shared Property DescricaoEmpresa As String = ""
 
     Friend WithEvents cbSessao As ComboBox
     Friend WithEvents cbEmpresa As ComboBox

@@ -1,17 +1,6 @@
 Partial Public Class FormRelContasReceber
     Inherits System.Windows.Forms.Form
 
-#Region "Campos"
-    Dim fgVencto As DataTree.C1FlexDataTree
-    Dim fgContaBanco As DataTree.C1FlexDataTree
-    Dim fgCliente As DataTree.C1FlexDataTree
-    Dim fgRepresentante As DataTree.C1FlexDataTree
-    Dim fgCidade As DataTree.C1FlexDataTree
-    Dim fgCobranca As DataTree.C1FlexDataTree
-    Dim fgContaCusto As DataTree.C1FlexDataTree
-
-#End Region
-
 #Region "Controles"
     ''' <summary>
     ''' Prints only the grid of the selected tab. The company lookup runs first, even when no tab is

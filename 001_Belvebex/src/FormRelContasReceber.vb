@@ -22,7 +22,7 @@ Partial Public Class FormRelContasReceber
     ''' <summary>
     ''' Shared, so there is one instance per application rather than one per form object.
     ''' </summary>
-    Private Shared defaultInstance As FormRelatNFArvore
+    Private Shared defaultInstance As FormRelContasReceber
     ''' <summary>
     ''' Declared without New, so these fields stay Nothing until InicializaFlex creates the grids.
     ''' </summary>
@@ -430,10 +430,10 @@ Partial Public Class FormRelContasReceber
     ''' Creates the shared instance lazily on first access and returns that same instance until it
     ''' is closed.
     ''' </summary>
-    Public Shared ReadOnly Property [Default]() As FormRelatNFArvore
+    Public Shared ReadOnly Property [Default]() As FormRelContasReceber
         Get
             If defaultInstance Is Nothing Then
-                defaultInstance = New FormRelatNFArvore
+                defaultInstance = New FormRelContasReceber
                 ' The handler is attached only when an instance is created, so each instance gets
                 ' exactly one handler.
                 AddHandler defaultInstance.FormClosed, AddressOf defaultInstance_FormClosed

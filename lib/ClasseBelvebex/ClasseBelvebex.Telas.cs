@@ -1,0 +1,147 @@
+using System;
+using System.Data;
+using System.Data.OracleClient;
+using System.Diagnostics;
+using System.Drawing;
+using System.Drawing.Printing;
+using System.Linq;
+using System.Text.RegularExpressions;
+using System.Windows.Forms;
+using C1.Win.C1TrueDBGrid;
+
+namespace ClasseBelvebex
+{
+    /// <summary>What the ERP's screens share: their grids, saving, printing, hidden fields and reports.</summary>
+    public partial class ClasseBelvebex
+    {
+        /// <summary>A new grid of the house style: filling its panel, rows may be added, changed and deleted.</summary>
+        public C1TrueDBGrid CriaGrade(decimal estilo)
+        {
+            return new C1TrueDBGrid
+            {
+                Dock = DockStyle.Fill,
+                AllowAddNew = true,
+                AllowDelete = true,
+                AllowUpdate = true,
+                VisualStyle = (C1.Win.C1TrueDBGrid.VisualStyle)Math.Min(7, (int)estilo + 1)
+            };
+        }
+
+        /// <summary>The input panels' visual style of a style code.</summary>
+        public C1.Win.C1InputPanel.VisualStyle EstiloPainel(decimal estilo)
+        {
+            return (C1.Win.C1InputPanel.VisualStyle)Math.Min(7, (int)estilo + 1);
+        }
+
+        /// <summary>
+        /// Saves the pending changes of tabela (or, when it is Nothing, of the adapter's table in ds)
+        /// on the session in one transaction; an error goes to the caller with nothing saved.
+        /// </summary>
+        public void Salva(string sessao, OracleDataAdapter adapter, DataSet ds, DataTable tabela)
+        {
+            if (tabela == null)
+            {
+                Match de = Regex.Match(adapter.SelectCommand.CommandText, @"\bfrom\s+(\w+)", RegexOptions.IgnoreCase);
+                tabela = ds.Tables.Cast<DataTable>().First(t => de.Success && string.Equals(t.TableName, de.Groups[1].Value, StringComparison.OrdinalIgnoreCase));
+            }
+            Sessao = sessao;
+            using (OracleConnection cn = ConexaoBanco())
+            {
+                cn.Open();
+                OracleTransaction tx = cn.BeginTransaction();
+                OracleCommand[] comandos = { adapter.InsertCommand, adapter.UpdateCommand, adapter.DeleteCommand };
+                OracleConnection[] antes = comandos.Select(c => c == null ? null : c.Connection).ToArray();
+                try
+                {
+                    foreach (OracleCommand c in comandos.Where(c => c != null)) { c.Connection = cn; c.Transaction = tx; }
+                    adapter.Update(tabela.GetChanges() == null ? tabela.Clone() : tabela);
+                    tx.Commit();
+                }
+                catch
+                {
+                    tx.Rollback();
+                    throw;
+                }
+                finally
+                {
+                    for (int i = 0; i < comandos.Length; i++)
+                        if (comandos[i] != null) { comandos[i].Connection = antes[i]; comandos[i].Transaction = null; }
+                }
+            }
+        }
+
+        /// <summary>
+        /// Prints the grid as it shows (visible columns, their captions and widths) under a header
+        /// with the company and branch and the title, in a print preview; True prints portrait.
+        /// </summary>
+        public void ImprimeGrade(C1TrueDBGrid grade, int empresa, int filial, string titulo, bool retrato)
+        {
+            string nomeEmpresa = DBRetornaValor("select fantasia||' ('||empresa||'/'||filial||')' from sist_empresa where empresa = " + empresa + " and filial = " + filial);
+            var colunas = grade.Columns.Where(c => grade.Splits[0].DisplayColumns[c.DataField].Visible).ToList();
+            var linhas = new System.Collections.Generic.List<string[]>();
+            for (int r = 0; r < Grade.Linhas(grade); r++)
+                linhas.Add(colunas.Select(c => Convert.ToString(Grade.Texto(grade, r, c))).ToArray());
+            var doc = new PrintDocument { DocumentName = titulo };
+            doc.DefaultPageSettings.Landscape = !retrato;
+            int proxima = 0;
+            doc.BeginPrint += (s, e) => proxima = 0;
+            doc.PrintPage += (s, e) =>
+            {
+                Font fonte = grade.Font, negrito = new Font(grade.Font, FontStyle.Bold);
+                float y = e.MarginBounds.Top, x0 = e.MarginBounds.Left, altura = fonte.GetHeight(e.Graphics) + 2;
+                float escala = Math.Min(1f, e.MarginBounds.Width / (float)Math.Max(1, colunas.Sum(c => grade.Splits[0].DisplayColumns[c.DataField].Width)));
+                e.Graphics.DrawString(nomeEmpresa, negrito, Brushes.Black, x0, y); y += altura;
+                e.Graphics.DrawString(titulo, negrito, Brushes.Black, x0, y); y += altura * 1.5f;
+                Action<string[], Font> linha = (celulas, f) =>
+                {
+                    float x = x0;
+                    for (int c = 0; c < colunas.Count; c++)
+                    {
+                        var area = new RectangleF(x, y, grade.Splits[0].DisplayColumns[colunas[c].DataField].Width * escala, altura);
+                        e.Graphics.DrawString(celulas[c], f, Brushes.Black, area);
+                        x += area.Width;
+                    }
+                    y += altura;
+                };
+                linha(colunas.Select(c => c.Caption).ToArray(), negrito);
+                while (proxima < linhas.Count && y + altura < e.MarginBounds.Bottom) linha(linhas[proxima++], fonte);
+                e.HasMorePages = proxima < linhas.Count;
+            };
+            using (var previa = new PrintPreviewDialog { Document = doc, Text = titulo })
+                previa.ShowDialog();
+        }
+
+        /// <summary>Hides the controls of the form that sist_campo_oculto lists for the program.</summary>
+        public void EsconderCampos(int programa, Form form)
+        {
+            using (OracleConnection cn = ConexaoBanco())
+            {
+                var cmd = new OracleCommand("select campo from sist_campo_oculto where programa = :programa", cn);
+                cmd.Parameters.AddWithValue("programa", programa);
+                cn.Open();
+                using (OracleDataReader r = cmd.ExecuteReader())
+                    while (r.Read())
+                        foreach (Control c in form.Controls.Find(r.GetString(0), true)) c.Visible = false;
+            }
+        }
+
+        /// <summary>Runs the Oracle Reports runtime with the report's command line.</summary>
+        public void GeraRelatorioReports(string argumentos)
+        {
+            Process.Start(@"c:\Belvebex\oracle\bin\rwrun60.exe", argumentos);
+        }
+
+        /// <summary>Cells of a grid as its printout reads them.</summary>
+        static class Grade
+        {
+            public static int Linhas(C1TrueDBGrid g) { return ((System.Collections.IList)TabelaDe(g)).Count; }
+            public static object Texto(C1TrueDBGrid g, int linha, C1DataColumn c)
+            {
+                object v = g[linha, c.DataField];
+                ValueItem item = c.ValueItems.Translate ? c.ValueItems.Values.FirstOrDefault(x => Convert.ToString(x.Value) == Convert.ToString(v)) : null;
+                return item != null ? item.DisplayValue : v;
+            }
+            static object TabelaDe(C1TrueDBGrid g) { return ((CurrencyManager)new BindingContext()[g.DataSource, g.DataMember ?? ""]).List; }
+        }
+    }
+}

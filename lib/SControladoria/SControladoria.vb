@@ -1,0 +1,3 @@
+''' <summary>The controllership tables' library; the screens only create it.</summary>
+Public Class SControladoria
+End Class

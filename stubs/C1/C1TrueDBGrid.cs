@@ -1,0 +1,557 @@
+// Stand-in for ComponentOne's C1TrueDBGrid and C1TrueDBDropdown, over a WinForms DataGridView:
+// binding (also to "Table.Relation" members), columns found by name without regard to case, captions,
+// display columns (width, visibility, lock, alignment, colours), value items translated for display,
+// dropdowns that fill a column's cells, the cell indexer on the bound rows and the edit events.
+using System;
+using System.Collections;
+using System.Collections.Generic;
+using System.Collections.ObjectModel;
+using System.ComponentModel;
+using System.Data;
+using System.Drawing;
+using System.Drawing.Printing;
+using System.Linq;
+using System.Windows.Forms;
+
+namespace C1.Win.C1TrueDBGrid
+{
+    public enum VisualStyle { Custom = 0, System = 1, Office2007Blue = 2, Office2007Silver = 3, Office2007Black = 4, Office2010Blue = 5, Office2010Silver = 6, Office2010Black = 7 }
+    public enum AlignHorzEnum { General = 0, Near = 1, Center = 2, Far = 3, Justify = 4 }
+    public enum PresentationEnum { Normal = 0, RadioButton = 1, SortedRadioButton = 2, CheckBox = 3, ComboBox = 4, SortedComboBox = 5 }
+    public enum MarqueeEnum { DottedCellBorder = 0, SolidCellBorder = 1, HighlightCell = 2, HighlightRow = 3, HighlightRowRaiseCell = 4, NoMarquee = 5, FloatingEditor = 6, DottedRowBorder = 7 }
+    public enum TabActionEnum { ControlNavigation = 0, ColumnNavigation = 1, GridNavigation = 2 }
+    public enum CellTipEnum { NoCellTips = 0, Anchored = 1, Floating = 2 }
+    public enum RowSizingEnum { None = 0, AllRows = 1, IndividualRows = 2 }
+    public enum LineStyleEnum { None = 0, Single = 1, Double = 2, Raised = 3, Inset = 4 }
+
+    public class Style
+    {
+        public Font Font { get; set; }
+        public Color ForeColor { get; set; }
+        public Color BackColor { get; set; }
+        public AlignHorzEnum HorizontalAlignment { get; set; }
+        public bool WrapText { get; set; }
+    }
+
+    public class GridLines
+    {
+        public Color Color { get; set; }
+        public LineStyleEnum Style { get; set; }
+    }
+
+    public class ValueItem
+    {
+        public ValueItem() { }
+        public ValueItem(string value, object displayValue) { Value = value; DisplayValue = displayValue; }
+        public object Value { get; set; }
+        public object DisplayValue { get; set; }
+    }
+
+    public class ValueItemCollection : Collection<ValueItem> { }
+
+    public class ValueItems
+    {
+        public ValueItems() { Values = new ValueItemCollection(); }
+        public PresentationEnum Presentation { get; set; }
+        public ValueItemCollection Values { get; private set; }
+        public bool Translate { get; set; }
+        public bool CycleOnClick { get; set; }
+        public bool Validate { get; set; }
+
+        /// <summary>The item whose value (or, from the display side, whose text) matches, compared as text.</summary>
+        internal ValueItem Procura(object valor, bool peloTexto)
+        {
+            string texto = Convert.ToString(valor);
+            return Values.FirstOrDefault(v => Convert.ToString(peloTexto ? v.DisplayValue : v.Value) == texto);
+        }
+    }
+
+    public class PreviewInfo
+    {
+        public Point Location { get; set; }
+        public Size Size { get; set; }
+        public double ZoomFactor { get; set; } = 1;
+    }
+
+    public class PrintInfo
+    {
+        public PageSettings PageSettings { get; set; }
+        public string PageHeader { get; set; }
+        public string PageFooter { get; set; }
+    }
+
+    public class ColEventArgs : EventArgs
+    {
+        public ColEventArgs(int colIndex, C1DataColumn column) { ColIndex = colIndex; Column = column; }
+        public int ColIndex { get; private set; }
+        public C1DataColumn Column { get; private set; }
+    }
+
+    public class BeforeColEditEventArgs : ColEventArgs
+    {
+        public BeforeColEditEventArgs(int colIndex, C1DataColumn column) : base(colIndex, column) { }
+        public bool Cancel { get; set; }
+    }
+
+    public class BeforeColUpdateEventArgs : ColEventArgs
+    {
+        public BeforeColUpdateEventArgs(int colIndex, C1DataColumn column, object oldValue) : base(colIndex, column) { OldValue = oldValue; }
+        public object OldValue { get; private set; }
+        public bool Cancel { get; set; }
+    }
+
+    public class FetchCellStyleEventArgs : EventArgs
+    {
+        public FetchCellStyleEventArgs(int row, int col, Style cellStyle) { Row = row; Col = col; CellStyle = cellStyle; }
+        public int Row { get; private set; }
+        public int Col { get; private set; }
+        public Style CellStyle { get; private set; }
+    }
+
+    public delegate void ColEventHandler(object sender, ColEventArgs e);
+    public delegate void BeforeColEditEventHandler(object sender, BeforeColEditEventArgs e);
+    public delegate void BeforeColUpdateEventHandler(object sender, BeforeColUpdateEventArgs e);
+    public delegate void FetchCellStyleEventHandler(object sender, FetchCellStyleEventArgs e);
+
+    /// <summary>One column of the bound data, with the settings the grid applies to its cells.</summary>
+    public class C1DataColumn
+    {
+        internal readonly GradeBase Grade;
+        internal readonly C1DisplayColumn Exibicao;
+        string titulo;
+        C1TrueDBDropdown lista;
+
+        internal C1DataColumn(GradeBase grade, string campo)
+        {
+            Grade = grade;
+            DataField = campo;
+            titulo = campo;
+            ValueItems = new ValueItems();
+            Exibicao = new C1DisplayColumn(this);
+        }
+
+        public string DataField { get; set; }
+        public string Caption { get { return titulo; } set { titulo = value; Grade.Aplica(this); } }
+        public ValueItems ValueItems { get; private set; }
+        public object DefaultValue { get; set; }
+        public int MaxLength { get; set; }
+        public string NumberFormat { get; set; }
+        public C1TrueDBDropdown DropDown { get { return lista; } set { lista = value; Grade.Aplica(this); } }
+
+        /// <summary>The cell of this column in the current row, as text.</summary>
+        public string Text
+        {
+            get { return Convert.ToString(Grade[Grade.Row, DataField]); }
+            set { Grade[Grade.Row, DataField] = value; }
+        }
+
+        public object Value { get { return Grade[Grade.Row, DataField]; } set { Grade[Grade.Row, DataField] = value; } }
+
+        public object CellValue(int row) { return Grade[row, DataField]; }
+        public string CellText(int row) { return Convert.ToString(Grade[row, DataField]); }
+    }
+
+    /// <summary>How a column shows: width, visibility, lock, alignment and colours.</summary>
+    public class C1DisplayColumn
+    {
+        readonly C1DataColumn dados;
+        int largura = -1;
+        bool visivel = true, travada;
+
+        internal C1DisplayColumn(C1DataColumn dados)
+        {
+            this.dados = dados;
+            Style = new Style();
+            HeadingStyle = new Style();
+        }
+
+        public C1DataColumn DataColumn { get { return dados; } }
+        public string Name { get { return dados.Caption; } }
+        public int Width { get { return largura < 0 ? 100 : largura; } set { largura = value; dados.Grade.Aplica(dados); } }
+        internal bool TemLargura { get { return largura >= 0; } }
+        public bool Visible { get { return visivel; } set { visivel = value; dados.Grade.Aplica(dados); } }
+        public bool Locked { get { return travada; } set { travada = value; dados.Grade.Aplica(dados); } }
+        public Style Style { get; set; }
+        public Style HeadingStyle { get; set; }
+        public bool ButtonAlways { get; set; }
+        public bool AutoComplete { get; set; }
+        public bool Button { get; set; }
+        public bool ButtonText { get; set; }
+        public bool AllowFocus { get; set; } = true;
+    }
+
+    public class C1DataColumnCollection : IEnumerable<C1DataColumn>
+    {
+        readonly GradeBase grade;
+        internal C1DataColumnCollection(GradeBase grade) { this.grade = grade; }
+        public int Count { get { return grade.Colunas.Count; } }
+        public C1DataColumn this[int index] { get { return grade.Colunas[index]; } }
+        public C1DataColumn this[string name] { get { return grade.Coluna(name); } }
+        public IEnumerator<C1DataColumn> GetEnumerator() { return grade.Colunas.GetEnumerator(); }
+        IEnumerator IEnumerable.GetEnumerator() { return GetEnumerator(); }
+    }
+
+    public class C1DisplayColumnCollection : IEnumerable<C1DisplayColumn>
+    {
+        readonly GradeBase grade;
+        internal C1DisplayColumnCollection(GradeBase grade) { this.grade = grade; }
+        public int Count { get { return grade.Colunas.Count; } }
+        public C1DisplayColumn this[int index] { get { return grade.Colunas[index].Exibicao; } }
+        public C1DisplayColumn this[string name] { get { return grade.Coluna(name).Exibicao; } }
+        public IEnumerator<C1DisplayColumn> GetEnumerator() { return grade.Colunas.Select(c => c.Exibicao).GetEnumerator(); }
+        IEnumerator IEnumerable.GetEnumerator() { return GetEnumerator(); }
+    }
+
+    public class Split
+    {
+        internal Split(GradeBase grade) { DisplayColumns = new C1DisplayColumnCollection(grade); }
+        public C1DisplayColumnCollection DisplayColumns { get; private set; }
+    }
+
+    public class SplitCollection
+    {
+        readonly Split unica;
+        internal SplitCollection(GradeBase grade) { unica = new Split(grade); }
+        public int Count { get { return 1; } }
+        public Split this[int index] { get { return unica; } }
+    }
+
+    /// <summary>The DataGridView both the grid and the dropdown are built on.</summary>
+    public abstract class GradeBase : DataGridView, ISupportInitialize
+    {
+        internal readonly List<C1DataColumn> Colunas = new List<C1DataColumn>();
+        object fonte;
+        string membro = "";
+
+        protected GradeBase()
+        {
+            Columns = new C1DataColumnCollection(this);
+            Splits = new SplitCollection(this);
+            Images = new List<Image>();
+            ColumnAdded += (s, e) => { C1DataColumn c = Procura(e.Column.DataPropertyName); if (c != null) BeginInvokeAplica(c); };
+            CellFormatting += Formata;
+            CellParsing += Interpreta;
+            DataError += (s, e) => { e.ThrowException = false; };
+        }
+
+        public new C1DataColumnCollection Columns { get; private set; }
+        public SplitCollection Splits { get; private set; }
+        public List<Image> Images { get; private set; }
+        public string PropBag { get; set; }
+        public bool ExtendRightColumn { get; set; }
+        public bool AlternatingRows { get; set; }
+        public bool FetchRowStyles { get; set; }
+        public VisualStyle VisualStyle { get; set; }
+        public void BeginInit() { }
+        public void EndInit() { }
+
+        internal DataGridViewColumnCollection ColunasDaGrade { get { return base.Columns; } }
+
+        public new object DataSource { get { return fonte; } set { SetDataBinding(value, membro); } }
+        public new string DataMember { get { return membro; } set { SetDataBinding(fonte, value); } }
+
+        public void SetDataBinding(object dataSource, string dataMember)
+        {
+            fonte = dataSource;
+            membro = dataMember ?? "";
+            if (fonte is DataSet && membro.Length == 0 && ((DataSet)fonte).Tables.Count > 0) membro = ((DataSet)fonte).Tables[0].TableName;
+            base.DataSource = null;
+            base.DataMember = membro;
+            try { base.DataSource = fonte; }
+            catch (IndexOutOfRangeException)
+            {
+                // Mono cannot bind a relation's rows while its parent list is empty: nothing shows.
+                try { base.DataSource = null; } catch (IndexOutOfRangeException) { }
+                try { base.DataMember = ""; } catch (IndexOutOfRangeException) { }
+            }
+            Sincroniza();
+        }
+
+        public void SetDataBinding(object dataSource, string dataMember, bool holdFields) { SetDataBinding(dataSource, dataMember); }
+
+        /// <summary>The data columns follow the bound list's properties; settings stay with their names.</summary>
+        void Sincroniza()
+        {
+            var antigas = Colunas.ToDictionary(c => c.DataField.ToLowerInvariant());
+            Colunas.Clear();
+            if (fonte == null) return;
+            PropertyDescriptorCollection propriedades;
+            try { propriedades = new BindingContext()[fonte, membro].GetItemProperties(); }
+            catch (IndexOutOfRangeException) { propriedades = Relacionada(); }
+            foreach (PropertyDescriptor p in propriedades)
+            {
+                if (typeof(IList).IsAssignableFrom(p.PropertyType)) continue;
+                C1DataColumn c;
+                Colunas.Add(antigas.TryGetValue(p.Name.ToLowerInvariant(), out c) ? c : new C1DataColumn(this, p.Name));
+            }
+            foreach (C1DataColumn c in Colunas) Aplica(c);
+        }
+
+        /// <summary>The columns of a relation's child table, when the relation cannot be bound yet.</summary>
+        PropertyDescriptorCollection Relacionada()
+        {
+            var ds = fonte as DataSet;
+            string[] partes = membro.Split('.');
+            DataTable t = ds == null ? null : ds.Tables[partes[0]];
+            for (int i = 1; t != null && i < partes.Length; i++) t = t.ChildRelations[partes[i]] == null ? null : t.ChildRelations[partes[i]].ChildTable;
+            return t == null ? new PropertyDescriptorCollection(null) : ((ITypedList)t.DefaultView).GetItemProperties(null);
+        }
+
+        internal C1DataColumn Procura(string nome)
+        {
+            return Colunas.FirstOrDefault(c => string.Equals(c.DataField, nome, StringComparison.OrdinalIgnoreCase));
+        }
+
+        internal C1DataColumn Coluna(string nome)
+        {
+            C1DataColumn c = Procura(nome) ?? Colunas.FirstOrDefault(x => string.Equals(x.Caption, nome, StringComparison.OrdinalIgnoreCase));
+            if (c == null) throw new ArgumentException("Coluna não encontrada: " + nome);
+            return c;
+        }
+
+        DataGridViewColumn Visual(C1DataColumn c)
+        {
+            return base.Columns.Cast<DataGridViewColumn>().FirstOrDefault(v => string.Equals(v.DataPropertyName, c.DataField, StringComparison.OrdinalIgnoreCase));
+        }
+
+        void BeginInvokeAplica(C1DataColumn c) { Aplica(c); }
+
+        /// <summary>Applies a column's settings to its cells' column, where the grid shows it.</summary>
+        internal void Aplica(C1DataColumn c)
+        {
+            DataGridViewColumn v = Visual(c);
+            if (v == null) return;
+            if (c.DropDown != null && !(v is DataGridViewComboBoxColumn))
+            {
+                var lista = new DataGridViewComboBoxColumn
+                {
+                    DataPropertyName = v.DataPropertyName, Name = v.Name, DataSource = ((CurrencyManager)new BindingContext()[c.DropDown.DataSource, c.DropDown.DataMember ?? ""]).List,
+                    ValueMember = c.DropDown.ValueMember, DisplayMember = c.DropDown.ValueTranslate ? c.DropDown.DisplayMember : c.DropDown.ValueMember,
+                    DisplayStyle = DataGridViewComboBoxDisplayStyle.Nothing, FlatStyle = FlatStyle.Flat
+                };
+                int indice = v.Index;
+                base.Columns.RemoveAt(indice);
+                base.Columns.Insert(indice, lista);
+                v = lista;
+            }
+            v.HeaderText = c.Caption;
+            v.Visible = c.Exibicao.Visible;
+            v.ReadOnly = c.Exibicao.Locked;
+            if (c.Exibicao.TemLargura) v.Width = Math.Max(2, c.Exibicao.Width);
+        }
+
+        static DataGridViewContentAlignment Alinhamento(AlignHorzEnum a)
+        {
+            return a == AlignHorzEnum.Far ? DataGridViewContentAlignment.MiddleRight : a == AlignHorzEnum.Center ? DataGridViewContentAlignment.MiddleCenter : DataGridViewContentAlignment.MiddleLeft;
+        }
+
+        C1DataColumn DaCelula(int coluna)
+        {
+            return coluna < 0 || coluna >= base.Columns.Count ? null : Procura(base.Columns[coluna].DataPropertyName);
+        }
+
+        void Formata(object sender, DataGridViewCellFormattingEventArgs e)
+        {
+            C1DataColumn c = DaCelula(e.ColumnIndex);
+            if (c == null) return;
+            Style estilo = c.Exibicao.Style;
+            if (estilo.HorizontalAlignment != AlignHorzEnum.General) e.CellStyle.Alignment = Alinhamento(estilo.HorizontalAlignment);
+            if (!estilo.ForeColor.IsEmpty) e.CellStyle.ForeColor = estilo.ForeColor;
+            if (!estilo.BackColor.IsEmpty) e.CellStyle.BackColor = estilo.BackColor;
+            if (estilo.Font != null) e.CellStyle.Font = estilo.Font;
+            if (c.Exibicao.HeadingStyle.HorizontalAlignment != AlignHorzEnum.General)
+                base.Columns[e.ColumnIndex].HeaderCell.Style.Alignment = Alinhamento(c.Exibicao.HeadingStyle.HorizontalAlignment);
+            if (c.ValueItems.Translate)
+            {
+                ValueItem item = c.ValueItems.Procura(e.Value, false);
+                if (item != null) { e.Value = Convert.ToString(item.DisplayValue); e.FormattingApplied = true; }
+            }
+            Estiliza(e, c);
+        }
+
+        protected virtual void Estiliza(DataGridViewCellFormattingEventArgs e, C1DataColumn c) { }
+
+        void Interpreta(object sender, DataGridViewCellParsingEventArgs e)
+        {
+            C1DataColumn c = DaCelula(e.ColumnIndex);
+            if (c == null || !c.ValueItems.Translate) return;
+            ValueItem item = c.ValueItems.Procura(e.Value, true);
+            if (item != null) { e.Value = item.Value; e.ParsingApplied = true; }
+        }
+
+        internal CurrencyManager Gerente()
+        {
+            if (fonte == null) return null;
+            BindingContext contexto = BindingContext ?? (BindingContext = new BindingContext());
+            try { return contexto[fonte, membro] as CurrencyManager; }
+            catch (IndexOutOfRangeException) { return null; }
+        }
+
+        /// <summary>The bound rows as the grid shows them.</summary>
+        internal IList Lista()
+        {
+            CurrencyManager m = Gerente();
+            return m == null ? new object[0] : m.List;
+        }
+
+        /// <summary>The current row of the bound data.</summary>
+        public int Row
+        {
+            get { CurrencyManager m = Gerente(); return m == null ? -1 : m.Position; }
+            set { CurrencyManager m = Gerente(); if (m != null && value >= 0 && value < m.Count) m.Position = value; }
+        }
+
+        /// <summary>The cell of the bound row and column; writing it changes the bound row.</summary>
+        public object this[int row, int col]
+        {
+            get { return this[row, Colunas[col].DataField]; }
+            set { this[row, Colunas[col].DataField] = value; }
+        }
+
+        public object this[int row, string col]
+        {
+            get
+            {
+                IList lista = Lista();
+                if (row < 0 || row >= lista.Count) return null;
+                PropertyDescriptor p = Propriedades(lista).Find(col, true);
+                return p == null ? null : p.GetValue(lista[row]);
+            }
+            set
+            {
+                IList lista = Lista();
+                if (row < 0 || row >= lista.Count) return;
+                PropertyDescriptor p = Propriedades(lista).Find(col, true);
+                if (p == null) return;
+                object valor = value == null ? DBNull.Value : value;
+                if (valor is string && ((string)valor).Length == 0) valor = DBNull.Value;
+                p.SetValue(lista[row], valor == DBNull.Value ? valor : Convert.ChangeType(valor, Nullable.GetUnderlyingType(p.PropertyType) ?? (p.PropertyType == typeof(object) ? valor.GetType() : p.PropertyType)));
+                Invalidate();
+            }
+        }
+
+        static PropertyDescriptorCollection Propriedades(IList lista)
+        {
+            var tipada = lista as ITypedList;
+            return tipada != null ? tipada.GetItemProperties(null) : TypeDescriptor.GetProperties(lista[0]);
+        }
+
+    }
+
+    public class C1TrueDBGrid : GradeBase
+    {
+        public C1TrueDBGrid()
+        {
+            PreviewInfo = new PreviewInfo();
+            PrintInfo = new PrintInfo();
+            AllowUserToAddRows = true;
+            AllowUserToDeleteRows = true;
+            CellBeginEdit += (s, e) =>
+            {
+                var a = new BeforeColEditEventArgs(IndiceDe(e.ColumnIndex), Coluna(e.ColumnIndex));
+                if (BeforeColEdit != null) BeforeColEdit(this, a);
+                e.Cancel = a.Cancel;
+            };
+            CellValidating += (s, e) =>
+            {
+                if (!IsCurrentCellDirty || BeforeColUpdate == null) return;
+                var a = new BeforeColUpdateEventArgs(IndiceDe(e.ColumnIndex), Coluna(e.ColumnIndex), Rows[e.RowIndex].Cells[e.ColumnIndex].Value);
+                BeforeColUpdate(this, a);
+                e.Cancel = a.Cancel;
+            };
+            CellEndEdit += (s, e) =>
+            {
+                var a = new ColEventArgs(IndiceDe(e.ColumnIndex), Coluna(e.ColumnIndex));
+                if (AfterColUpdate != null) AfterColUpdate(this, a);
+                if (AfterColEdit != null) AfterColEdit(this, a);
+            };
+            UserAddedRow += (s, e) => { if (OnAddNew != null) OnAddNew(this, EventArgs.Empty); };
+            CellContentClick += (s, e) =>
+            {
+                C1DataColumn c = Coluna(e.ColumnIndex);
+                if (c != null && c.Exibicao.Button && ButtonClick != null) ButtonClick(this, new ColEventArgs(IndiceDe(e.ColumnIndex), c));
+            };
+        }
+
+        int IndiceDe(int visual) { C1DataColumn c = Coluna(visual); return c == null ? -1 : Colunas.IndexOf(c); }
+        C1DataColumn Coluna(int visual) { return visual < 0 || visual >= ColunasDaGrade.Count ? null : Procura(ColunasDaGrade[visual].DataPropertyName); }
+
+        public bool AllowAddNew { get { return AllowUserToAddRows; } set { AllowUserToAddRows = value; } }
+        public bool AllowDelete { get { return AllowUserToDeleteRows; } set { AllowUserToDeleteRows = value; } }
+        public bool AllowUpdate { get { return !ReadOnly; } set { ReadOnly = !value; } }
+        public bool AllowSort { get; set; } = true;
+        public bool AllowDrag { get; set; }
+        public bool AllowRowSelect { get; set; }
+        public CellTipEnum CellTips { get; set; }
+        public bool EditDropDown { get; set; }
+        public bool FilterBar { get; set; }
+        public string GroupByCaption { get; set; }
+        public bool MaintainRowCurrency { get; set; }
+        public MarqueeEnum MarqueeStyle { get; set; }
+        public PreviewInfo PreviewInfo { get; private set; }
+        public PrintInfo PrintInfo { get; private set; }
+        public bool SpringMode { get; set; }
+        public TabActionEnum TabAction { get; set; }
+        public string Caption { get; set; }
+
+        /// <summary>Commits the cell being edited into the bound row.</summary>
+        public void UpdateData()
+        {
+            if (IsCurrentCellInEditMode) EndEdit();
+            CurrencyManager m = Gerente();
+            if (m != null && m.Count > 0) m.EndCurrentEdit();
+        }
+
+        public event ColEventHandler AfterColEdit;
+        public event ColEventHandler AfterColUpdate;
+        public event BeforeColEditEventHandler BeforeColEdit;
+        public event BeforeColUpdateEventHandler BeforeColUpdate;
+        public event EventHandler OnAddNew;
+        public event ColEventHandler ButtonClick;
+        public event FetchCellStyleEventHandler FetchCellStyle;
+
+        protected override void Estiliza(DataGridViewCellFormattingEventArgs e, C1DataColumn c)
+        {
+            if (FetchCellStyle == null || !c.Exibicao.Style.Equals(c.Exibicao.Style)) return;
+            var estilo = new Style();
+            FetchCellStyle(this, new FetchCellStyleEventArgs(e.RowIndex, Colunas.IndexOf(c), estilo));
+            if (!estilo.ForeColor.IsEmpty) e.CellStyle.ForeColor = estilo.ForeColor;
+            if (estilo.Font != null) e.CellStyle.Font = estilo.Font;
+        }
+    }
+
+    /// <summary>The list a column drops down: its rows give the value written into the grid's cell.</summary>
+    public class C1TrueDBDropdown : GradeBase
+    {
+        public C1TrueDBDropdown()
+        {
+            ReadOnly = true;
+            AllowUserToAddRows = false;
+            AllowUserToDeleteRows = false;
+            RowDivider = new GridLines();
+            CaptionStyle = new Style(); EvenRowStyle = new Style(); FooterStyle = new Style(); HeadingStyle = new Style();
+            HighLightRowStyle = new Style(); OddRowStyle = new Style(); RecordSelectorStyle = new Style(); Style = new Style();
+        }
+
+        public C1DisplayColumnCollection DisplayColumns { get { return Splits[0].DisplayColumns; } }
+        public string DisplayMember { get; set; }
+        public string ValueMember { get; set; }
+        public bool ValueTranslate { get; set; }
+        public bool AllowColMove { get; set; }
+        public bool AllowColSelect { get; set; }
+        public RowSizingEnum AllowRowSizing { get; set; }
+        public int ColumnCaptionHeight { get; set; }
+        public int ColumnFooterHeight { get; set; }
+        public GridLines RowDivider { get; private set; }
+        public Color RowSubDividerColor { get; set; }
+        public bool ScrollTips { get; set; }
+        public Style CaptionStyle { get; set; }
+        public Style EvenRowStyle { get; set; }
+        public Style FooterStyle { get; set; }
+        public Style HeadingStyle { get; set; }
+        public Style HighLightRowStyle { get; set; }
+        public Style OddRowStyle { get; set; }
+        public Style RecordSelectorStyle { get; set; }
+        public Style Style { get; set; }
+    }
+}
