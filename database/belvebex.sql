@@ -213,3 +213,42 @@ create or replace function f_cust_preco_compra(p_empresa numeric, p_filial numer
   language sql stable as $$
   select custo_medio from cust_produto_compra where empresa = p_empresa and filial = p_filial and produto = p_produto
    order by ultima_atualizacao desc nulls last limit 1 $$;
+
+-- Relatório de contas a receber (FormRelContasReceber)
+create table sist_moeda (codigo numeric(3) primary key, sigla varchar(5) not null, descricao varchar(60));
+create table sist_moeda_cotacao (moeda numeric(3) not null, data date not null, valor numeric(14,6) not null, primary key (moeda, data));
+create table cont_conta_banco (
+  empresa numeric(3) not null, filial numeric(3) not null, codigo numeric(6) not null, nome varchar(60) not null, data_inativo date,
+  primary key (empresa, filial, codigo));
+create table sist_grupo_empresa (codigo numeric(4) primary key, descricao varchar(60) not null, empresa numeric(3), filial numeric(3));
+create table sist_grupo_empresa_item (
+  grupo_empresa numeric(4) not null, empresa numeric(3) not null, filial numeric(3) not null, empresa1 numeric(3) not null,
+  filial1 numeric(3) not null, primary key (grupo_empresa, empresa, filial, empresa1, filial1));
+create table cust_plano_contas (empresa numeric(3) not null, codigo numeric(8) not null, titulo varchar(60) not null, primary key (empresa, codigo));
+create table crec_titulo_conta_custo (
+  empresa numeric(3) not null, filial numeric(3) not null, titulo varchar(20) not null, conta_custo numeric(8) not null,
+  percentual numeric(7,4), primary key (empresa, filial, titulo, conta_custo));
+alter table sist_correntista add column ddd_fone varchar(3), add column fone varchar(15);
+alter table coml_cliente add column baixa date, add column vendedor_externo numeric(10);
+alter table coml_repres add column baixa date, add column comissao numeric(7,2);
+create or replace view v_coml_cliente as
+  select c.codigo, s.nome, s.fantasia, s.cpf_cnpj, s.fantasia nome_fantasia, s.cidade, s.ddd_fone, s.fone, c.baixa
+    from coml_cliente c, sist_correntista s where s.codigo = c.codigo;
+create or replace view v_coml_repres as
+  select r.codigo, s.nome, s.fantasia, s.cpf_cnpj, s.fantasia nome_fantasia, s.ddd_fone, s.fone, r.baixa
+    from coml_repres r, sist_correntista s where s.codigo = r.codigo;
+-- Cidade como se mostra: "DESCRICAO - UF".
+create or replace function f_sist_retorna_cidade(p_codigo numeric) returns text language sql stable as $$
+  select c.descricao || coalesce(' - ' || e.sigla, '') from sist_cidade c left join sist_estado e on e.codigo = c.estado
+   where c.codigo = p_codigo $$;
+-- CPF (11 dígitos) ou CNPJ (14) com a sua máscara; outro texto fica como está.
+create or replace function f_sist_mascara_cpf_cnpj(p_doc text) returns text language sql immutable as $$
+  select case length(d)
+           when 11 then substr(d,1,3)||'.'||substr(d,4,3)||'.'||substr(d,7,3)||'-'||substr(d,10,2)
+           when 14 then substr(d,1,2)||'.'||substr(d,3,3)||'.'||substr(d,6,3)||'/'||substr(d,9,4)||'-'||substr(d,13,2)
+           else p_doc end
+    from (select regexp_replace(coalesce(p_doc, ''), '[^0-9]', '', 'g') d) x $$;
+-- Valor em reais de uma unidade da moeda na data: a última cotação até a data; a moeda 1 é o real.
+create or replace function f_sist_moeda_valor(p_moeda numeric, p_data date) returns numeric language sql stable as $$
+  select case when p_moeda = 1 then 1 else
+    (select valor from sist_moeda_cotacao where moeda = p_moeda and data <= p_data order by data desc limit 1) end $$;

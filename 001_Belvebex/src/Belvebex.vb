@@ -47,6 +47,7 @@ Public Class Belvebex
         cadastros.DropDownItems.Add(Programa("Tabelas do Produto", Function() New FormTabelasProduto()))
         Dim consultas As New ToolStripMenuItem("Consultas")
         consultas.DropDownItems.Add(Programa("Consulta de Estoque", Function() FormConsultaEstoque.Default))
+        consultas.DropDownItems.Add(Programa("Contas a receber", Function() FormRelContasReceber.Default))
         Dim comercial As New ToolStripMenuItem("Comercial")
         comercial.DropDownItems.Add(Programa("Cálculo Planos e Comissões - Multinivel", Function() New FormMultiCalculo()))
         Me.MenuPrincipal.Items.AddRange(New ToolStripItem() {cadastros, consultas, comercial})

@@ -176,7 +176,7 @@ Partial Public Class FormRelContasReceber
                         " and a.situacao in (0,1,2,3,4,5,6,7,8,9,11) " & _
                         " and a.data_cancto is null " & _
                         " and a.cliente = b.codigo " & _
-                        " and a.repres = c.codigo " & _
+                        " and a.repres = c.codigo(+) " & _
                         " and a.moeda = d.codigo " & _
                         " and a.cobranca = e.codigo(+) " & _
                         " and a.empresa = f.empresa(+) " & _
@@ -193,7 +193,7 @@ Partial Public Class FormRelContasReceber
                         " and a.situacao in (0,1,2,3,4,5,6,7,8,9,11) " & _
                         " and a.data_cancto is null " & _
                         " and a.cliente = b.codigo " & _
-                        " and a.repres = c.codigo " & _
+                        " and a.repres = c.codigo(+) " & _
                         " and a.moeda = d.codigo " & _
                         " and a.cobranca = e.codigo(+) " & _
                         " and a.empresa = f.empresa(+) " & _
@@ -225,7 +225,7 @@ Partial Public Class FormRelContasReceber
                         " and a.situacao in (0,1,2,3,4,5,6,7,8,9,11) " & _
                         " and a.data_cancto is null " & _
                         " and a.cliente = b.codigo " & _
-                        " and a.repres = c.codigo " & _
+                        " and a.repres = c.codigo(+) " & _
                         " and a.moeda = d.codigo " & _
                         " and a.cobranca = e.codigo(+) " & _
                         " and a.empresa = f.empresa(+) " & _
@@ -242,7 +242,7 @@ Partial Public Class FormRelContasReceber
                         " and a.situacao in (0,1,2,3,4,5,6,7,8,9,11) " & _
                         " and a.data_cancto is null " & _
                         " and a.cliente = b.codigo " & _
-                        " and a.repres = c.codigo " & _
+                        " and a.repres = c.codigo(+) " & _
                         " and a.moeda = d.codigo " & _
                         " and a.cobranca = e.codigo(+) " & _
                         " and a.empresa = f.empresa(+) " & _
@@ -281,7 +281,7 @@ Partial Public Class FormRelContasReceber
                         " and a.situacao in (0,1,2,3,4,5,6,7,8,9,11) " & _
                         " and a.data_cancto is null " & _
                         " and a.cliente = b.codigo " & _
-                        " and a.repres = c.codigo " & _
+                        " and a.repres = c.codigo(+) " & _
                         " and a.moeda = d.codigo " & _
                         " and a.cobranca = e.codigo(+) " & _
                         " and a.empresa = f.empresa(+) " & _
@@ -296,7 +296,7 @@ Partial Public Class FormRelContasReceber
                         " and a.situacao in (0,1,2,3,4,5,6,7,8,9,11) " & _
                         " and a.data_cancto is null " & _
                         " and a.cliente = b.codigo " & _
-                        " and a.repres = c.codigo " & _
+                        " and a.repres = c.codigo(+) " & _
                         " and a.moeda = d.codigo " & _
                         " and a.cobranca = e.codigo(+) " & _
                         " and a.empresa = f.empresa(+) " & _
@@ -326,7 +326,7 @@ Partial Public Class FormRelContasReceber
                         " and a.situacao in (0,1,2,3,4,5,6,7,8,9,11) " & _
                         " and a.data_cancto is null " & _
                         " and a.cliente = b.codigo " & _
-                        " and a.repres = c.codigo " & _
+                        " and a.repres = c.codigo(+) " & _
                         " and a.moeda = d.codigo " & _
                         " and a.cobranca = e.codigo(+) " & _
                         " and a.empresa = f.empresa(+) " & _
@@ -341,7 +341,7 @@ Partial Public Class FormRelContasReceber
                         " and a.situacao in (0,1,2,3,4,5,6,7,8,9,11) " & _
                         " and a.data_cancto is null " & _
                         " and a.cliente = b.codigo " & _
-                        " and a.repres = c.codigo " & _
+                        " and a.repres = c.codigo(+) " & _
                         " and a.moeda = d.codigo " & _
                         " and a.cobranca = e.codigo(+) " & _
                         " and a.empresa = f.empresa(+) " & _
@@ -383,7 +383,7 @@ Partial Public Class FormRelContasReceber
                         " and a.situacao in (0,1,2,3,4,5,6,7,8,9,11) " & _
                         " and a.data_cancto is null " & _
                         " and a.cliente = b.codigo " & _
-                        " and a.repres = c.codigo " & _
+                        " and a.repres = c.codigo(+) " & _
                         " and a.moeda = d.codigo " & _
                         " and a.cobranca = e.codigo(+) " & _
                         " and a.empresa = f.empresa(+) " & _
@@ -401,7 +401,7 @@ Partial Public Class FormRelContasReceber
                         " and a.situacao in (0,1,2,3,4,5,6,7,8,9,11) " & _
                         " and a.data_cancto is null " & _
                         " and a.cliente = b.codigo " & _
-                        " and a.repres = c.codigo " & _
+                        " and a.repres = c.codigo(+) " & _
                         " and a.moeda = d.codigo " & _
                         " and a.cobranca = e.codigo(+) " & _
                         " and a.empresa = f.empresa(+) " & _
@@ -430,7 +430,7 @@ Partial Public Class FormRelContasReceber
                         " and a.situacao in (0,1,2,3,4,5,6,7,8,9,11) " & _
                         " and a.data_cancto is null " & _
                         " and a.cliente = b.codigo " & _
-                        " and a.repres = c.codigo " & _
+                        " and a.repres = c.codigo(+) " & _
                         " and a.moeda = d.codigo " & _
                         " and a.cobranca = e.codigo(+) " & _
                         " and a.empresa = f.empresa(+) " & _
@@ -445,7 +445,7 @@ Partial Public Class FormRelContasReceber
                         " and a.situacao in (0,1,2,3,4,5,6,7,8,9,11) " & _
                         " and a.data_cancto is null " & _
                         " and a.cliente = b.codigo " & _
-                        " and a.repres = c.codigo " & _
+                        " and a.repres = c.codigo(+) " & _
                         " and a.moeda = d.codigo " & _
                         " and a.cobranca = e.codigo(+) " & _
                         " and a.empresa = f.empresa(+) " & _
@@ -484,7 +484,7 @@ Partial Public Class FormRelContasReceber
                         " and a.situacao in (0,1,2,3,4,5,6,7,8,9,11) " & _
                         " and a.data_cancto is null " & _
                         " and a.cliente = b.codigo " & _
-                        " and a.repres = c.codigo " & _
+                        " and a.repres = c.codigo(+) " & _
                         " and a.moeda = d.codigo " & _
                         " and a.cobranca = e.codigo(+) " & _
                         " and a.empresa = f.empresa(+) " & _
@@ -501,7 +501,7 @@ Partial Public Class FormRelContasReceber
                         " and a.situacao in (0,1,2,3,4,5,6,7,8,9,11) " & _
                         " and a.data_cancto is null " & _
                         " and a.cliente = b.codigo " & _
-                        " and a.repres = c.codigo " & _
+                        " and a.repres = c.codigo(+) " & _
                         " and a.moeda = d.codigo " & _
                         " and a.cobranca = e.codigo(+) " & _
                         " and a.empresa = f.empresa(+) " & _
@@ -528,7 +528,7 @@ Partial Public Class FormRelContasReceber
                         " and a.situacao in (0,1,2,3,4,5,6,7,8,9,11) " & _
                         " and a.data_cancto is null " & _
                         " and a.cliente = b.codigo " & _
-                        " and a.repres = c.codigo " & _
+                        " and a.repres = c.codigo(+) " & _
                         " and a.moeda = d.codigo " & _
                         " and a.cobranca = e.codigo(+) " & _
                         " and a.empresa = f.empresa(+) " & _
@@ -543,7 +543,7 @@ Partial Public Class FormRelContasReceber
                         " and a.situacao in (0,1,2,3,4,5,6,7,8,9,11) " & _
                         " and a.data_cancto is null " & _
                         " and a.cliente = b.codigo " & _
-                        " and a.repres = c.codigo " & _
+                        " and a.repres = c.codigo(+) " & _
                         " and a.moeda = d.codigo " & _
                         " and a.cobranca = e.codigo(+) " & _
                         " and a.empresa = f.empresa(+) " & _
@@ -579,7 +579,7 @@ Partial Public Class FormRelContasReceber
                         " and a.situacao in (0,1,2,3,4,5,6,7,8,9,11) " & _
                         " and a.data_cancto is null " & _
                         " and a.cliente = b.codigo " & _
-                        " and a.repres = c.codigo " & _
+                        " and a.repres = c.codigo(+) " & _
                         " and a.moeda = d.codigo " & _
                         " and a.cobranca = e.codigo(+) " & _
                         " and a.empresa = f.empresa(+) " & _
@@ -596,7 +596,7 @@ Partial Public Class FormRelContasReceber
                         " and a.situacao in (0,1,2,3,4,5,6,7,8,9,11) " & _
                         " and a.data_cancto is null " & _
                         " and a.cliente = b.codigo " & _
-                        " and a.repres = c.codigo " & _
+                        " and a.repres = c.codigo(+) " & _
                         " and a.moeda = d.codigo " & _
                         " and a.cobranca = e.codigo(+) " & _
                         " and a.empresa = f.empresa(+) " & _
@@ -623,7 +623,7 @@ Partial Public Class FormRelContasReceber
                         " and a.situacao in (0,1,2,3,4,5,6,7,8,9,11) " & _
                         " and a.data_cancto is null " & _
                         " and a.cliente = b.codigo " & _
-                        " and a.repres = c.codigo " & _
+                        " and a.repres = c.codigo(+) " & _
                         " and a.moeda = d.codigo " & _
                         " and a.cobranca = e.codigo(+) " & _
                         " and a.empresa = f.empresa(+) " & _
@@ -638,7 +638,7 @@ Partial Public Class FormRelContasReceber
                         " and a.situacao in (0,1,2,3,4,5,6,7,8,9,11) " & _
                         " and a.data_cancto is null " & _
                         " and a.cliente = b.codigo " & _
-                        " and a.repres = c.codigo " & _
+                        " and a.repres = c.codigo(+) " & _
                         " and a.moeda = d.codigo " & _
                         " and a.cobranca = e.codigo(+) " & _
                         " and a.empresa = f.empresa(+) " & _
@@ -675,7 +675,7 @@ Partial Public Class FormRelContasReceber
                     " and a.situacao in (0,1,2,3,4,5,6,7,8,9,11) " & _
                     " and a.data_cancto is null " & _
                     " and a.cliente = b.codigo " & _
-                    " and a.repres = c.codigo " & _
+                    " and a.repres = c.codigo(+) " & _
                     " and a.moeda = d.codigo " & _
                     " and a.cobranca = e.codigo(+) " & _
                     " and a.empresa = f.empresa(+) " & _
@@ -693,7 +693,7 @@ Partial Public Class FormRelContasReceber
                     " and a.situacao in (0,1,2,3,4,5,6,7,8,9,11) " & _
                     " and a.data_cancto is null " & _
                     " and a.cliente = b.codigo " & _
-                    " and a.repres = c.codigo " & _
+                    " and a.repres = c.codigo(+) " & _
                     " and a.moeda = d.codigo " & _
                     " and a.cobranca = e.codigo(+) " & _
                     " and a.empresa = f.empresa(+) " & _
@@ -721,7 +721,7 @@ Partial Public Class FormRelContasReceber
                     " and a.situacao in (0,1,2,3,4,5,6,7,8,9,11) " & _
                     " and a.data_cancto is null " & _
                     " and a.cliente = b.codigo " & _
-                    " and a.repres = c.codigo " & _
+                    " and a.repres = c.codigo(+) " & _
                     " and a.moeda = d.codigo " & _
                     " and a.cobranca = e.codigo(+) " & _
                     " and a.empresa = f.empresa(+) " & _
@@ -737,7 +737,7 @@ Partial Public Class FormRelContasReceber
                     " and a.situacao in (0,1,2,3,4,5,6,7,8,9,11) " & _
                     " and a.data_cancto is null " & _
                     " and a.cliente = b.codigo " & _
-                    " and a.repres = c.codigo " & _
+                    " and a.repres = c.codigo(+) " & _
                     " and a.moeda = d.codigo " & _
                     " and a.cobranca = e.codigo(+) " & _
                     " and a.empresa = f.empresa(+) " & _
@@ -776,7 +776,7 @@ Partial Public Class FormRelContasReceber
                     " and a.situacao in (0,1,2,3,4,5,6,7,8,9,11) " & _
                     " and a.data_cancto is null " & _
                     " and a.cliente = b.codigo " & _
-                    " and a.repres = c.codigo " & _
+                    " and a.repres = c.codigo(+) " & _
                     " and a.moeda = d.codigo " & _
                     " and a.cobranca = e.codigo(+) " & _
                     " and a.empresa = f.empresa(+) " & _
@@ -793,7 +793,7 @@ Partial Public Class FormRelContasReceber
                     " and a.situacao in (0,1,2,3,4,5,6,7,8,9,11) " & _
                     " and a.data_cancto is null " & _
                     " and a.cliente = b.codigo " & _
-                    " and a.repres = c.codigo " & _
+                    " and a.repres = c.codigo(+) " & _
                     " and a.moeda = d.codigo " & _
                     " and a.cobranca = e.codigo(+) " & _
                     " and a.empresa = f.empresa(+) " & _
@@ -821,7 +821,7 @@ Partial Public Class FormRelContasReceber
                     " and a.situacao in (0,1,2,3,4,5,6,7,8,9,11) " & _
                     " and a.data_cancto is null " & _
                     " and a.cliente = b.codigo " & _
-                    " and a.repres = c.codigo " & _
+                    " and a.repres = c.codigo(+) " & _
                     " and a.moeda = d.codigo " & _
                     " and a.cobranca = e.codigo(+) " & _
                     " and a.empresa = f.empresa(+) " & _
@@ -837,7 +837,7 @@ Partial Public Class FormRelContasReceber
                     " and a.situacao in (0,1,2,3,4,5,6,7,8,9,11) " & _
                     " and a.data_cancto is null " & _
                     " and a.cliente = b.codigo " & _
-                    " and a.repres = c.codigo " & _
+                    " and a.repres = c.codigo(+) " & _
                     " and a.moeda = d.codigo " & _
                     " and a.cobranca = e.codigo(+) " & _
                     " and a.empresa = f.empresa(+) " & _
@@ -866,7 +866,7 @@ Partial Public Class FormRelContasReceber
                     "  f_sist_mascara_cpf_cnpj(b.cpf_cnpj) cpf_cnpj, " & _
                     " d.sigla moeda, decode(w.percentual,null, a.saldo, a.saldo * (w.percentual / 100)) valor_aberto, " & _
                     " case " & _
-                    " when trunc(sysdate) > trunc(vencto) then trunc(a.saldo + (a.saldo * (" & TxtJurosmesFormatado & ") * (trunc(sysdate) - trunc(a.vencto))),2) else a.saldo " & _
+                    " when trunc(sysdate) > trunc(vencto) then trunc(decode(w.percentual,null, a.saldo, a.saldo * (w.percentual / 100)) + (decode(w.percentual,null, a.saldo, a.saldo * (w.percentual / 100)) * (" & TxtJurosmesFormatado & ") * (trunc(sysdate) - trunc(a.vencto))),2) else decode(w.percentual,null, a.saldo, a.saldo * (w.percentual / 100)) " & _
                     " end as valor_corrigido, " & _
                     " decode(a.conta_banco, null, null, f.nome||' ('||a.conta_banco||')') conta_banco, a.nosso_numero, " & _
                     " a.nota_fiscal, a.serie, a.pedido, e.nome||' ('||a.cobranca||')' desc_cobranca, a.filial, " & _
@@ -880,7 +880,7 @@ Partial Public Class FormRelContasReceber
                     " and a.situacao in (0,1,2,3,4,5,6,7,8,9,11) " & _
                     " and a.data_cancto is null " & _
                     " and a.cliente = b.codigo " & _
-                    " and a.repres = c.codigo " & _
+                    " and a.repres = c.codigo(+) " & _
                     " and a.moeda = d.codigo " & _
                     " and a.cobranca = e.codigo(+) " & _
                     " and a.empresa = f.empresa(+) " & _
@@ -898,14 +898,14 @@ Partial Public Class FormRelContasReceber
                 ' The group expression must match the desc_conta_custo expression in the detail
                 ' query so the chart labels line up with the grid groups.
                 sSqlGrafico = "select decode(Z.titulo,null,'Sem conta de custo',z.titulo) ||' ('||W.conta_custo||')' desc_conta_custo, " & _
-                    " sum(a.saldo) valor_aberto " & _
+                    " sum(decode(w.percentual,null, a.saldo, a.saldo * (w.percentual / 100))) valor_aberto " & _
                     " from crec_titulo a, v_coml_cliente b, v_coml_repres c, sist_moeda d, crec_cobranca e, cont_conta_banco f, sist_cidade g, " & _
                     " crec_titulo_conta_custo w, cust_plano_contas z " & _
                     " where a.empresa = " & _empresa & _
                     " and a.situacao in (0,1,2,3,4,5,6,7,8,9,11) " & _
                     " and a.data_cancto is null " & _
                     " and a.cliente = b.codigo " & _
-                    " and a.repres = c.codigo " & _
+                    " and a.repres = c.codigo(+) " & _
                     " and a.moeda = d.codigo " & _
                     " and a.cobranca = e.codigo(+) " & _
                     " and a.empresa = f.empresa(+) " & _
@@ -928,7 +928,7 @@ Partial Public Class FormRelContasReceber
                         "  f_sist_mascara_cpf_cnpj(b.cpf_cnpj) cpf_cnpj, " & _
                         " d.sigla||'->R$' moeda, decode(w.percentual,null, a.saldo, a.saldo * (w.percentual / 100)) * F_SIST_MOEDA_VALOR( a.moeda, sysdate) valor_aberto, " & _
                         " case " & _
-                        " when trunc(sysdate) > trunc(vencto) then trunc((a.saldo + (a.saldo * (" & TxtJurosmesFormatado & ") * (trunc(sysdate) - trunc(a.vencto))))* F_SIST_MOEDA_VALOR( a.moeda, sysdate),2) else a.saldo * F_SIST_MOEDA_VALOR( a.moeda, sysdate) " & _
+                        " when trunc(sysdate) > trunc(vencto) then trunc((decode(w.percentual,null, a.saldo, a.saldo * (w.percentual / 100)) + (decode(w.percentual,null, a.saldo, a.saldo * (w.percentual / 100)) * (" & TxtJurosmesFormatado & ") * (trunc(sysdate) - trunc(a.vencto))))* F_SIST_MOEDA_VALOR( a.moeda, sysdate),2) else decode(w.percentual,null, a.saldo, a.saldo * (w.percentual / 100)) * F_SIST_MOEDA_VALOR( a.moeda, sysdate) " & _
                         " end as valor_corrigido, " & _
                         " decode(a.conta_banco, null, null, f.nome||' ('||a.conta_banco||')') conta_banco, a.nosso_numero, " & _
                         " a.nota_fiscal, a.serie, a.pedido, e.nome||' ('||a.cobranca||')' desc_cobranca, a.filial, " & _
@@ -942,7 +942,7 @@ Partial Public Class FormRelContasReceber
                         " and a.situacao in (0,1,2,3,4,5,6,7,8,9,11) " & _
                         " and a.data_cancto is null " & _
                         " and a.cliente = b.codigo " & _
-                        " and a.repres = c.codigo " & _
+                        " and a.repres = c.codigo(+) " & _
                         " and a.moeda = d.codigo " & _
                         " and a.cobranca = e.codigo(+) " & _
                         " and a.empresa = f.empresa(+) " & _
@@ -958,14 +958,14 @@ Partial Public Class FormRelContasReceber
                         " order by 2, a.vencto "
 
                 sSqlGrafico = "select decode(Z.titulo,null,'Sem conta de custo',z.titulo) ||' ('||W.conta_custo||')' desc_conta_custo, " & _
-                    " sum(a.saldo * F_SIST_MOEDA_VALOR( a.moeda, sysdate)) valor_aberto " & _
+                    " sum(decode(w.percentual,null, a.saldo, a.saldo * (w.percentual / 100)) * F_SIST_MOEDA_VALOR( a.moeda, sysdate)) valor_aberto " & _
                     " from crec_titulo a, v_coml_cliente b, v_coml_repres c, sist_moeda d, crec_cobranca e, cont_conta_banco f, sist_cidade g, " & _
                     " crec_titulo_conta_custo w, cust_plano_contas z " & _
                     " where a.empresa = " & _empresa & _
                     " and a.situacao in (0,1,2,3,4,5,6,7,8,9,11) " & _
                     " and a.data_cancto is null " & _
                     " and a.cliente = b.codigo " & _
-                    " and a.repres = c.codigo " & _
+                    " and a.repres = c.codigo(+) " & _
                     " and a.moeda = d.codigo " & _
                     " and a.cobranca = e.codigo(+) " & _
                     " and a.empresa = f.empresa(+) " & _

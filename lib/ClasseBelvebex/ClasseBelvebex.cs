@@ -13,7 +13,8 @@ namespace ClasseBelvebex
     /// </summary>
     public partial class ClasseBelvebex
     {
-        public string Sessao { get; set; } = "";
+        string sessao = "";
+        public string Sessao { get { return sessao; } set { sessao = value; FareBase.SessaoAtual = value; } }
         public string DBUsuario { get; set; } = "";
         public string DBSenha { get; set; } = "";
         public string DBBanco { get; set; } = "";

@@ -24,6 +24,7 @@ namespace C1.Win.C1FlexGrid
     [Flags] public enum TreeStyleFlags { None = 0, Lines = 1, Symbols = 2, ButtonBar = 4, Leaf = 8, Simple = Lines | Symbols, Complete = Lines | Symbols | ButtonBar | Leaf }
     [Flags] public enum FileFlags { None = 0, IncludeFixedCells = 1, ExportMergedRanges = 2, AsDisplayed = 4, SaveMergedRanges = 8, VisibleOnly = 16, SelectedRowsOnly = 32 }
     [Flags] public enum PrintGridFlags { None = 0, ActualSize = 0, ExtendLastCol = 1, FitToPageWidth = 2, FitToPage = 4, ShowPreviewDialog = 8, ShowPageSetupDialog = 16, ShowPrintDialog = 32 }
+    public enum AggregateEnum { None, Clear, Sum }
     public enum ImageAlignEnum { LeftCenter, CenterCenter, RightCenter, Stretch, Hide }
 
     public class CellBorder { public BorderStyleEnum Style { get; set; } public Color Color { get; set; } public int Width { get; set; } }
@@ -32,9 +33,12 @@ namespace C1.Win.C1FlexGrid
     {
         public CellStyle(string name) { Name = name; Border = new CellBorder(); }
         public string Name { get; private set; }
-        public Color BackColor { get; set; }
-        public Color ForeColor { get; set; }
-        public Font Font { get; set; }
+        Color fundo, frente;
+        Font fonte;
+        internal Action Mudou;
+        public Color BackColor { get { return fundo; } set { fundo = value; Mudou?.Invoke(); } }
+        public Color ForeColor { get { return frente; } set { frente = value; Mudou?.Invoke(); } }
+        public Font Font { get { return fonte; } set { fonte = value; Mudou?.Invoke(); } }
         public CellBorder Border { get; private set; }
         public StringTrimming Trimming { get; set; }
         public string Format { get; set; }
@@ -47,7 +51,14 @@ namespace C1.Win.C1FlexGrid
         public CellStyleCollection(string definicao) { }
         public CellStyle this[string name] { get { CellStyle e; return estilos.TryGetValue(name, out e) ? e : null; } }
         public CellStyle this[CellStyleEnum style] { get { return Add(style.ToString()); } }
-        public CellStyle Add(string name) { CellStyle e; if (!estilos.TryGetValue(name, out e)) estilos[name] = e = new CellStyle(name); return e; }
+        /// <summary>Called when a style of the collection changes, so the grid that shows it repaints.</summary>
+        internal Action Mudou;
+        public CellStyle Add(string name)
+        {
+            CellStyle e;
+            if (!estilos.TryGetValue(name, out e)) estilos[name] = e = new CellStyle(name) { Mudou = () => Mudou?.Invoke() };
+            return e;
+        }
         public CellStyle Normal { get { return Add("Normal"); } }
         public CellStyle Highlight { get { return Add("Highlight"); } }
         public CellStyle Fixed { get { return Add("Fixed"); } }
@@ -58,6 +69,7 @@ namespace C1.Win.C1FlexGrid
         readonly C1FlexGrid grade;
         internal readonly int Indice;
         internal Column(C1FlexGrid grade, int indice) { this.grade = grade; Indice = indice; }
+        public int Index { get { return Indice; } }
         DataGridViewColumn Visual { get { return grade.Visual(Indice); } }
         public int Width { get { return Visual.Width; } set { Visual.Width = Math.Max(2, value); } }
         public bool Visible { get { return Visual.Visible; } set { Visual.Visible = value; } }
@@ -114,9 +126,23 @@ namespace C1.Win.C1FlexGrid
 
     public class GridTree
     {
+        readonly C1FlexGrid grade;
+        internal GridTree(C1FlexGrid grade) { this.grade = grade; }
         public TreeStyleFlags Style { get; set; }
         public int Column { get; set; }
         public void Clear() { }
+
+        /// <summary>
+        /// Shows the rows down to the outline level given: the grand total is level 0, the subtotals
+        /// of group level n are level n + 1, and the data rows lie one level below the deepest subtotal.
+        /// </summary>
+        public void Show(int level)
+        {
+            var linhas = grade.Linhas.Cast<DataGridViewRow>().ToList();
+            int dados = linhas.Where(r => r.Tag is int).Select(r => (int)r.Tag + 1).DefaultIfEmpty(0).Max();
+            grade.CurrentCell = null;
+            foreach (DataGridViewRow r in linhas) r.Visible = (r.Tag is int ? (int)r.Tag : dados) <= level;
+        }
     }
 
     public class GridPrinter
@@ -148,7 +174,7 @@ namespace C1.Win.C1FlexGrid
             Cols = new ColumnCollection(this);
             Rows = new RowCollection(this);
             Styles = new CellStyleCollection();
-            Tree = new GridTree();
+            Tree = new GridTree(this);
             PrintParameters = new GridPrinter();
             RowHeadersVisible = false;
             AllowUserToAddRows = false;
@@ -173,7 +199,8 @@ namespace C1.Win.C1FlexGrid
 
         public ColumnCollection Cols { get; private set; }
         public new RowCollection Rows { get; private set; }
-        public CellStyleCollection Styles { get; set; }
+        CellStyleCollection estilos;
+        public CellStyleCollection Styles { get { return estilos; } set { estilos = value; estilos.Mudou = Invalidate; } }
         public GridTree Tree { get; private set; }
         public GridPrinter PrintParameters { get; private set; }
         public string ColumnInfo { get; set; }
@@ -277,8 +304,53 @@ namespace C1.Win.C1FlexGrid
             }
         }
 
+        /// <summary>
+        /// Adds the subtotal rows of column totalOn. Level -1 is one grand total row on top; a level of 0
+        /// or more puts a row above each run of equal values of column groupOn, with caption ({0} = the
+        /// value) in the tree column. Another call at the same level fills the same rows; Clear removes them.
+        /// </summary>
+        public void Subtotal(AggregateEnum aggType, int level = 0, int groupOn = -1, int totalOn = -1, string caption = "")
+        {
+            if (aggType == AggregateEnum.Clear)
+            {
+                foreach (DataGridViewRow r in Linhas.Cast<DataGridViewRow>().Where(r => r.Tag is int).ToList()) Linhas.Remove(r);
+                return;
+            }
+            int nivel = level < 0 ? 0 : level + 1;
+            var dados = Linhas.Cast<DataGridViewRow>().Where(r => r.Tag == null).ToList();
+            var grupos = new List<List<DataGridViewRow>>();
+            foreach (DataGridViewRow r in dados)
+                if (level < 0 && grupos.Count > 0) grupos[0].Add(r);
+                else if (grupos.Count > 0 && Equals(grupos[grupos.Count - 1][0].Cells[groupOn].Value, r.Cells[groupOn].Value)) grupos[grupos.Count - 1].Add(r);
+                else grupos.Add(new List<DataGridViewRow> { r });
+            foreach (List<DataGridViewRow> grupo in grupos)
+            {
+                int inicio = level < 0 ? 0 : grupo[0].Index;
+                DataGridViewRow total = inicio > 0 && Equals(Linhas[inicio - 1].Tag, nivel) ? Linhas[inicio - 1]
+                    : inicio < Linhas.Count && Equals(Linhas[inicio].Tag, nivel) ? Linhas[inicio] : null;
+                if (total == null)
+                {
+                    Linhas.Insert(inicio, 1);
+                    total = Linhas[inicio];
+                    total.Tag = nivel;
+                    object chave = level < 0 ? null : grupo[0].Cells[groupOn].Value;
+                    if (level >= 0) total.Cells[groupOn].Value = chave;
+                    total.Cells[Tree.Column].Value = string.Format(caption ?? "", chave);
+                }
+                total.Cells[totalOn].Value = grupo.Select(r => r.Cells[totalOn].Value).Where(v => v != null && !(v is DBNull)).Sum(v => Convert.ToDecimal(v));
+            }
+        }
+
         void Formata(object sender, DataGridViewCellFormattingEventArgs e)
         {
+            object nivelTotal = e.RowIndex < 0 ? null : Linhas[e.RowIndex].Tag;
+            if (nivelTotal is int)
+            {
+                CellStyle total = Styles[(int)nivelTotal == 0 ? CellStyleEnum.GrandTotal : CellStyleEnum.Subtotal0 + (int)nivelTotal - 1];
+                if (!total.BackColor.IsEmpty) e.CellStyle.BackColor = total.BackColor;
+                if (!total.ForeColor.IsEmpty) e.CellStyle.ForeColor = total.ForeColor;
+                if (total.Font != null) e.CellStyle.Font = total.Font;
+            }
             if (DrawMode != DrawModeEnum.OwnerDraw || OwnerDrawCell == null || e.RowIndex < 0) return;
             var a = new OwnerDrawCellEventArgs(e.RowIndex + 1, e.ColumnIndex, null);
             OwnerDrawCell(this, a);
@@ -288,14 +360,14 @@ namespace C1.Win.C1FlexGrid
             if (a.Style.Font != null) e.CellStyle.Font = a.Style.Font;
         }
 
-        /// <summary>The cells as text, row 0 with the captions, columns that show only.</summary>
-        internal List<string[]> Texto(bool fixas)
+        /// <summary>The cells as text, row 0 with the captions, columns that show only; hidden rows too unless soVisiveis.</summary>
+        internal List<string[]> Texto(bool fixas, bool soVisiveis = true)
         {
             var colunas = Visuais.Cast<DataGridViewColumn>().Where(c => c.Visible).ToList();
             var saida = new List<string[]>();
             if (fixas) saida.Add(colunas.Select(c => c.HeaderText).ToArray());
             foreach (DataGridViewRow r in Linhas)
-                if (r.Visible) saida.Add(colunas.Select(c => Convert.ToString(r.Cells[c.Index].FormattedValue)).ToArray());
+                if (r.Visible || !soVisiveis) saida.Add(colunas.Select(c => Convert.ToString(r.Cells[c.Index].FormattedValue)).ToArray());
             return saida;
         }
 
@@ -340,10 +412,10 @@ namespace C1.Win.C1FlexGrid
 
         public bool PrintGrid(string docName, PrintGridFlags flags) { return PrintGrid(docName, flags, "", ""); }
 
-        /// <summary>Writes the grid's visible cells to an Excel (.xls) workbook.</summary>
+        /// <summary>Writes the grid's rows, the collapsed ones too unless VisibleOnly, to an Excel (.xls) workbook.</summary>
         public void SaveExcel(string fileName, FileFlags flags)
         {
-            Excel.Grava(fileName, Texto((flags & FileFlags.IncludeFixedCells) != 0), Name);
+            Excel.Grava(fileName, Texto((flags & FileFlags.IncludeFixedCells) != 0, (flags & FileFlags.VisibleOnly) != 0), Name);
         }
 
         public void SaveExcel(string fileName) { SaveExcel(fileName, FileFlags.None); }

@@ -2,6 +2,8 @@
 -- Run once per database, as a superuser. Every connection of the stand-in client searches
 -- "<user>", public, oracle, pg_catalog, so these definitions come before PostgreSQL's own.
 create extension if not exists orafce;
+-- The client's NLS_DATE_FORMAT is DD/MM/YYYY: dates given as text read day first.
+do $$ begin execute format('alter database %I set datestyle = %L', current_database(), 'ISO, DMY'); end $$;
 
 -- '' is NULL in Oracle: concatenation skips NULLs, replace(x, y, NULL) removes y.
 create or replace function public.ora_concat(a text, b text) returns text

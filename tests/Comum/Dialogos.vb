@@ -2,7 +2,8 @@ Imports System.Reflection
 
 ''' <summary>
 ''' Answers the message boxes a form shows while a test acts on it, as its user would: each is
-''' recorded and answered with the next button text queued in Respostas ("OK", "Yes" when none).
+''' recorded and answered with the next button text queued in Respostas ("OK", "Yes" when none);
+''' a print preview is recorded by its title and closed.
 ''' </summary>
 Friend NotInheritable Class Dialogos
     Implements IDisposable
@@ -22,6 +23,10 @@ Friend NotInheritable Class Dialogos
                 Mensagens.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
             ElseIf f.GetType().Name = "DialogForm" Then
                 Mensagens.Add("[" & f.Text & "]")
+            ElseIf TypeOf f Is PrintPreviewDialog Then
+                Mensagens.Add("[" & f.Text & "]")
+                f.Close()
+                Continue For
             Else
                 Continue For
             End If
