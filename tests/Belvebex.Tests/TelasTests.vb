@@ -80,14 +80,15 @@ Public Class TelasTests
     End Sub
 
     ''' <summary>
-    ''' Four open titles of 2025, two due in March and two in April (one with no representative), T1
+    ''' Five open titles of 2025, two due in March and three in April (one with no representative, one
+    ''' in dollars at 5 reais), T1
     ''' split 40/60 between two revenue accounts; a cancelled title stays out. Then the report, for 2025.
     ''' </summary>
     Private Shared Function AbreContasReceber() As Form
         Erp("delete from crec_titulo; delete from coml_cliente where codigo in (10, 11); delete from coml_repres where codigo = 20; " &
-            "delete from sist_correntista where codigo in (10, 11, 20); delete from sist_moeda; delete from crec_titulo_conta_custo; delete from cust_plano_contas; " &
+            "delete from sist_correntista where codigo in (10, 11, 20); delete from sist_moeda; delete from sist_moeda_cotacao; delete from crec_titulo_conta_custo; delete from cust_plano_contas; " &
             "insert into cust_plano_contas values (1, 31, 'VENDAS'), (1, 32, 'SERVICOS'); insert into crec_titulo_conta_custo values (1, 1, 'T1', 31, 40), (1, 1, 'T1', 32, 60); " &
-            "insert into sist_moeda values (1, 'R$', 'Real'); " &
+            "insert into sist_moeda values (1, 'R$', 'Real'), (2, 'US$', 'Dolar'); insert into sist_moeda_cotacao values (2, to_date('01/01/2025', 'dd/mm/yyyy'), 5); " &
             "insert into sist_correntista (codigo, nome) values (10, 'CLIENTE A'), (11, 'CLIENTE B'), (20, 'REPRES X'); " &
             "insert into coml_cliente (codigo) values (10), (11); insert into coml_repres (codigo) values (20); " &
             "insert into crec_titulo (empresa, filial, titulo, emissao, vencto, cliente, repres, moeda, saldo, situacao, data_cancto) values " &
@@ -95,6 +96,7 @@ Public Class TelasTests
             "(1, 1, 'T2', to_date('01/03/2025', 'dd/mm/yyyy'), to_date('20/03/2025', 'dd/mm/yyyy'), 11, 20, 1, 50, 0, null), " &
             "(1, 1, 'T3', to_date('01/03/2025', 'dd/mm/yyyy'), to_date('05/04/2025', 'dd/mm/yyyy'), 10, 20, 1, 30, 1, null), " &
             "(1, 1, 'T5', to_date('01/03/2025', 'dd/mm/yyyy'), to_date('15/04/2025', 'dd/mm/yyyy'), 11, null, 1, 20, 0, null), " &
+            "(1, 1, 'T6', to_date('01/03/2025', 'dd/mm/yyyy'), to_date('25/04/2025', 'dd/mm/yyyy'), 10, 20, 2, 10, 0, null), " &
             "(1, 1, 'T4', to_date('01/03/2025', 'dd/mm/yyyy'), to_date('05/04/2025', 'dd/mm/yyyy'), 10, 20, 1, 70, 0, to_date('02/03/2025', 'dd/mm/yyyy'))")
         Dim f As Form = Abre("Contas a receber")
         Dialogos.Campo(Of DateTimePicker)(f, "data_inicial").Value = New Date(2025, 1, 1)
@@ -109,11 +111,11 @@ Public Class TelasTests
             Dialogos.Campo(Of Button)(f, "BtGerarConsulta_1").PerformClick()
             Dim fg As C1.Win.C1FlexGrid.C1FlexGrid = Dialogos.Campo(Of C1.Win.C1FlexGrid.C1FlexGrid)(f, "fgVencto")
             Dim titulos = Enumerable.Range(1, fg.Rows.Count - 1).Select(Function(r) Convert.ToString(fg(r, "titulo")) & "=" & CDec(fg(r, "valor_aberto")).ToString("0.##")).ToArray()
-            Assert.Equal({"=200", "=150", "T1=100", "T2=50", "=50", "T3=30", "T5=20"}, titulos)
+            Assert.Equal({"=250", "=150", "T1=100", "T2=50", "=100", "T3=30", "T5=20", "T6=50"}, titulos)
             Dim visiveis = Function() Enumerable.Range(1, fg.Rows.Count - 1).Where(Function(r) fg.Rows(r).Visible).Count()
             Assert.Equal(3, visiveis())
             Dialogos.Campo(Of Button)(f, "bt_expandir").PerformClick()
-            Assert.Equal(7, visiveis())
+            Assert.Equal(8, visiveis())
             Dialogos.Campo(Of Button)(f, "bt_contrair").PerformClick()
             Dialogos.Campo(Of Button)(f, "bt_contrair").PerformClick()
             Assert.Equal(1, visiveis())
@@ -124,7 +126,7 @@ Public Class TelasTests
             Dialogos.Campo(Of Button)(f, "BtGrafico").PerformClick()
             Dim grafico As Form = Application.OpenForms.Cast(Of Form)().Single(Function(g) g.GetType().Name = "FormGrafico")
             Dim pontos = Dialogos.Campo(Of List(Of KeyValuePair(Of String, Double)))(grafico, "Pontos")
-            Assert.Equal({100.0, 50.0, 30.0, 20.0}, pontos.Select(Function(p) p.Value).ToArray())
+            Assert.Equal({100.0, 50.0, 30.0, 20.0, 50.0}, pontos.Select(Function(p) p.Value).ToArray())
             grafico.Close()
 
             Dim pasta As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))
@@ -134,8 +136,8 @@ Public Class TelasTests
             Dialogos.Campo(Of Button)(f, "BtExportarExcel_1").PerformClick()
             Using arquivo As FileStream = File.OpenRead(Path.Combine(pasta, "rel0952.xls"))
                 Dim folha = New NPOI.HSSF.UserModel.HSSFWorkbook(arquivo).GetSheetAt(0)
-                Assert.Equal(8, folha.LastRowNum + 1)
-                Assert.Equal("T5", folha.GetRow(7).Cells.Select(Function(c) c.ToString()).First(Function(t) t.StartsWith("T")))
+                Assert.Equal(9, folha.LastRowNum + 1)
+                Assert.Equal("T6", folha.GetRow(8).Cells.Select(Function(c) c.ToString()).First(Function(t) t.StartsWith("T")))
             End Using
         Finally
             f.Close()
@@ -151,12 +153,12 @@ Public Class TelasTests
             Dialogos.Campo(Of Button)(f, "BtGerarConsulta_1").PerformClick()
             Dim fg As C1.Win.C1FlexGrid.C1FlexGrid = Dialogos.Campo(Of C1.Win.C1FlexGrid.C1FlexGrid)(f, "fgContaCusto")
             Dim linhas = Enumerable.Range(1, fg.Rows.Count - 1).Select(Function(r) Convert.ToString(fg(r, "titulo")) & "=" & CDec(fg(r, "valor_aberto")).ToString("0.##") & "/" & CDec(fg(r, "valor_corrigido")).ToString("0.##")).ToArray()
-            Assert.Equal({"=200/200", "=100/100", "T2=50/50", "T3=30/30", "T5=20/20", "=60/60", "T1=60/60", "=40/40", "T1=40/40"}, linhas)
+            Assert.Equal({"=250/250", "=150/150", "T2=50/50", "T3=30/30", "T5=20/20", "T6=50/50", "=60/60", "T1=60/60", "=40/40", "T1=40/40"}, linhas)
 
             Dialogos.Campo(Of Button)(f, "BtGrafico").PerformClick()
             Dim grafico As Form = Application.OpenForms.Cast(Of Form)().Single(Function(g) g.GetType().Name = "FormGrafico")
             Dim pontos = Dialogos.Campo(Of List(Of KeyValuePair(Of String, Double)))(grafico, "Pontos")
-            Assert.Equal({100.0, 60.0, 40.0}, pontos.Select(Function(p) p.Value).ToArray())
+            Assert.Equal({150.0, 60.0, 40.0}, pontos.Select(Function(p) p.Value).ToArray())
             grafico.Close()
         Finally
             f.Close()
