@@ -32,11 +32,11 @@ create table enge_produto (
   empresa numeric(3) not null, produto varchar(20) not null, desc_produto varchar(100) not null,
   unidade_uso varchar(3), desc_complementar varchar(100), data_inativo date, situacao_tributaria numeric(3),
   classif_fiscal numeric(6), tipo_produto varchar(1) default 'P', complemento varchar(20), codigo_fabricante varchar(30),
-  estoque_minimo numeric(14,3), estoque_maximo numeric(14,3), grupo numeric(4), sub_grupo varchar(3), familia numeric(6),
+  estoque_minimo numeric(14,3), estoque_maximo numeric(14,3), grupo numeric(4), sub_grupo varchar(3), familia_produto numeric(6),
   primary key (empresa, produto));
 create view v_enge_produto_cadastro as
   select empresa, produto, desc_produto, unidade_uso, desc_complementar, data_inativo, situacao_tributaria,
-         classif_fiscal, tipo_produto, complemento, codigo_fabricante, estoque_minimo, estoque_maximo, grupo, sub_grupo, familia
+         classif_fiscal, tipo_produto, complemento, codigo_fabricante, estoque_minimo, estoque_maximo, grupo, sub_grupo, familia_produto
     from enge_produto;
 create table cust_produto_venda (
   empresa numeric(3) not null, filial numeric(3) not null, produto varchar(20) not null,

@@ -404,6 +404,22 @@ Public Class FormConsultaEstoque
             Catch
             End Try
 
+            ' -- ESTOQUE
+            Try
+                ' -2 means stock 1 or no stock row at all, and -1 means every stock type. _estoque
+                ' feeds total_em_estoque in the main select.
+                If Me.cbEstoque.SelectedValue.ToString = "-2" Then
+                    _condicao = _condicao & " and (b.estoque is null or b.estoque = 1) "
+                    _estoque = "1"
+                ElseIf Me.cbEstoque.SelectedValue.ToString <> "-1" Then
+                    _condicao = _condicao & " and b.estoque = " & cbEstoque.SelectedValue.ToString
+                    _estoque = cbEstoque.SelectedValue.ToString
+                Else
+                    _estoque = "-1"
+                End If
+            Catch
+            End Try
+
             ' -- PRODUTOS COM ESTOQUE ABAIXO DO MINIMO
             Try
                 If Me.cbProdMin.SelectedValue.ToString() = "S" Then
@@ -442,22 +458,6 @@ Public Class FormConsultaEstoque
                     If Me.cbProduto.SelectedValue.ToString <> "-1" Then
                         _condicao = _condicao & " and upper(a.produto) = '" & cbProduto.SelectedValue.ToString.ToUpper & "'"
                     End If
-                End If
-            Catch
-            End Try
-
-            ' -- ESTOQUE
-            Try
-                ' -2 means stock 1 or no stock row at all, and -1 means every stock type. _estoque
-                ' feeds total_em_estoque in the main select.
-                If Me.cbEstoque.SelectedValue.ToString = "-2" Then
-                    _condicao = _condicao & " and (b.estoque is null or b.estoque = 1) "
-                    _estoque = "1"
-                ElseIf Me.cbEstoque.SelectedValue.ToString <> "-1" Then
-                    _condicao = _condicao & " and b.estoque = " & cbEstoque.SelectedValue.ToString
-                    _estoque = cbEstoque.SelectedValue.ToString
-                Else
-                    _estoque = "-1"
                 End If
             Catch
             End Try

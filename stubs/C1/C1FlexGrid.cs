@@ -168,6 +168,7 @@ namespace C1.Win.C1FlexGrid
     {
         readonly Dictionary<Point, Image> imagens = new Dictionary<Point, Image>();
         object fonte;
+        DataView vista;
 
         public C1FlexGrid()
         {
@@ -274,33 +275,68 @@ namespace C1.Win.C1FlexGrid
         public void SetCellImage(int row, int col, Image image) { imagens[new Point(col, row)] = image; InvalidateCell(col, row - 1); }
         public Image GetCellImage(int row, int col) { Image i; return imagens.TryGetValue(new Point(col, row), out i) ? i : null; }
 
-        /// <summary>A table shows from column 1; column 0 is the fixed column.</summary>
+        /// <summary>A table shows from column 1; column 0 is the fixed column. The grid follows the table's changes.</summary>
         public new object DataSource
         {
             get { return fonte; }
             set
             {
+                if (vista != null) vista.ListChanged -= Mudou;
                 fonte = value;
-                IList<DataRowView> linhas = null;
                 DataTable tabela = value as DataTable ?? (value is DataView ? ((DataView)value).Table : null);
-                if (tabela == null) { Linhas.Clear(); AjustaColunas(0); return; }
-                DataView vista = value as DataView ?? tabela.DefaultView;
-                linhas = vista.Cast<DataRowView>().ToList();
+                vista = tabela == null ? null : value as DataView ?? tabela.DefaultView;
                 Linhas.Clear();
                 AjustaColunas(0);
-                AjustaColunas(tabela.Columns.Count + 1);
-                for (int c = 0; c < tabela.Columns.Count; c++)
-                {
-                    Visual(c + 1).Name = tabela.Columns[c].ColumnName;
-                    Visual(c + 1).HeaderText = tabela.Columns[c].ColumnName;
-                    Visual(c + 1).ValueType = tabela.Columns[c].DataType;
-                }
-                Visual(0).Width = 20;
-                foreach (DataRowView r in linhas)
-                {
-                    int i = Linhas.Add();
-                    for (int c = 0; c < tabela.Columns.Count; c++) base[c + 1, i].Value = r[c];
-                }
+                if (vista == null) return;
+                vista.ListChanged += Mudou;
+                MontaColunas();
+                MontaLinhas();
+            }
+        }
+
+        void MontaColunas()
+        {
+            DataTable tabela = vista.Table;
+            AjustaColunas(0);
+            AjustaColunas(tabela.Columns.Count + 1);
+            for (int c = 0; c < tabela.Columns.Count; c++)
+            {
+                Visual(c + 1).Name = tabela.Columns[c].ColumnName;
+                Visual(c + 1).HeaderText = tabela.Columns[c].ColumnName;
+                Visual(c + 1).ValueType = tabela.Columns[c].DataType;
+            }
+            Visual(0).Width = 20;
+        }
+
+        void MontaLinhas()
+        {
+            Linhas.Clear();
+            foreach (DataRowView r in vista) AdicionaLinha(r);
+        }
+
+        void AdicionaLinha(DataRowView r)
+        {
+            int i = Linhas.Add();
+            for (int c = 0; c < vista.Table.Columns.Count; c++) base[c + 1, i].Value = r[c];
+        }
+
+        void Mudou(object sender, ListChangedEventArgs e)
+        {
+            switch (e.ListChangedType)
+            {
+                case ListChangedType.PropertyDescriptorAdded:
+                case ListChangedType.PropertyDescriptorDeleted:
+                case ListChangedType.PropertyDescriptorChanged:
+                    MontaColunas();
+                    MontaLinhas();
+                    break;
+                case ListChangedType.ItemAdded:
+                    if (e.NewIndex == Linhas.Count && !Linhas.Cast<DataGridViewRow>().Any(r => r.Tag is int)) AdicionaLinha(vista[e.NewIndex]);
+                    else MontaLinhas();
+                    break;
+                default:
+                    MontaLinhas();
+                    break;
             }
         }
 

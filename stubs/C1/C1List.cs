@@ -1,5 +1,6 @@
 // Stand-in for ComponentOne's C1List combo: a WinForms ComboBox bound to its data source, the
 // look properties kept as plain properties.
+using System;
 using System.Collections.Generic;
 using System.ComponentModel;
 using System.Drawing;
@@ -53,5 +54,19 @@ namespace C1.Win.C1List
         }
         public void BeginInit() { }
         public void EndInit() { }
+
+        /// <summary>The value of the selected row; a value given as text or as a number selects the row whose value reads the same, none when no row has it.</summary>
+        public new object SelectedValue
+        {
+            get { return base.SelectedValue; }
+            set
+            {
+                if (DataSource == null || string.IsNullOrEmpty(ValueMember)) { base.SelectedValue = value; return; }
+                for (int i = 0; i < Items.Count; i++)
+                    if (value != null && Convert.ToString(FilterItemOnProperty(Items[i], ValueMember)) == Convert.ToString(value)) { SelectedIndex = i; return; }
+                SelectedIndex = -1;
+                Text = "";
+            }
+        }
     }
 }

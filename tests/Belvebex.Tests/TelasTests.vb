@@ -131,7 +131,7 @@ Public Class TelasTests
 
             Dim pasta As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))
             Directory.CreateDirectory(pasta)
-            Environment.CurrentDirectory = pasta
+            Dialogos.Campo(Of SaveFileDialog)(f, "DialogoBox").InitialDirectory = pasta
             Dialogos.Respostas.Enqueue("Save")
             Dialogos.Campo(Of Button)(f, "BtExportarExcel_1").PerformClick()
             Using arquivo As FileStream = File.OpenRead(Path.Combine(pasta, "rel0952.xls"))
@@ -176,6 +176,74 @@ Public Class TelasTests
             Dim clientes As ComboBox = Dialogos.Campo(Of ComboBox)(f, "cbCliente")
             Assert.Equal({"CLIENTE B (11)", "Todos os clientes"}, CType(clientes.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("nome"))).ToArray())
             Assert.Equal(-1, clientes.SelectedValue)
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Stock of three products in two branches: PARAFUSO (minimum 10) has 5 + 3 in the sales stock
+    ''' and 10 in the warehouse, PORCA 20, ARRUELA -2. Then the stock enquiry.
+    ''' </summary>
+    Private Shared Function AbreConsultaEstoque() As Form
+        Erp("delete from esto_estoque; delete from enge_produto; delete from esto_tipo; delete from sist_empresa where filial = 2; delete from sist_empresa_usuario where filial = 2; " &
+            "insert into sist_empresa (empresa, filial, fantasia) values (1, 2, 'BELVEBEX FILIAL'); insert into sist_empresa_usuario values (1, 2, 1); " &
+            "insert into esto_tipo values (1, 'LOJA'), (2, 'DEPOSITO'); " &
+            "insert into enge_produto (empresa, produto, desc_produto, unidade_uso, estoque_minimo) values (1, 'P1', 'PARAFUSO', 'UN', 10), (1, 'P2', 'PORCA', 'UN', 1), (1, 'P3', 'ARRUELA', 'UN', null); " &
+            "insert into esto_estoque (empresa, filial, estoque, produto, qtde) values (1, 1, 1, 'P1', 5), (1, 2, 1, 'P1', 3), (1, 1, 2, 'P1', 10), (1, 1, 1, 'P2', 20), (1, 1, 1, 'P3', -2)")
+        Return Abre("Consulta de Estoque")
+    End Function
+
+    Private Shared Function Consulta(ByVal f As Form) As String()
+        Dialogos.Campo(Of Button)(f, "BtConsultar").PerformClick()
+        Dim fg As C1.Win.C1FlexGrid.C1FlexGrid = Dialogos.Campo(Of C1.Win.C1FlexGrid.C1FlexGrid)(f, "fg")
+        Return Enumerable.Range(1, fg.Rows.Count - 1).Select(Function(r) fg(r, "produto").ToString() & "/" & CDec(fg(r, "qtde")).ToString("0") & "/" & CDec(fg(r, "total_em_estoque")).ToString("0")).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub Consulta_de_estoque_filtra_por_minimo_negativo_e_filial()
+        Dim f As Form = AbreConsultaEstoque()
+        Try
+            Assert.Equal({"P3/-2/-2", "P1/5/8", "P1/3/8", "P2/20/20"}, Consulta(f))
+            Dialogos.Campo(Of ComboBox)(f, "cbProdMin").SelectedValue = "S"
+            Assert.Equal({"P1/5/8", "P1/3/8"}, Consulta(f))
+            Dialogos.Campo(Of ComboBox)(f, "cbProdMin").SelectedValue = "N"
+            Dialogos.Campo(Of ComboBox)(f, "cbEstoqueNegativo").SelectedValue = "N"
+            Dialogos.Campo(Of ComboBox)(f, "cbFilial").SelectedValue = "001002"
+            Assert.Equal({"P1/3/8"}, Consulta(f))
+            Dialogos.Campo(Of ComboBox)(f, "cbFilial").SelectedValue = "000000"
+            Dialogos.Campo(Of ComboBox)(f, "cbEstoque").SelectedValue = -1
+            Assert.Equal({"P1/10/18", "P1/3/18", "P1/5/18", "P2/20/20"}, Consulta(f).OrderBy(Function(l) l))
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Consulta_de_estoque_recusa_codigo_inexistente_e_exporta_a_planilha()
+        Dim f As Form = AbreConsultaEstoque()
+        Try
+            Dim codigo As Control = Dialogos.Campo(Of Control)(f, "TxtCodigoProduto")
+            codigo.Text = "P2"
+            Dialogos.Chama(f, "TxtCodigoProduto_Validating", codigo, New System.ComponentModel.CancelEventArgs())
+            Assert.Equal({"P2/20/20"}, Consulta(f))
+            codigo.Text = "P9"
+            Dialogos.Chama(f, "TxtCodigoProduto_Validating", codigo, New System.ComponentModel.CancelEventArgs())
+            Assert.Equal({"Código de produto não existe."}, Dialogos.Mensagens)
+            Assert.Equal("-1", Dialogos.Campo(Of ComboBox)(f, "cbProduto").SelectedValue)
+
+            Dim pasta As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))
+            Directory.CreateDirectory(pasta)
+            Dialogos.Campo(Of SaveFileDialog)(f, "DialogoBox").InitialDirectory = pasta
+            Dialogos.Respostas.Enqueue("Save")
+            Consulta(f)
+            Dialogos.Campo(Of Button)(f, "c1Button1").PerformClick()
+            Assert.Equal("Planilha exportada com sucesso", Dialogos.Mensagens.Last())
+            Using arquivo As FileStream = File.OpenRead(Path.Combine(pasta, "Rel1153.xls"))
+                Dim folha = New NPOI.HSSF.UserModel.HSSFWorkbook(arquivo).GetSheetAt(0)
+                Assert.Equal(5, folha.LastRowNum + 1)
+                Assert.Equal("PARAFUSO", folha.GetRow(2).GetCell(2).ToString())
+            End Using
         Finally
             f.Close()
         End Try

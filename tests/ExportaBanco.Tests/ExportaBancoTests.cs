@@ -146,7 +146,7 @@ namespace ExportaBanco.Tests
             Assert.Equal(Tabelas("BELVEBEX", "belvebex"), Tabelas("NOTEBOOK", "notebook"));
             var local = new ClasseBelvebex.ClasseBelvebex { Sessao = "NOTEBOOK" };
             Assert.Equal(1m, local.RetornaNumero("select count(*) from sist_programas"));
-            Assert.Equal("BELVEBEX MATRIZ", local.DBRetornaValor("select fantasia from v_enge_produto_cadastro p right join sist_empresa e on e.empresa = p.empresa"));
+            Assert.Equal("BELVEBEX MATRIZ", local.DBRetornaValor("select fantasia from v_enge_produto_cadastro p right join sist_empresa e on e.empresa = p.empresa where e.filial = 1"));
             Assert.Contains("rows imported", File.ReadAllText("c:belvebeximpzenthi.log"));
             Assert.Equal("relatorio", File.ReadAllText(@"C:\Belvebex\Objetos\rel0182.rep"));
             Assert.Equal("logo", File.ReadAllText(@"C:\Belvebex\Objetos\\logomarcas\logo.bmp"));
