@@ -165,6 +165,29 @@ Public Class TelasTests
         End Try
     End Sub
 
+    <Theory>
+    <InlineData("GuiaEmissao", "fgEmissao", 1)>
+    <InlineData("GuiaContaBanco", "fgContaBanco", 1)>
+    <InlineData("GuiaCliente", "fgCliente", 2)>
+    <InlineData("GuiaRepresentante", "fgRepresentante", 2)>
+    <InlineData("GuiaCidade", "fgCidade", 1)>
+    <InlineData("GuiaCobranca", "fgCobranca", 1)>
+    Public Sub Contas_a_receber_cada_guia_agrupa_todos_os_titulos_abertos(ByVal guia As String, ByVal grade As String, ByVal grupos As Integer)
+        Dim f As Form = AbreContasReceber()
+        Try
+            Dialogos.Campo(Of C1.Win.C1Command.C1DockingTabPage)(f, guia).IsSelected = True
+            Dialogos.Campo(Of Button)(f, "BtGerarConsulta_1").PerformClick()
+            Dim fg As C1.Win.C1FlexGrid.C1FlexGrid = Dialogos.Campo(Of C1.Win.C1FlexGrid.C1FlexGrid)(f, grade)
+            Dim totais = Enumerable.Range(1, fg.Rows.Count - 1).Where(Function(r) Convert.ToString(fg(r, "titulo")) = "").Select(Function(r) CDec(fg(r, "valor_aberto"))).ToArray()
+            Assert.Equal(250D, totais(0))
+            Assert.Equal(grupos, totais.Length - 1)
+            Assert.Equal(250D, totais.Skip(1).Sum())
+            Assert.Equal(5, fg.Rows.Count - 1 - totais.Length)
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
     <Fact>
     Public Sub Contas_a_receber_imprime_a_guia_e_procura_o_cliente_pelo_nome()
         Dim f As Form = AbreContasReceber()
