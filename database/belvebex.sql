@@ -252,3 +252,47 @@ create or replace function f_sist_mascara_cpf_cnpj(p_doc text) returns text lang
 create or replace function f_sist_moeda_valor(p_moeda numeric, p_data date) returns numeric language sql stable as $$
   select case when p_moeda = 1 then 1 else
     (select valor from sist_moeda_cotacao where moeda = p_moeda and data <= p_data order by data desc limit 1) end $$;
+
+-- Cadastro de produtos (008 FormProduto)
+alter table enge_produto
+  add column nome_popular varchar(50), add column codigo_barras varchar(15), add column marca numeric, add column cor varchar(10),
+  add column unidade_compra varchar(3), add column comissao numeric(7,2), add column tolerancia numeric(7,2),
+  add column observacoes varchar(500), add column conta_custo numeric(8), add column conta_contabil varchar(20),
+  add column sit_trib_ipi varchar(3), add column ex_tipi varchar(3), add column exc_ibpt varchar(9), add column origem varchar(1),
+  add column cfop_venda numeric(6), add column cfop_compra numeric(6), add column genero varchar(2), add column portifolio varchar(1),
+  add column cadastrado_por varchar(30), add column data_cadastro date, add column login varchar(30),
+  add column peso_bruto numeric(14,4), add column peso_liquido numeric(14,4), add column utiliza_peso varchar(1),
+  add column bitola varchar(30), add column dimensoes varchar(20), add column largura varchar(10), add column comprimento varchar(9),
+  add column fator numeric(14,4), add column polegada varchar(20), add column espessura numeric(11,2),
+  add column controla_estoque varchar(1), add column local_armazenagem numeric(6), add column prazo_garantia numeric(6),
+  add column qtde_pallet numeric(10), add column qtde_caixa numeric(10), add column limite_estoque_negativo numeric(14,3),
+  add column comissao_embalamento numeric(14,2), add column comissao_mesa numeric(14,2), add column comissao_despenca numeric(14,2),
+  add column materia_prima varchar(1), add column vende_unitario varchar(1), add column revisao varchar(20), add column posicao varchar(30),
+  add column modelo varchar(20), add column desenho varchar(30), add column local_modelo numeric(6), add column grau_dificuldade numeric,
+  add column atualiza_custo_ficha varchar(1), add column aplicacao varchar(2000), add column pei numeric(1), add column material numeric,
+  add column colecao numeric, add column linha varchar(10), add column conjunto varchar(30), add column pecas varchar(20),
+  add column dureza varchar(20), add column tonalidade varchar(3), add column altura varchar(10), add column litros varchar(20),
+  add column m2 varchar(13), add column m3 varchar(15), add column tipo_embalagem varchar(2), add column embalagem_especial varchar(80),
+  add column peso_estimado numeric(14,4), add column real_bruto_1 numeric(14,4), add column real_bruto_2 numeric(14,4),
+  add column real_bruto_3 numeric(14,4), add column real_usinado_1 numeric(14,4), add column real_usinado_2 numeric(14,4),
+  add column real_usinado_3 numeric(14,4), add column foto bytea;
+create table enge_local_modelo (codigo numeric(6) primary key, descricao varchar(60) not null);
+create table esto_local_armazenagem (codigo numeric(6) primary key, descricao varchar(60) not null);
+create table fisc_genero (codigo varchar(2) primary key, descricao varchar(100) not null);
+create table fisc_ex_tipi (codigo varchar(3) primary key, descricao varchar(100) not null);
+create table fisc_sit_trib_ipi (codigo varchar(3) primary key, descricao varchar(100) not null);
+create table enge_produto_mestre_conversao (
+  empresa numeric(3) not null, produto varchar(20) not null, unidade varchar(3) not null, fator numeric(14,6),
+  primary key (empresa, produto, unidade),
+  foreign key (empresa, produto) references enge_produto on delete cascade);
+create table enge_produto_certificado (
+  empresa numeric(3) not null, produto varchar(20) not null, certificado varchar(30) not null, descricao varchar(100),
+  validade date, primary key (empresa, produto, certificado),
+  foreign key (empresa, produto) references enge_produto on delete cascade);
+create table enge_produto_similar (
+  empresa numeric(3) not null, produto varchar(20) not null, produto_similar varchar(20) not null, primary key (empresa, produto, produto_similar),
+  foreign key (empresa, produto) references enge_produto on delete cascade);
+create table enge_produto_agregado (
+  empresa numeric(3) not null, produto varchar(20) not null, agregado varchar(20) not null, qtde numeric(14,3),
+  primary key (empresa, produto, agregado),
+  foreign key (empresa, produto) references enge_produto on delete cascade);

@@ -6,7 +6,6 @@ using System.Drawing;
 using System.Text;
 using System.Windows.Forms;
 using DialogResult = System.Windows.Forms.DialogResult;
-using SCompras;
 using SEngenharia;
 using ClasseBelvebex;
 using SControle;

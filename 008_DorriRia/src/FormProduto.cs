@@ -12,9 +12,7 @@ using System.Windows;
 using System.ComponentModel;
 using System.Data.OracleClient;
 using SEngenharia;
-using SCompras;
 using SControle;
-using SComumBelvebex;
 
 namespace DorriRia
 {

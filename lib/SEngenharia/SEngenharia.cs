@@ -135,5 +135,56 @@ namespace SEngenharia
         {
             return Adaptador.Tabela(sessao, "enge_produto_tipo_estoque", "tipo, estoque", "tipo, estoque", "tipo = nvl(:tipo, tipo)", "estoque estoque_old");
         }
+
+        /// <summary>
+        /// The company's products by the product screen's filters, each null for all: start of the description,
+        /// part of it, of the complement and of the popular name, registration date (dd/mm/yyyy), family,
+        /// group, and situacao A active, I inactive, T all. The photo is read, not saved.
+        /// </summary>
+        public static OracleDataAdapter ENGE_PRODUTO(string sessao)
+        {
+            return Adaptador.Tabela(sessao, "enge_produto",
+                "empresa, produto, desc_produto, complemento, desc_complementar, nome_popular, codigo_barras, tipo_produto, familia_produto, grupo, sub_grupo, "
+                + "marca, cor, unidade_compra, unidade_uso, codigo_fabricante, comissao, tolerancia, observacoes, conta_custo, conta_contabil, classif_fiscal, "
+                + "situacao_tributaria, sit_trib_ipi, ex_tipi, exc_ibpt, origem, cfop_venda, cfop_compra, genero, portifolio, cadastrado_por, data_cadastro, "
+                + "data_inativo, login, peso_bruto, peso_liquido, utiliza_peso, bitola, dimensoes, largura, comprimento, fator, polegada, espessura, "
+                + "controla_estoque, local_armazenagem, estoque_minimo, estoque_maximo, prazo_garantia, qtde_pallet, qtde_caixa, limite_estoque_negativo, "
+                + "comissao_embalamento, comissao_mesa, comissao_despenca, materia_prima, vende_unitario, revisao, posicao, modelo, desenho, local_modelo, "
+                + "grau_dificuldade, atualiza_custo_ficha, aplicacao, pei, material, colecao, linha, conjunto, pecas, dureza, tonalidade, altura, litros, "
+                + "m2, m3, tipo_embalagem, embalagem_especial, peso_estimado, real_bruto_1, real_bruto_2, real_bruto_3, real_usinado_1, real_usinado_2, real_usinado_3",
+                "empresa, produto",
+                "empresa = :empresa and upper(desc_produto) like upper(:descricao) || '%' and upper(desc_produto) like '%' || upper(:parte) || '%' "
+                + "and upper(nvl(complemento, ' ')) like '%' || upper(:complemento) || '%' and upper(nvl(nome_popular, ' ')) like '%' || upper(:nome_popular) || '%' "
+                + "and nvl(to_char(data_cadastro, 'dd/mm/yyyy'), ' ') = nvl(:data_cadastro, nvl(to_char(data_cadastro, 'dd/mm/yyyy'), ' ')) "
+                + "and nvl(familia_produto, -1) = nvl(:familia, nvl(familia_produto, -1)) and nvl(grupo, -1) = nvl(:grupo, nvl(grupo, -1)) "
+                + "and nvl(upper(:situacao), 'T') in ('T', decode(data_inativo, null, 'A', 'I'))",
+                "foto");
+        }
+
+        public static OracleDataAdapter ENGE_PRODUTO_MESTRE_CONVERSAO(string sessao)
+        {
+            return Adaptador.Tabela(sessao, "enge_produto_mestre_conversao", "empresa, produto, unidade, fator", "empresa, produto, unidade", "empresa = :empresa");
+        }
+
+        public static OracleDataAdapter ENGE_PRODUTO_CERTIFICADO(string sessao)
+        {
+            return Adaptador.Tabela(sessao, "enge_produto_certificado", "empresa, produto, certificado, descricao, validade", "empresa, produto, certificado", "empresa = :empresa");
+        }
+
+        public static OracleDataAdapter ENGE_PRODUTO_SIMILAR(string sessao)
+        {
+            return Adaptador.Tabela(sessao, "enge_produto_similar", "empresa, produto, produto_similar", "empresa, produto, produto_similar", "empresa = :empresa");
+        }
+
+        public static OracleDataAdapter ENGE_PRODUTO_AGREGADO(string sessao)
+        {
+            return Adaptador.Tabela(sessao, "enge_produto_agregado", "empresa, produto, agregado, qtde", "empresa, produto, agregado", "empresa = :empresa");
+        }
+
+        /// <summary>The suppliers of the company's products.</summary>
+        public static OracleDataAdapter ADMM_PRODUTO_FORNECEDOR(string sessao)
+        {
+            return Adaptador.Tabela(sessao, "admm_produto_fornecedor", "produto, fornecedor", "produto, fornecedor", "produto in (select produto from enge_produto where empresa = :empresa)");
+        }
     }
 }

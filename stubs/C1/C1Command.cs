@@ -5,7 +5,7 @@ using System.Windows.Forms;
 namespace C1.Win.C1Command
 {
     public enum VisualStyle { Custom = 0, System = 1, Office2007Blue = 2, Office2007Silver = 3, Office2007Black = 4, Office2010Blue = 5, Office2010Silver = 6, Office2010Black = 7, Classic = 8 }
-    public enum TabStyleEnum { Default = 0, Rounded = 1, Sloping = 2, Office2003 = 3, Office2007 = 4, WindowsXP = 5, Vista = 6, Office2010 = 7 }
+    public enum TabStyleEnum { Default = 0, Rounded = 1, Sloping = 2, Office2003 = 3, Office2007 = 4, WindowsXP = 5, Vista = 6, Office2010 = 7, VisualStudio2010 = 8 }
 
     public class C1DockingTab : TabControl, ISupportInitialize
     {

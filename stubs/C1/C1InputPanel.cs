@@ -63,6 +63,7 @@ namespace C1.Win.C1InputPanel
         public bool Visible { get { return Controle.Visible; } set { Controle.Visible = value; } }
         public bool Enabled { get { return Controle.Enabled; } set { Controle.Enabled = value; } }
         public string ToolTipText { get; set; }
+        public int ElementHeight { get; set; }
     }
 
     public class InputLabel : InputComponent
@@ -70,6 +71,13 @@ namespace C1.Win.C1InputPanel
         readonly Label rotulo = new Label { AutoSize = true };
         internal override Control Controle { get { return rotulo; } }
         public string Text { get { return rotulo.Text; } set { rotulo.Text = value; } }
+    }
+
+    public class InputGroupHeader : InputComponent
+    {
+        readonly Label titulo = new Label { AutoSize = true, Font = new Font(Control.DefaultFont, FontStyle.Bold) };
+        internal override Control Controle { get { return titulo; } }
+        public string Text { get { return titulo.Text; } set { titulo.Text = value; } }
     }
 
     public class InputButton : InputComponent

@@ -20,7 +20,22 @@ namespace C1.Win.C1List
         public LineStyleEnum Style { get; set; }
     }
 
-    public class C1Combo : ComboBox, ISupportInitialize
+    /// <summary>The drop-down part C1Combo stands on: look properties and the Close event.</summary>
+    public class ComboBoxContainer : ComboBox
+    {
+        public int ContentHeight { get; set; }
+        public VisualStyle VisualStyle { get; set; }
+        public ComboStyleEnum ComboStyle
+        {
+            get { return DropDownStyle == ComboBoxStyle.DropDownList ? ComboStyleEnum.DropdownList : DropDownStyle == ComboBoxStyle.Simple ? ComboStyleEnum.SimpleCombo : ComboStyleEnum.DropdownCombo; }
+            set { DropDownStyle = value == ComboStyleEnum.DropdownList ? ComboBoxStyle.DropDownList : value == ComboStyleEnum.SimpleCombo ? ComboBoxStyle.Simple : ComboBoxStyle.DropDown; }
+        }
+        /// <summary>The list closed after the user picked or left it.</summary>
+        public event CloseEventHandler Close;
+        protected override void OnDropDownClosed(EventArgs e) { base.OnDropDownClosed(e); Close?.Invoke(this, e); }
+    }
+
+    public class C1Combo : ComboBoxContainer, ISupportInitialize
     {
         public C1Combo() { Images = new List<Image>(); RowDivider = new RowDivider(); }
         public char AddItemSeparator { get; set; }
@@ -32,7 +47,6 @@ namespace C1.Win.C1List
         public CharacterCasing CharacterCasing { get; set; }
         public int ColumnCaptionHeight { get; set; }
         public int ColumnFooterHeight { get; set; }
-        public int ContentHeight { get; set; }
         public Color DeadAreaBackColor { get; set; }
         public Color EditorBackColor { get { return BackColor; } set { BackColor = value; } }
         public Font EditorFont { get { return Font; } set { Font = value; } }
@@ -45,13 +59,10 @@ namespace C1.Win.C1List
         public string PropBag { get; set; }
         public RowDivider RowDivider { get; private set; }
         public Color RowSubDividerColor { get; set; }
-        public VisualStyle VisualStyle { get; set; }
-        public FlatModeEnum FlatStyle2 { get; set; }
-        public ComboStyleEnum ComboStyle
-        {
-            get { return DropDownStyle == ComboBoxStyle.DropDownList ? ComboStyleEnum.DropdownList : DropDownStyle == ComboBoxStyle.Simple ? ComboStyleEnum.SimpleCombo : ComboStyleEnum.DropdownCombo; }
-            set { DropDownStyle = value == ComboStyleEnum.DropdownList ? ComboBoxStyle.DropDownList : value == ComboStyleEnum.SimpleCombo ? ComboBoxStyle.Simple : ComboBoxStyle.DropDown; }
-        }
+        public new FlatModeEnum FlatStyle { get; set; }
+        /// <summary>The selected row changed.</summary>
+        public event CancelEventHandler SelChange;
+        protected override void OnSelectedIndexChanged(EventArgs e) { base.OnSelectedIndexChanged(e); SelChange?.Invoke(this, new CancelEventArgs()); }
         public void BeginInit() { }
         public void EndInit() { }
 

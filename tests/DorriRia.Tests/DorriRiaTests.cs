@@ -1,0 +1,209 @@
+using System;
+using System.ComponentModel;
+using System.Data;
+using System.Data.OracleClient;
+using System.Linq;
+using System.Reflection;
+using System.Windows.Forms;
+using C1.Win.C1Input;
+using C1.Win.C1InputPanel;
+using C1.Win.C1List;
+using DorriRia;
+using Testes;
+using Xunit;
+
+[assembly: CollectionBehavior(DisableTestParallelization = true)]
+
+namespace DorriRia.Tests
+{
+    /// <summary>
+    /// FormProduto as DorriRia.exe -sBELVEBEX -uSUPORTE -e1 -f1 opens it, on three products of company 1
+    /// (PORCA inactive) with certificates, a supplier and stock.
+    /// </summary>
+    public class DorriRiaTests : IDisposable
+    {
+        readonly Dialogos dialogos = new Dialogos();
+        readonly FormProduto tela;
+
+        public DorriRiaTests()
+        {
+            Erp("delete from enge_produto; delete from admm_produto_fornecedor; delete from esto_estoque; delete from esto_tipo; delete from enge_produto_tipo; delete from sist_unidade; " +
+                "insert into enge_produto_tipo values ('P', 'PRODUTO'); insert into sist_unidade values ('UN', 'UNIDADE'), ('CX', 'CAIXA'); insert into esto_tipo values (1, 'LOJA'); " +
+                "insert into enge_produto (empresa, produto, desc_produto, complemento, tipo_produto, unidade_compra, unidade_uso, tolerancia, data_cadastro, data_inativo, tipo_embalagem, grupo, sub_grupo) values " +
+                "(1, 'P1', 'PARAFUSO SEXTAVADO', 'ACO', 'P', 'UN', 'UN', 5, to_date('10/01/2025', 'dd/mm/yyyy'), null, 'PA', 10, 'A'), " +
+                "(1, 'P2', 'PORCA', 'LATAO', 'P', 'UN', 'UN', 5, to_date('11/01/2025', 'dd/mm/yyyy'), to_date('01/02/2025', 'dd/mm/yyyy'), null, null, null), " +
+                "(1, 'P3', 'ARRUELA LISA', 'ACO', 'P', 'CX', 'UN', 5, to_date('10/01/2025', 'dd/mm/yyyy'), null, null, null, null); " +
+                "insert into enge_produto_certificado values (1, 'P1', 'ISO-1', 'QUALIDADE', null), (1, 'P3', 'ISO-3', 'QUALIDADE', null); " +
+                "insert into esto_estoque (empresa, filial, estoque, produto, qtde) values (1, 1, 1, 'P1', 7)");
+            Type Programa = typeof(FormProduto).Assembly.GetType("DorriRia.Program");
+            Programa.GetField("Sessao", BindingFlags.Static | BindingFlags.NonPublic).SetValue(null, "BELVEBEX");
+            Programa.GetField("Usuario", BindingFlags.Static | BindingFlags.NonPublic).SetValue(null, "SUPORTE");
+            Programa.GetField("Empresa", BindingFlags.Static | BindingFlags.NonPublic).SetValue(null, 1);
+            Programa.GetField("Filial", BindingFlags.Static | BindingFlags.NonPublic).SetValue(null, 1);
+            tela = new FormProduto();
+            tela.Show();
+        }
+
+        public void Dispose()
+        {
+            dialogos.Respostas.Enqueue("No");
+            if (!tela.IsDisposed) tela.Close();
+            dialogos.Dispose();
+        }
+
+        static void Erp(string sql)
+        {
+            using (var cn = new OracleConnection("Data Source=BELVEBEX;User Id=belvebex;Password=belvebex"))
+            {
+                cn.Open();
+                new OracleCommand(sql, cn).ExecuteNonQuery();
+            }
+        }
+
+        static string ErpValor(string sql)
+        {
+            using (var cn = new OracleConnection("Data Source=BELVEBEX;User Id=belvebex;Password=belvebex"))
+            {
+                cn.Open();
+                return Convert.ToString(new OracleCommand(sql, cn).ExecuteScalar());
+            }
+        }
+
+        T Campo<T>(string nome) { return Tela.Campo<T>(tela, nome); }
+
+        string Texto(string campo) { return Campo<Control>(campo).Text; }
+
+        void Clica(string botao) { Campo<InputButton>(botao).PerformClick(); }
+
+        [Fact]
+        public void Abre_com_os_produtos_ativos_e_navega_por_botoes_e_codigo()
+        {
+            Assert.Equal("P1", Texto("prodCodigo"));
+            Assert.Equal("PARAFUSO SEXTAVADO", Texto("prodDescricao"));
+            Assert.Equal("Sim", Campo<C1Combo>("cbAtivo").Text);
+            Clica("BtProximo");
+            Assert.Equal("P2", Texto("prodCodigo"));
+            Assert.Equal("Não", Campo<C1Combo>("cbAtivo").Text);
+            Clica("BtUltimo");
+            Assert.Equal("P3", Texto("prodCodigo"));
+            Assert.Equal("CAIXA", Campo<C1Combo>("cbUnidadeCompra").Text);
+            Clica("BtPrimeiro");
+            Assert.True(Campo<RadioButton>("RBEmbPallet").Checked);
+            Campo<C1TextBox>("TxtCodigoProcurar").Text = "p3";
+            Assert.Equal("ARRUELA LISA", Texto("prodDescricao"));
+            Campo<C1TextBox>("TxtCodigoProcurar").Text = "X9";
+            Assert.Equal("P3", Texto("prodCodigo"));
+        }
+
+        [Fact]
+        public void Consulta_filtra_por_parte_da_descricao_complemento_data_e_situacao()
+        {
+            Campo<C1TextBox>("TxtFiltroParteDescricao").Text = "ARR";
+            Clica("BtAtualizar");
+            Assert.Equal(new[] { "P3" }, Codigos());
+            Campo<C1TextBox>("TxtFiltroParteDescricao").Text = "";
+            Campo<C1TextBox>("TxtFiltrarComplemento").Text = "aco";
+            Campo<C1TextBox>("txtDatadecadastro").Text = "10/01/2025";
+            Campo<ComboBox>("cbAtivoInativo").SelectedValue = "T";
+            Clica("BtAtualizar");
+            Assert.Equal(new[] { "P1", "P3" }, Codigos());
+            Campo<C1TextBox>("TxtFiltrarComplemento").Text = "";
+            Campo<C1TextBox>("txtDatadecadastro").Text = "";
+            Campo<ComboBox>("cbAtivoInativo").SelectedValue = "I";
+            Clica("BtAtualizar");
+            Assert.Equal(new[] { "P2" }, Codigos());
+        }
+
+        string[] Codigos() { return Campo<DataSet>("ds").Tables["enge_produto"].Rows.Cast<DataRow>().Select(r => (string)r["produto"]).ToArray(); }
+
+        [Fact]
+        public void Novo_produto_exige_os_obrigatorios_e_grava_com_o_usuario_e_a_data()
+        {
+            Clica("BtInserir");
+            Campo<C1TextBox>("prodCodigo").Text = "P9";
+            Campo<C1TextBox>("prodDescricao").Text = "REBITE";
+            Clica("BtGravar");
+            Assert.Equal(new[] { "Preencha o campo Tipo de produto." }, dialogos.Mensagens);
+            Campo<C1Combo>("CBTipoProduto").SelectedValue = "P";
+            Campo<C1Combo>("cbUnidadeCompra").SelectedValue = "UN";
+            Campo<C1Combo>("cbUnidadeUso").SelectedValue = "UN";
+            Campo<C1TextBox>("prodTolerancia").Text = "2";
+            Clica("BtGravar");
+            Assert.Equal("REBITE|P|UN|2|SUPORTE|" + DateTime.Today.ToString("dd/MM/yyyy") + "|S",
+                ErpValor("select desc_produto||'|'||tipo_produto||'|'||unidade_compra||'|'||tolerancia||'|'||cadastrado_por||'|'||to_char(data_cadastro, 'dd/mm/yyyy')||'|'||portifolio from enge_produto where produto = 'P9'"));
+        }
+
+        [Fact]
+        public void Excluir_na_grade_de_produtos_apaga_o_produto_e_seus_detalhes_ao_gravar()
+        {
+            ToolStripButton apaga = Tela.Campo<ToolStripButton>(Campo<InputDataNavigator>("NavEnge_produto"), "apaga");
+            apaga.PerformClick();
+            Clica("BtGravar");
+            Assert.Equal("0|0", ErpValor("select (select count(*) from enge_produto where produto = 'P1')||'|'||(select count(*) from enge_produto_certificado where produto = 'P1') from dual"));
+            Assert.Equal("P3", Texto("prodCodigo"));
+        }
+
+        [Fact]
+        public void Fechar_com_alteracoes_pergunta_e_grava()
+        {
+            Campo<C1TextBox>("prodNomePopular").Text = "SEXTAVADO";
+            dialogos.Respostas.Enqueue("Yes");
+            tela.Close();
+            Assert.Equal(new[] { "Deseja gravar antes de sair? " }, dialogos.Mensagens);
+            Assert.Equal("SEXTAVADO", ErpValor("select nome_popular from enge_produto where produto = 'P1'"));
+        }
+
+        [Fact]
+        public void Campos_ocultos_seguem_ativo_embalagem_grupo_e_pesos()
+        {
+            Erp("delete from admm_sub_grupo; delete from admm_grupo; insert into admm_grupo (empresa, codigo, nome) values (1, 20, 'FIXADORES'); insert into admm_sub_grupo (empresa, grupo, sub_grupo, nome) values (1, 20, 'B', 'METRICOS')");
+            tela.Close();
+            var nova = new FormProduto();
+            nova.Show();
+            try
+            {
+                var ativo = Tela.Campo<C1Combo>(nova, "cbAtivo");
+                ativo.SelectedValue = "N";
+                typeof(FormProduto).GetMethod("cbAtivo_Close", BindingFlags.NonPublic | BindingFlags.Instance).Invoke(nova, new object[] { ativo, EventArgs.Empty });
+                Assert.Equal(DateTime.Today.ToString("d"), Tela.Campo<C1TextBox>(nova, "prodInativadoEm").Text);
+                Tela.Campo<RadioButton>(nova, "RBEmbEspecial").Checked = true;
+                Assert.Equal("ES", Tela.Campo<C1TextBox>(nova, "prodTipoEmbalagem").Text);
+                Assert.True(Tela.Campo<C1TextBox>(nova, "prodEmbalagemEspecial").Enabled);
+                var grupo = Tela.Campo<C1Combo>(nova, "cbGrupoSubGrupo");
+                grupo.SelectedValue = "20  B   ";
+                typeof(FormProduto).GetMethod("cbGrupoSubGrupo_Close", BindingFlags.NonPublic | BindingFlags.Instance).Invoke(nova, new object[] { grupo, EventArgs.Empty });
+                Tela.Campo<C1.Win.C1Command.C1DockingTab>(nova, "TabGuias").SelectedTab = Tela.Campo<TabPage>(nova, "GuiaPCP");
+                var peso = Tela.Campo<C1TextBox>(nova, "prodRealBruto1");
+                peso.Text = "abc";
+                var validacao = new CancelEventArgs();
+                typeof(FormProduto).GetMethod("prodRealBruto1_Validating", BindingFlags.NonPublic | BindingFlags.Instance).Invoke(nova, new object[] { peso, validacao });
+                Assert.True(validacao.Cancel);
+                peso.Text = "1,5";
+                Tela.Campo<InputButton>(nova, "BtGravar").PerformClick();
+                Assert.Equal("I|ES|20|B|1.5", ErpValor("select decode(data_inativo, null, 'A', 'I')||'|'||tipo_embalagem||'|'||grupo||'|'||sub_grupo||'|'||real_bruto_1 from enge_produto where produto = 'P1'"));
+            }
+            finally
+            {
+                dialogos.Respostas.Enqueue("No");
+                nova.Close();
+            }
+        }
+
+        [Fact]
+        public void Guias_de_detalhe_listam_e_gravam_as_linhas_do_produto_atual()
+        {
+            var ds = Campo<DataSet>("ds");
+            var certificados = (CurrencyManager)tela.BindingContext[ds, "enge_produto.certificado"];
+            Assert.Equal(1, certificados.Count);
+            Assert.Equal("ISO-1", ((DataRowView)certificados.Current)["certificado"]);
+            var estoque = (CurrencyManager)tela.BindingContext[ds, "enge_produto.estoque_total"];
+            Assert.Equal(7m, ((DataRowView)estoque.Current)["qtde"]);
+            var similares = (CurrencyManager)tela.BindingContext[ds, "enge_produto.similar"];
+            similares.AddNew();
+            ((DataRowView)similares.Current)["produto_similar"] = "P3";
+            similares.EndCurrentEdit();
+            Clica("BtGravar");
+            Assert.Equal("1|P1|P3", ErpValor("select empresa||'|'||produto||'|'||produto_similar from enge_produto_similar"));
+        }
+    }
+}
