@@ -444,7 +444,9 @@ namespace C1.Win.C1TrueDBGrid
         {
             PreviewInfo = new PreviewInfo();
             PrintInfo = new PrintInfo();
-            AllowUserToAddRows = true;
+            // Rows are added through the bound list (the screens' navigators): Mono's DataGridView fails
+            // when its list adds a row while the grid shows its own new-row line.
+            AllowUserToAddRows = false;
             AllowUserToDeleteRows = true;
             CellBeginEdit += (s, e) =>
             {
@@ -465,7 +467,19 @@ namespace C1.Win.C1TrueDBGrid
                 if (AfterColUpdate != null) AfterColUpdate(this, a);
                 if (AfterColEdit != null) AfterColEdit(this, a);
             };
-            UserAddedRow += (s, e) => { if (OnAddNew != null) OnAddNew(this, EventArgs.Empty); };
+            // OnAddNew: a row the bound list added (AddNew) has become the grid's current row.
+            DataRowView novo = null;
+            RowsAdded += (s, e) =>
+            {
+                var v = e.RowIndex >= 0 && e.RowIndex < Rows.Count ? Rows[e.RowIndex].DataBoundItem as DataRowView : null;
+                if (v != null && v.IsNew) novo = v;
+            };
+            CurrentCellChanged += (s, e) =>
+            {
+                if (novo == null || CurrentRow == null || CurrentRow.DataBoundItem != novo) return;
+                novo = null;
+                if (OnAddNew != null) OnAddNew(this, EventArgs.Empty);
+            };
             CellContentClick += (s, e) =>
             {
                 C1DataColumn c = Coluna(e.ColumnIndex);
@@ -476,7 +490,7 @@ namespace C1.Win.C1TrueDBGrid
         int IndiceDe(int visual) { C1DataColumn c = Coluna(visual); return c == null ? -1 : Colunas.IndexOf(c); }
         C1DataColumn Coluna(int visual) { return visual < 0 || visual >= ColunasDaGrade.Count ? null : Procura(ColunasDaGrade[visual].DataPropertyName); }
 
-        public bool AllowAddNew { get { return AllowUserToAddRows; } set { AllowUserToAddRows = value; } }
+        public bool AllowAddNew { get; set; } = true;
         public bool AllowDelete { get { return AllowUserToDeleteRows; } set { AllowUserToDeleteRows = value; } }
         public bool AllowUpdate { get { return !ReadOnly; } set { ReadOnly = !value; } }
         public bool AllowSort { get; set; } = true;

@@ -271,4 +271,76 @@ Public Class TelasTests
             f.Close()
         End Try
     End Sub
+    Private Shared Function Linhas(ByVal f As Form, ByVal tabela As String) As CurrencyManager
+        Return CType(f.BindingContext(Dialogos.Campo(Of DataSet)(f, "ds"), tabela), CurrencyManager)
+    End Function
+
+    Private Shared Sub Nova(ByVal lista As CurrencyManager, ByVal ParamArray valores() As Object)
+        lista.AddNew()
+        For i As Integer = 0 To valores.Length - 1 Step 2
+            CType(lista.Current, DataRowView)(CStr(valores(i))) = valores(i + 1)
+        Next
+        lista.EndCurrentEdit()
+    End Sub
+
+    Private Shared Function ErpValor(ByVal sql As String) As String
+        Using cn As New OracleConnection("Data Source=BELVEBEX;User Id=belvebex;Password=belvebex")
+            cn.Open()
+            Return Convert.ToString(New OracleCommand(sql, cn).ExecuteScalar())
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub Enderecos_gravam_atualizam_e_imprimem_ruas_e_numeram_cidades_novas()
+        Erp("delete from sist_ruas; delete from sist_cidade; insert into sist_cidade (codigo, descricao) values (100, 'CAMPINAS')")
+        Dim f As Form = Abre("Ruas, Bairros, Cidades, Regiões, UF e paises")
+        Try
+            Nova(Linhas(f, "SIST_RUAS"), "codigo", 1, "descricao", "RUA DAS FLORES")
+            Dialogos.Campo(Of C1.Win.C1InputPanel.InputButton)(f, "BtGravarRuas").PerformClick()
+            Assert.Equal("RUA DAS FLORES", ErpValor("select descricao from sist_ruas where codigo = 1"))
+            Erp("update sist_ruas set descricao = 'RUA DOS IPES' where codigo = 1")
+            Dialogos.Campo(Of C1.Win.C1InputPanel.InputButton)(f, "BtRefreshRuas").PerformClick()
+            Assert.Equal("RUA DOS IPES", CType(Linhas(f, "SIST_RUAS").Current, DataRowView)("descricao"))
+            Dialogos.Campo(Of C1.Win.C1InputPanel.InputButton)(f, "BtImprimirRua").PerformClick()
+            Assert.Single(Dialogos.Mensagens)
+
+            Nova(Linhas(f, "SIST_CIDADE"), "descricao", "LIMEIRA")
+            Nova(Linhas(f, "SIST_CIDADE"), "descricao", "AMPARO")
+            Dialogos.Campo(Of C1.Win.C1InputPanel.InputButton)(f, "BtGravarCidade").PerformClick()
+            Assert.Equal("100 CAMPINAS,101 LIMEIRA,102 AMPARO", ErpValor("select string_agg(codigo||' '||descricao, ',' order by codigo) from sist_cidade"))
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Estados_gravam_com_os_cfop_de_cada_estado()
+        Erp("delete from sist_estado_cfop; delete from sist_estado")
+        Dim f As Form = Abre("Ruas, Bairros, Cidades, Regiões, UF e paises")
+        Try
+            Nova(Linhas(f, "SIST_ESTADO"), "codigo", 35, "descricao", "SAO PAULO", "sigla", "SP")
+            Nova(Linhas(f, "SIST_ESTADO.EstadoCFOP"), "empresa", 1, "filial", 1, "cfop", 5102, "tipo_saida", "VENDA")
+            Dialogos.Campo(Of C1.Win.C1InputPanel.InputButton)(f, "BtGravarEstados").PerformClick()
+            Assert.Equal({"Tabela de estado gravada com sucesso"}, Dialogos.Mensagens)
+            Assert.Equal("SP 35 5102 VENDA", ErpValor("select e.sigla||' '||c.estado||' '||c.cfop||' '||c.tipo_saida from sist_estado e, sist_estado_cfop c where c.estado = e.codigo"))
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Tabelas_do_financeiro_gravam_todas_depois_da_pergunta()
+        Erp("delete from crec_cobranca; delete from crec_alinea")
+        Dim f As Form = Abre("Cadastro de tabelas básicas do financeiro")
+        Try
+            Nova(Linhas(f, "CREC_COBRANCA"), "codigo", 1, "nome", "CARTEIRA")
+            Nova(Linhas(f, "crec_alinea"), "codigo", 11, "nome", "SEM FUNDOS")
+            Dialogos.Respostas.Enqueue("Yes")
+            Dialogos.Campo(Of C1.Win.C1InputPanel.InputButton)(f, "btGravarTipoCobranca").PerformClick()
+            Assert.Equal({"Deseja gravar?", "Gravado com sucesso"}, Dialogos.Mensagens)
+            Assert.Equal("CARTEIRA N|SEM FUNDOS S", ErpValor("select (select nome||' '||titulo_descontado from crec_cobranca)||'|'||(select nome||' '||cheque_devolvido from crec_alinea) from dual"))
+        Finally
+            f.Close()
+        End Try
+    End Sub
 End Class
