@@ -296,3 +296,22 @@ create table enge_produto_agregado (
   empresa numeric(3) not null, produto varchar(20) not null, agregado varchar(20) not null, qtde numeric(14,3),
   primary key (empresa, produto, agregado),
   foreign key (empresa, produto) references enge_produto on delete cascade);
+
+-- Pacote pkgBelvebex: código de barras EAN-13 de um grupo de produtos, 789 + empresa (3) + sequência (6)
+-- + dígito; p_mensagem diz por que não houve código.
+create or replace function pkgbelvebex.codigo_barras_ean(p_empresa numeric, p_filial numeric, out p_codigo_barras text, out p_mensagem text)
+  language plpgsql as $$
+declare
+  v_base text := '789' || lpad(p_empresa::text, 3, '0');
+  v_seq numeric;
+begin
+  select coalesce(max(substr(codigo_barra, 7, 6)::numeric), 0) + 1 into v_seq
+    from admm_grupo where empresa = p_empresa and length(codigo_barra) = 13 and codigo_barra like v_base || '%';
+  if v_seq > 999999 then
+    p_mensagem := 'Não há mais códigos de barras livres para a empresa ' || p_empresa || '.';
+    return;
+  end if;
+  v_base := v_base || lpad(v_seq::text, 6, '0');
+  p_codigo_barras := v_base || ((10 - (select sum(substr(v_base, i, 1)::int * case when i % 2 = 0 then 3 else 1 end)
+                                          from generate_series(1, 12) i) % 10) % 10)::text;
+end $$;

@@ -21,6 +21,7 @@ psql_pg -d postgres -c "\"drop role if exists atualiza\""
 psql_pg -d postgres -c "\"create role system login superuser password 'manager'\""
 psql_pg -d postgres -c "\"create role belvebex login password 'belvebex'\""
 psql_pg -d belvebex -c "\"create schema belvebex authorization belvebex\""
+psql_pg -d belvebex -c "\"create schema pkgbelvebex authorization belvebex\""
 cat <(echo "set role belvebex; set search_path = belvebex, public, oracle, pg_catalog;") database/belvebex.sql database/seed.sql \
   | su postgres -c "psql -q -v ON_ERROR_STOP=1 -d belvebex" >/dev/null
 # The update server of 005 (stand-in), in the same database.

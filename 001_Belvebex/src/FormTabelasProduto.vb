@@ -573,7 +573,8 @@ Public Class FormTabelasProduto
     ''' </summary>
     Private Sub Gravar()
 
-
+        adapterEngeProdutoTipo.Update(ds.Tables("enge_produto_tipo"))
+        ds.Tables("enge_produto_tipo").AcceptChanges()
         adapterEngeProdutoTipoEstoque.Update(ds.Tables("enge_produto_tipo_estoque"))
         ds.Tables("enge_produto_tipo_estoque").AcceptChanges()
 

@@ -467,19 +467,7 @@ namespace C1.Win.C1TrueDBGrid
                 if (AfterColUpdate != null) AfterColUpdate(this, a);
                 if (AfterColEdit != null) AfterColEdit(this, a);
             };
-            // OnAddNew: a row the bound list added (AddNew) has become the grid's current row.
-            DataRowView novo = null;
-            RowsAdded += (s, e) =>
-            {
-                var v = e.RowIndex >= 0 && e.RowIndex < Rows.Count ? Rows[e.RowIndex].DataBoundItem as DataRowView : null;
-                if (v != null && v.IsNew) novo = v;
-            };
-            CurrentCellChanged += (s, e) =>
-            {
-                if (novo == null || CurrentRow == null || CurrentRow.DataBoundItem != novo) return;
-                novo = null;
-                if (OnAddNew != null) OnAddNew(this, EventArgs.Empty);
-            };
+            UserAddedRow += (s, e) => { if (OnAddNew != null) OnAddNew(this, EventArgs.Empty); };
             CellContentClick += (s, e) =>
             {
                 C1DataColumn c = Coluna(e.ColumnIndex);

@@ -343,4 +343,39 @@ Public Class TelasTests
             f.Close()
         End Try
     End Sub
+    ''' <summary>Shows the tab that holds the control, as its user does before working there.</summary>
+    Private Shared Sub MostraGuia(ByVal controle As Control)
+        Dim pagina As Control = controle
+        Do Until TypeOf pagina Is TabPage
+            pagina = pagina.Parent
+        Loop
+        CType(pagina.Parent, TabControl).SelectedTab = CType(pagina, TabPage)
+    End Sub
+
+    <Fact>
+    Public Sub Tabelas_do_produto_gravam_tipos_colecoes_numeradas_e_o_ean_do_grupo()
+        Erp("delete from enge_produto_tipo_estoque; delete from enge_produto_tipo; delete from enge_linha; delete from enge_colecao; delete from admm_sub_grupo; delete from admm_grupo; " &
+            "delete from esto_tipo; insert into esto_tipo values (1, 'LOJA'); insert into enge_colecao values (4, 'INVERNO')")
+        Dim f As Form = Abre("Tabelas do Produto")
+        Try
+            Nova(Linhas(f, "enge_produto_tipo"), "codigo", "P", "descricao", "PRODUTO")
+            Nova(Linhas(f, "enge_produto_tipo.TipoXEstoque"), "estoque", 1)
+            MostraGuia(Dialogos.Campo(Of Control)(f, "c1TDBGridEngeColecao"))
+            Nova(Linhas(f, "enge_colecao"), "codigo", -1, "nome", "VERAO")
+            MostraGuia(Dialogos.Campo(Of Control)(f, "c1TDBGridAdmmGrupoProduto"))
+            Nova(Linhas(f, "admm_grupo"), "empresa", 1, "codigo", 20, "nome", "FIXADORES")
+            Dim grupo As Control = Dialogos.Campo(Of Control)(f, "c1TDBGridAdmmGrupoProduto")
+            Dialogos.Chama(f, "c1TDBGridAdmmGrupoProduto_ButtonClick", grupo, EventArgs.Empty)
+            Assert.Equal("7890010000014", CType(Linhas(f, "admm_grupo").Current, DataRowView)("codigo_barra"))
+            Dialogos.Chama(f, "c1TDBGridAdmmGrupoProduto_ButtonClick", grupo, EventArgs.Empty)
+            Assert.Equal({"Este grupo já possui código de barras gerado"}, Dialogos.Mensagens)
+            Dialogos.Respostas.Enqueue("Yes")
+            Dialogos.Campo(Of C1.Win.C1InputPanel.InputButton)(f, "BtGravarGrupo").PerformClick()
+            Assert.Equal("Cadastro salvo com sucesso", Dialogos.Mensagens.Last())
+            Assert.Equal("PRODUTO 1|4 INVERNO,5 VERAO|7890010000014", ErpValor("select (select t.descricao||' '||e.estoque from enge_produto_tipo t, enge_produto_tipo_estoque e where e.tipo = t.codigo)||'|'||" &
+                "(select string_agg(codigo||' '||nome, ',' order by codigo) from enge_colecao)||'|'||(select codigo_barra from admm_grupo) from dual"))
+        Finally
+            f.Close()
+        End Try
+    End Sub
 End Class
