@@ -301,6 +301,12 @@ Public Class TelasTests
             Erp("update sist_ruas set descricao = 'RUA DOS IPES' where codigo = 1")
             Dialogos.Campo(Of C1.Win.C1InputPanel.InputButton)(f, "BtRefreshRuas").PerformClick()
             Assert.Equal("RUA DOS IPES", CType(Linhas(f, "SIST_RUAS").Current, DataRowView)("descricao"))
+            Dim ruas As DataGridView = Dialogos.Campo(Of DataGridView)(f, "c1TDBGridRua")
+            ruas.CurrentCell = ruas.Rows(0).Cells(ruas.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.DataPropertyName.ToLower() = "descricao").Index)
+            ruas.BeginEdit(True)
+            ruas.EditingControl.Text = "rua das acacias"
+            ruas.EndEdit()
+            Assert.Equal("RUA DAS ACACIAS", CType(Linhas(f, "SIST_RUAS").Current, DataRowView)("descricao"))
             Dialogos.Campo(Of C1.Win.C1InputPanel.InputButton)(f, "BtImprimirRua").PerformClick()
             Assert.Single(Dialogos.Mensagens)
 
