@@ -81,9 +81,12 @@ Module conn_mysql
         mysql_getDataTable = dataTable
     End Function
 
-    Public Sub mysql_executeQuery(ByVal SQL As String)
+    Public Sub mysql_executeQuery(ByVal SQL As String, ByVal ParamArray valores() As Object)
         mysql_checkConnection3()
         Dim mySqlCommand As MySqlCommand = New MySqlCommand(SQL, connection3)
+        For i As Integer = 0 To valores.Length - 1
+            mySqlCommand.Parameters.AddWithValue("@p" & i, valores(i))
+        Next
         mySqlCommand.ExecuteNonQuery()
 
         connection3.Close()

@@ -1,18 +1,9 @@
-Imports MySql.Data.MySqlClient
-
 ''' <summary>
 ''' ERP to web: each job reads its rows from the ERP (conn_oracle) and writes them into the web
 ''' shop's table (conn_mysql) with REPLACE INTO, so a row already there is updated. atualiza_web
 ''' hands the ERP's status of the web orders back to the shop.
 ''' </summary>
 Module replica
-
-    Private Function valor_mysql(ByVal valor As Object) As String
-        If IsDBNull(valor) Then Return "null"
-        If TypeOf valor Is Decimal Then Return CDec(valor).ToString(Globalization.CultureInfo.InvariantCulture)
-        If TypeOf valor Is DateTime Then Return "'" & CDate(valor).ToString("yyyy-MM-dd") & "'"
-        Return "'" & MySqlHelper.EscapeString(valor.ToString()) & "'"
-    End Function
 
     ''' <summary>
     ''' Copies every row of sqlOracle into tabela, the select's columns in the order of colunas.
@@ -21,9 +12,9 @@ Module replica
         Dim cont As Integer
         Dim dt As DataTable = conn_oracle.ora_getDataTable(sqlOracle)
         For Each dw As DataRow In dt.Rows
-            Dim valores As String = String.Join(", ", dw.ItemArray.Select(Function(v) valor_mysql(v)))
+            Dim valores As String = String.Join(", ", Enumerable.Range(0, dw.ItemArray.Length).Select(Function(i) "@p" & i))
             Try
-                conn_mysql.mysql_executeQuery("replace into " & tabela & " (" & colunas & ") values (" & valores & ")")
+                conn_mysql.mysql_executeQuery("replace into " & tabela & " (" & colunas & ") values (" & valores & ")", dw.ItemArray)
                 cont = cont + 1
             Catch ex As Exception
                 MsgBox("Erro ao gravar " & nome & ": " & ex.Message)
@@ -75,7 +66,7 @@ Module replica
         Dim dt As DataTable = conn_oracle.ora_getDataTable("select pedido, situacao from coml_pedido_online where origem = 'W' and situacao not in (1, 4, 8)")
         For Each dw As DataRow In dt.Rows
             Try
-                conn_mysql.mysql_executeQuery("update pedidos set idstatus = " & valor_mysql(dw("situacao")) & " where idpedido = " & valor_mysql(dw("pedido")) & " and idstatus in (4, 8)")
+                conn_mysql.mysql_executeQuery("update pedidos set idstatus = @p0 where idpedido = @p1 and idstatus in (4, 8)", dw("situacao"), dw("pedido"))
                 cont = cont + 1
             Catch ex As Exception
                 MsgBox("Erro ao atualizar pedido: " & dw("pedido").ToString() & " Erro: " & ex.Message)

@@ -76,7 +76,7 @@ namespace ClasseBelvebex
         /// </summary>
         public void ImprimeGrade(C1TrueDBGrid grade, int empresa, int filial, string titulo, bool retrato)
         {
-            string nomeEmpresa = DBRetornaValor("select fantasia||' ('||empresa||'/'||filial||')' from sist_empresa where empresa = " + empresa + " and filial = " + filial);
+            string nomeEmpresa = DBRetornaValor("select fantasia||' ('||empresa||'/'||filial||')' from sist_empresa where empresa = :p0 and filial = :p1", empresa, filial);
             var colunas = grade.Columns.Where(c => grade.Splits[0].DisplayColumns[c.DataField].Visible).ToList();
             var linhas = new System.Collections.Generic.List<string[]>();
             for (int r = 0; r < Grade.Linhas(grade); r++)

@@ -82,14 +82,16 @@ namespace ClasseBelvebex
         }
 
         /// <summary>First column of the first row as text; "" when there is no row, a NULL or an error.</summary>
-        public string DBRetornaValor(string sql)
+        public string DBRetornaValor(string sql, params object[] valores)
         {
             try
             {
                 using (OracleConnection cn = ConexaoBanco())
                 {
                     cn.Open();
-                    object valor = new OracleCommand(sql, cn).ExecuteScalar();
+                    var comando = new OracleCommand(sql, cn);
+                    for (int i = 0; i < valores.Length; i++) comando.Parameters.Add(new OracleParameter("p" + i, valores[i]));
+                    object valor = comando.ExecuteScalar();
                     return valor == null || valor == DBNull.Value ? string.Empty : valor.ToString();
                 }
             }

@@ -7,15 +7,20 @@ Imports C1.Win.C1TrueDBGrid
 ''' </summary>
 Public Class ComboBelvebex
 
-    Private Shared Function Tabela(ByVal sessao As String, ByVal sql As String) As DataTable
+    ''' <summary>Rows of sql on the session, its values bound as :p0, :p1...</summary>
+    Private Shared Function Tabela(ByVal sessao As String, ByVal sql As String, ByVal ParamArray valores() As Object) As DataTable
         Dim lida As New DataTable()
         Using cn As OracleConnection = New Global.ClasseBelvebex.ClasseBelvebex() With {.Sessao = sessao}.ConexaoBanco()
-            Call New OracleDataAdapter(New OracleCommand(sql, cn)).Fill(lida)
+            Dim comando As New OracleCommand(sql, cn)
+            For i As Integer = 0 To valores.Length - 1
+                comando.Parameters.Add(New OracleParameter("p" & i, valores(i)))
+            Next
+            Call New OracleDataAdapter(comando).Fill(lida)
         End Using
         Return lida
     End Function
 
-    Private Shared Function Lista(ByVal sessao As String, ByVal estilo As Decimal, ByVal form As Form, ByVal sql As String, ByVal valor As String, ByVal descricao As String) As C1TrueDBDropdown
+    Private Shared Function Lista(ByVal sessao As String, ByVal estilo As Decimal, ByVal form As Form, ByVal sql As String, ByVal valor As String, ByVal descricao As String, ByVal ParamArray valores() As Object) As C1TrueDBDropdown
         Dim dropdown As New C1TrueDBDropdown()
         dropdown.Visible = False
         dropdown.VisualStyle = CType(CInt(estilo) + 1, VisualStyle)
@@ -23,12 +28,12 @@ Public Class ComboBelvebex
         dropdown.ValueMember = valor
         dropdown.DisplayMember = descricao
         dropdown.ValueTranslate = True
-        dropdown.DataSource = Tabela(sessao, sql)
+        dropdown.DataSource = Tabela(sessao, sql, valores)
         Return dropdown
     End Function
 
     Public Shared Function DropDownFiscNatOperacao(ByVal sessao As String, ByVal estilo As Decimal, ByVal empresa As Integer, ByVal form As Form) As C1TrueDBDropdown
-        Return Lista(sessao, estilo, form, "select cfop, tipo_saida, descricao, sequencia from fisc_nat_operacao where empresa = " & empresa & " order by cfop, sequencia", "cfop", "descricao")
+        Return Lista(sessao, estilo, form, "select cfop, tipo_saida, descricao, sequencia from fisc_nat_operacao where empresa = :p0 order by cfop, sequencia", "cfop", "descricao", empresa)
     End Function
 
     Public Shared Function DropDownSist_Estado(ByVal sessao As String, ByVal estilo As Decimal, ByVal empresa As Integer, ByVal form As Form) As C1TrueDBDropdown
@@ -44,11 +49,11 @@ Public Class ComboBelvebex
     End Function
 
     Public Shared Function DropDownMarca(ByVal sessao As String, ByVal estilo As Decimal, ByVal empresa As Integer, ByVal form As Form) As C1TrueDBDropdown
-        Return Lista(sessao, estilo, form, "select codigo, descricao from enge_produto_marca where empresa = " & empresa & " order by descricao", "codigo", "descricao")
+        Return Lista(sessao, estilo, form, "select codigo, descricao from enge_produto_marca where empresa = :p0 order by descricao", "codigo", "descricao", empresa)
     End Function
 
     Public Shared Function DropDownContaContabil(ByVal sessao As String, ByVal estilo As Decimal, ByVal empresa As Integer, ByVal form As Form) As C1TrueDBDropdown
-        Return Lista(sessao, estilo, form, "select conta, descricao from ctbl_plano_contas where empresa = " & empresa & " order by conta", "conta", "descricao")
+        Return Lista(sessao, estilo, form, "select conta, descricao from ctbl_plano_contas where empresa = :p0 order by conta", "conta", "descricao", empresa)
     End Function
 
     Public Shared Function DropDownTipoEstoque(ByVal sessao As String, ByVal estilo As Decimal, ByVal empresa As Integer, ByVal form As Form) As C1TrueDBDropdown
