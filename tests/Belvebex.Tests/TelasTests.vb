@@ -72,13 +72,6 @@ Public Class TelasTests
         End Try
     End Sub
 
-    Private Shared Sub Erp(ByVal sql As String)
-        Using cn As New OracleConnection("Data Source=BELVEBEX;User Id=belvebex;Password=belvebex")
-            cn.Open()
-            Call New OracleCommand(sql, cn).ExecuteNonQuery()
-        End Using
-    End Sub
-
     ''' <summary>
     ''' Five open titles of 2025, two due in March and three in April (one with no representative, one
     ''' in dollars at 5 reais), T1
@@ -282,13 +275,6 @@ Public Class TelasTests
         Next
         lista.EndCurrentEdit()
     End Sub
-
-    Private Shared Function ErpValor(ByVal sql As String) As String
-        Using cn As New OracleConnection("Data Source=BELVEBEX;User Id=belvebex;Password=belvebex")
-            cn.Open()
-            Return Convert.ToString(New OracleCommand(sql, cn).ExecuteScalar())
-        End Using
-    End Function
 
     <Fact>
     Public Sub Enderecos_gravam_atualizam_e_imprimem_ruas_e_numeram_cidades_novas()

@@ -27,7 +27,7 @@ namespace DorriRia.Tests
 
         public DorriRiaTests()
         {
-            Erp("delete from enge_produto; delete from admm_produto_fornecedor; delete from esto_estoque; delete from esto_tipo; delete from enge_produto_tipo; delete from sist_unidade; " +
+            Banco.Executa("delete from enge_produto; delete from admm_produto_fornecedor; delete from esto_estoque; delete from esto_tipo; delete from enge_produto_tipo; delete from sist_unidade; " +
                 "insert into enge_produto_tipo values ('P', 'PRODUTO'); insert into sist_unidade values ('UN', 'UNIDADE'), ('CX', 'CAIXA'); insert into esto_tipo values (1, 'LOJA'); " +
                 "insert into enge_produto (empresa, produto, desc_produto, complemento, tipo_produto, unidade_compra, unidade_uso, tolerancia, data_cadastro, data_inativo, tipo_embalagem, grupo, sub_grupo) values " +
                 "(1, 'P1', 'PARAFUSO SEXTAVADO', 'ACO', 'P', 'UN', 'UN', 5, to_date('10/01/2025', 'dd/mm/yyyy'), null, 'PA', 10, 'A'), " +
@@ -49,24 +49,6 @@ namespace DorriRia.Tests
             dialogos.Respostas.Enqueue("No");
             if (!tela.IsDisposed) tela.Close();
             dialogos.Dispose();
-        }
-
-        static void Erp(string sql)
-        {
-            using (var cn = new OracleConnection("Data Source=BELVEBEX;User Id=belvebex;Password=belvebex"))
-            {
-                cn.Open();
-                new OracleCommand(sql, cn).ExecuteNonQuery();
-            }
-        }
-
-        static string ErpValor(string sql)
-        {
-            using (var cn = new OracleConnection("Data Source=BELVEBEX;User Id=belvebex;Password=belvebex"))
-            {
-                cn.Open();
-                return Convert.ToString(new OracleCommand(sql, cn).ExecuteScalar());
-            }
         }
 
         T Campo<T>(string nome) { return Tela.Campo<T>(tela, nome); }
@@ -130,7 +112,7 @@ namespace DorriRia.Tests
             Campo<C1TextBox>("prodTolerancia").Text = "2";
             Clica("BtGravar");
             Assert.Equal("REBITE|P|UN|2|SUPORTE|" + DateTime.Today.ToString("dd/MM/yyyy") + "|S",
-                ErpValor("select desc_produto||'|'||tipo_produto||'|'||unidade_compra||'|'||tolerancia||'|'||cadastrado_por||'|'||to_char(data_cadastro, 'dd/mm/yyyy')||'|'||portifolio from enge_produto where produto = 'P9'"));
+                Banco.Valor("select desc_produto||'|'||tipo_produto||'|'||unidade_compra||'|'||tolerancia||'|'||cadastrado_por||'|'||to_char(data_cadastro, 'dd/mm/yyyy')||'|'||portifolio from enge_produto where produto = 'P9'"));
         }
 
         [Fact]
@@ -139,7 +121,7 @@ namespace DorriRia.Tests
             ToolStripButton apaga = Tela.Campo<ToolStripButton>(Campo<InputDataNavigator>("NavEnge_produto"), "apaga");
             apaga.PerformClick();
             Clica("BtGravar");
-            Assert.Equal("0|0", ErpValor("select (select count(*) from enge_produto where produto = 'P1')||'|'||(select count(*) from enge_produto_certificado where produto = 'P1') from dual"));
+            Assert.Equal("0|0", Banco.Valor("select (select count(*) from enge_produto where produto = 'P1')||'|'||(select count(*) from enge_produto_certificado where produto = 'P1') from dual"));
             Assert.Equal("P3", Texto("prodCodigo"));
         }
 
@@ -150,13 +132,13 @@ namespace DorriRia.Tests
             dialogos.Respostas.Enqueue("Yes");
             tela.Close();
             Assert.Equal(new[] { "Deseja gravar antes de sair? " }, dialogos.Mensagens);
-            Assert.Equal("SEXTAVADO", ErpValor("select nome_popular from enge_produto where produto = 'P1'"));
+            Assert.Equal("SEXTAVADO", Banco.Valor("select nome_popular from enge_produto where produto = 'P1'"));
         }
 
         [Fact]
         public void Campos_ocultos_seguem_ativo_embalagem_grupo_e_pesos()
         {
-            Erp("delete from admm_sub_grupo; delete from admm_grupo; insert into admm_grupo (empresa, codigo, nome) values (1, 20, 'FIXADORES'); insert into admm_sub_grupo (empresa, grupo, sub_grupo, nome) values (1, 20, 'B', 'METRICOS')");
+            Banco.Executa("delete from admm_sub_grupo; delete from admm_grupo; insert into admm_grupo (empresa, codigo, nome) values (1, 20, 'FIXADORES'); insert into admm_sub_grupo (empresa, grupo, sub_grupo, nome) values (1, 20, 'B', 'METRICOS')");
             tela.Close();
             var nova = new FormProduto();
             nova.Show();
@@ -180,7 +162,7 @@ namespace DorriRia.Tests
                 Assert.True(validacao.Cancel);
                 peso.Text = "1,5";
                 Tela.Campo<InputButton>(nova, "BtGravar").PerformClick();
-                Assert.Equal("I|ES|20|B|1.5", ErpValor("select decode(data_inativo, null, 'A', 'I')||'|'||tipo_embalagem||'|'||grupo||'|'||sub_grupo||'|'||real_bruto_1 from enge_produto where produto = 'P1'"));
+                Assert.Equal("I|ES|20|B|1.5", Banco.Valor("select decode(data_inativo, null, 'A', 'I')||'|'||tipo_embalagem||'|'||grupo||'|'||sub_grupo||'|'||real_bruto_1 from enge_produto where produto = 'P1'"));
             }
             finally
             {
@@ -203,7 +185,7 @@ namespace DorriRia.Tests
             ((DataRowView)similares.Current)["produto_similar"] = "P3";
             similares.EndCurrentEdit();
             Clica("BtGravar");
-            Assert.Equal("1|P1|P3", ErpValor("select empresa||'|'||produto||'|'||produto_similar from enge_produto_similar"));
+            Assert.Equal("1|P1|P3", Banco.Valor("select empresa||'|'||produto||'|'||produto_similar from enge_produto_similar"));
         }
     }
 }

@@ -42,20 +42,6 @@ Public Class PedidoWebTests
         Dialogos.Campo(Of Button)(Principal(), botao).PerformClick()
     End Sub
 
-    Private Shared Sub Erp(ByVal sql As String)
-        Using cn As New OracleConnection("Data Source=BELVEBEX;User Id=belvebex;Password=belvebex")
-            cn.Open()
-            Call New OracleCommand(sql, cn).ExecuteNonQuery()
-        End Using
-    End Sub
-
-    Private Shared Function ErpValor(ByVal sql As String) As String
-        Using cn As New OracleConnection("Data Source=BELVEBEX;User Id=belvebex;Password=belvebex")
-            cn.Open()
-            Return Convert.ToString(New OracleCommand(sql, cn).ExecuteScalar())
-        End Using
-    End Function
-
     Private Shared Sub Web(ByVal sql As String)
         Using cn As New MySqlConnection("Server=127.0.0.1;Database=taltavex1;User Id=root;Password=<password>")
             cn.Open()
