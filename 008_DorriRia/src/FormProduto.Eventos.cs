@@ -200,7 +200,6 @@ namespace DorriRia
             Liga("atualiza_custo_ficha", cbAtualizaCustoFicha);
             Liga("pei", cbPEI);
             Liga("material", cbMaterialCodigo);
-            Atual.PositionChanged += (s, ev) => MostraAtual();
             Atual.CurrentChanged += (s, ev) => MostraAtual();
             MostraAtual();
         }
