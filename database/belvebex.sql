@@ -315,3 +315,126 @@ begin
   p_codigo_barras := v_base || ((10 - (select sum(substr(v_base, i, 1)::int * case when i % 2 = 0 then 3 else 1 end)
                                           from generate_series(1, 12) i) % 10) % 10)::text;
 end $$;
+
+-- Multinível (FormMultiCalculo): cada representante tem o seu patrocinador; o plano do mês é o de maior
+-- venda mínima que as suas vendas alcançam, e paga, por nível da rede, a sua percentagem do recebido.
+alter table coml_repres add column patrocinador numeric(10) references coml_repres;
+create table coml_multi_plano (
+  empresa numeric(3) not null, filial numeric(3) not null, codigo numeric(4) not null, descricao varchar(60) not null,
+  venda_minima numeric(14,2) not null, primary key (empresa, filial, codigo));
+create table coml_multi_plano_nivel (
+  empresa numeric(3) not null, filial numeric(3) not null, plano numeric(4) not null, nivel numeric(2) not null,
+  perc_comissao numeric(7,2) not null, primary key (empresa, filial, plano, nivel),
+  foreign key (empresa, filial, plano) references coml_multi_plano);
+create table coml_multi_plano_competencia (
+  empresa numeric(3) not null, filial numeric(3) not null, repres numeric(10) not null, competencia date not null,
+  plano numeric(4) not null, titulo_gerado varchar(1) default 'N', primary key (empresa, filial, repres, competencia));
+create table coml_multi_plano_comissao (
+  empresa numeric(3) not null, filial numeric(3) not null, repres numeric(10) not null, titulo varchar(20) not null,
+  pedido numeric(10), emissao_titulo date, data_baixa date, competencia date not null, plano numeric(4), nivel numeric(2) not null,
+  valor_recebido numeric(14,2), valor_base numeric(14,2), perc_comissao numeric(7,2), valor_comissao numeric(14,2),
+  titulo_comissao numeric(10), gerar_titulo varchar(1) default 'N', titulo_comissao_gerado varchar(1) default 'N',
+  primary key (empresa, filial, competencia, titulo, nivel));
+-- Contas a pagar: um título com pagamentos não se apaga.
+create table cpag_titulo (
+  empresa numeric(3) not null, filial numeric(3) not null, titulo numeric(10) not null, fornecedor numeric(10),
+  emissao date, vencto date, valor_titulo numeric(14,2), saldo numeric(14,2), situacao numeric(2), historico varchar(200),
+  primary key (empresa, filial, titulo));
+create table cpag_titulo_pagto (
+  empresa numeric(3) not null, filial numeric(3) not null, titulo numeric(10) not null, data date not null, valor numeric(14,2),
+  foreign key (empresa, filial, titulo) references cpag_titulo);
+create or replace function f_sist_nome_correntista(p_empresa numeric, p_codigo numeric) returns text language sql stable as $$
+  select nome from sist_correntista where codigo = p_codigo $$;
+
+-- Planos da competência ('dd/mm/yyyy'), das vendas do mês por representante. 4: já calculada; 2: o mês
+-- não tem vendas; 3: nenhuma venda do mês tem representante.
+create or replace function p_coml_multi_plano_competencia(p_empresa numeric, p_filial numeric, p_competencia text, out p_retorno numeric)
+  language plpgsql as $$
+declare
+  v_inicio date := to_date(p_competencia, 'dd/mm/yyyy');
+  v_pedidos numeric;
+  v_com_repres numeric;
+begin
+  if exists (select 1 from coml_multi_plano_competencia where empresa = p_empresa and filial = p_filial and competencia = v_inicio) then
+    p_retorno := 4; return;
+  end if;
+  select count(*), count(p.repres) into v_pedidos, v_com_repres from coml_pedido p
+   where p.empresa = p_empresa and p.filial = p_filial and p.data_sistema >= v_inicio and p.data_sistema < add_months(v_inicio, 1);
+  if v_pedidos = 0 then
+    p_retorno := 2; return;
+  end if;
+  if v_com_repres = 0 then
+    p_retorno := 3; return;
+  end if;
+  insert into coml_multi_plano_competencia (empresa, filial, repres, competencia, plano)
+    select p_empresa, p_filial, v.repres, v_inicio, m.codigo
+      from (select p.repres, sum(i.valor_item) valor from coml_pedido p, coml_pedido_itens i
+             where p.empresa = p_empresa and p.filial = p_filial and p.repres is not null
+               and p.data_sistema >= v_inicio and p.data_sistema < add_months(v_inicio, 1)
+               and i.empresa = p.empresa and i.filial = p.filial and i.pedido = p.pedido
+             group by p.repres) v,
+           coml_multi_plano m
+     where m.empresa = p_empresa and m.filial = p_filial
+       and m.venda_minima = (select max(venda_minima) from coml_multi_plano
+                              where empresa = p_empresa and filial = p_filial and venda_minima <= v.valor);
+  p_retorno := 0;
+end $$;
+
+-- Comissões da competência: cada título recebido no mês paga ao seu representante (nível 1) e aos
+-- patrocinadores acima dele (níveis 2, 3...) a percentagem do nível no plano de cada um. 2: já calculadas.
+create or replace function p_coml_multi_plano_comissao(p_empresa numeric, p_filial numeric, p_competencia text, out p_retorno numeric)
+  language plpgsql as $$
+declare
+  v_inicio date := to_date(p_competencia, 'dd/mm/yyyy');
+begin
+  if exists (select 1 from coml_multi_plano_comissao where empresa = p_empresa and filial = p_filial and competencia = v_inicio) then
+    p_retorno := 2; return;
+  end if;
+  insert into coml_multi_plano_comissao (empresa, filial, repres, titulo, pedido, emissao_titulo, data_baixa, competencia,
+                                         plano, nivel, valor_recebido, valor_base, perc_comissao, valor_comissao)
+    with recursive rede (titulo, repres, nivel) as (
+      select t.titulo, t.repres, 1 from crec_titulo t
+       where t.empresa = p_empresa and t.filial = p_filial and t.repres is not null
+         and t.data_pagto >= v_inicio and t.data_pagto < add_months(v_inicio, 1)
+      union all
+      select r.titulo, c.patrocinador, r.nivel + 1 from rede r, coml_repres c
+       where c.codigo = r.repres and c.patrocinador is not null
+         and r.nivel < (select max(nivel) from coml_multi_plano_nivel where empresa = p_empresa and filial = p_filial))
+    select t.empresa, t.filial, r.repres, t.titulo, t.pedido, t.emissao, t.data_pagto, v_inicio, p.plano, r.nivel,
+           t.valor_titulo - coalesce(t.saldo, 0), t.valor_titulo - coalesce(t.saldo, 0), n.perc_comissao,
+           round((t.valor_titulo - coalesce(t.saldo, 0)) * n.perc_comissao / 100, 2)
+      from rede r, crec_titulo t, coml_multi_plano_competencia p, coml_multi_plano_nivel n
+     where t.empresa = p_empresa and t.filial = p_filial and t.titulo = r.titulo
+       and p.empresa = t.empresa and p.filial = t.filial and p.repres = r.repres and p.competencia = v_inicio
+       and n.empresa = p.empresa and n.filial = p.filial and n.plano = p.plano and n.nivel = r.nivel;
+  p_retorno := 0;
+end $$;
+
+-- Títulos a pagar das comissões marcadas (gerar_titulo 'S') da competência: um por representante,
+-- com vencimento p_vencimento ('dd/mm/yyyy'). 2: erro, nada fica gravado.
+create or replace function p_coml_multi_plano_tit_com(p_empresa numeric, p_filial numeric, p_competencia text, p_vencimento text,
+                                                      out p_retorno numeric)
+  language plpgsql as $$
+declare
+  v_inicio date := to_date(p_competencia, 'dd/mm/yyyy');
+  v_titulo numeric;
+  r record;
+begin
+  for r in select repres, sum(valor_comissao) valor from coml_multi_plano_comissao
+            where empresa = p_empresa and filial = p_filial and competencia = v_inicio
+              and gerar_titulo = 'S' and titulo_comissao_gerado = 'N'
+            group by repres order by repres loop
+    select coalesce(max(titulo), 0) + 1 into v_titulo from cpag_titulo where empresa = p_empresa and filial = p_filial;
+    insert into cpag_titulo (empresa, filial, titulo, fornecedor, emissao, vencto, valor_titulo, saldo, situacao, historico)
+      values (p_empresa, p_filial, v_titulo, r.repres, current_date, to_date(p_vencimento, 'dd/mm/yyyy'), r.valor, r.valor, 0,
+              'Comissão multinível ' || to_char(v_inicio, 'mm/yyyy'));
+    update coml_multi_plano_comissao set titulo_comissao = v_titulo, titulo_comissao_gerado = 'S'
+     where empresa = p_empresa and filial = p_filial and competencia = v_inicio and repres = r.repres
+       and gerar_titulo = 'S' and titulo_comissao_gerado = 'N';
+    update coml_multi_plano_competencia set titulo_gerado = 'S'
+     where empresa = p_empresa and filial = p_filial and competencia = v_inicio and repres = r.repres;
+  end loop;
+  p_retorno := 0;
+exception when others then
+  p_retorno := 2;
+end $$;

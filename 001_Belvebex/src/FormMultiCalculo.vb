@@ -274,8 +274,8 @@ Public Class FormMultiCalculo
         Dim StrSql As String = ""
         StrSql = "SELECT A.EMPRESA, A.FILIAL, A.REPRES, To_char(A.COMPETENCIA,'MM/yyyy') COMPETENCIA, A.PLANO, A.TITULO_GERADO, B.NOME, C.DESCRICAO " +
                  "FROM COML_MULTI_PLANO_COMPETENCIA A, SIST_CORRENTISTA B, COML_MULTI_PLANO C " +
-                 "where A.empresa = " + _Empresa.ToString + "and   A.filial  = " + _Filial.ToString +
-                 "AND   B.CODIGO = A.REPRES " +
+                 "where A.empresa = " + _Empresa.ToString + " and   A.filial  = " + _Filial.ToString +
+                 " AND   B.CODIGO = A.REPRES " +
                  "AND   C.EMPRESA = A.EMPRESA " +
                  "AND   C.FILIAL  = A.FILIAL " +
                  "AND   C.CODIGO  = A.PLANO " +
@@ -613,7 +613,7 @@ Public Class FormMultiCalculo
                  "WHERE A.EMPRESA = " + _Empresa.ToString +
                  " AND A.FILIAL = " + _Filial.ToString +
                  " AND A.REPRES = B.CODIGO " +
-                 " AND C.CODIGO = A.PLANO " +
+                 " AND C.EMPRESA = A.EMPRESA AND C.FILIAL = A.FILIAL AND C.CODIGO = A.PLANO " +
                  " and A.competencia = '01/" + pdRelComissao.Value.ToString("MM/yyyy") + "'" +
                  " and d.pedido = a.pedido " +
                  " and d.empresa = a.empresa " +
@@ -1124,7 +1124,7 @@ Public Class FormMultiCalculo
                      " WHERE A.EMPRESA = " + _Empresa.ToString +
                      " AND A.FILIAL = " + _Filial.ToString +
                      " AND A.REPRES = B.CODIGO " +
-                     " AND C.CODIGO = A.PLANO " +
+                     " AND C.EMPRESA = A.EMPRESA AND C.FILIAL = A.FILIAL AND C.CODIGO = A.PLANO " +
                      " and A.competencia = '01/" + pdRelComissao.Value.ToString("MM/yyyy") + "'" +
                      " and d.pedido = a.pedido " +
                      " and d.empresa = a.empresa " +
@@ -1132,7 +1132,7 @@ Public Class FormMultiCalculo
                      " and D.CLIENTE in (select codigo from coml_cliente " +
                      "                   where vendedor_externo = :p_gerente)" +
                      " and a.nivel = (select max(nivel) from COML_MULTI_PLANO_COMISSAO " +
-                     "               where titulo = a.titulo " +
+                     "               where titulo = a.titulo and empresa = a.empresa and filial = a.filial " +
                      "               and competencia = '01/" + pdRelComissao.Value.ToString("MM/yyyy") + "')" +
                         StrFiltros
 
@@ -1199,7 +1199,7 @@ Public Class FormMultiCalculo
                      " WHERE A.EMPRESA = " + _Empresa.ToString +
                      " AND A.FILIAL = " + _Filial.ToString +
                      " AND A.REPRES = B.CODIGO " +
-                     " AND C.CODIGO = A.PLANO " +
+                     " AND C.EMPRESA = A.EMPRESA AND C.FILIAL = A.FILIAL AND C.CODIGO = A.PLANO " +
                      " and A.competencia = '01/" + pdRelComissao.Value.ToString("MM/yyyy") + "'" +
                      " and d.pedido = a.pedido " +
                      " and d.empresa = a.empresa " +
@@ -1207,7 +1207,7 @@ Public Class FormMultiCalculo
                      " and D.CLIENTE in (select codigo from coml_cliente " +
                      "                   where vendedor_externo = :p_gerente)" +
                      " and a.nivel = (select max(nivel) from COML_MULTI_PLANO_COMISSAO " +
-                     "               where titulo = a.titulo " +
+                     "               where titulo = a.titulo and empresa = a.empresa and filial = a.filial " +
                      "               and competencia = '01/" + pdRelComissao.Value.ToString("MM/yyyy") + "')" +
                         StrFiltros
 

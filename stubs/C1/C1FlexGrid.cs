@@ -413,8 +413,8 @@ namespace C1.Win.C1FlexGrid
             List<string[]> texto = Texto(true);
             var colunas = Visuais.Cast<DataGridViewColumn>().Where(c => c.Visible).ToList();
             var doc = new PrintDocument { DocumentName = docName };
-            int proxima = 1;
-            doc.BeginPrint += (s, e) => proxima = 1;
+            int proxima = 1, pagina = 0;
+            doc.BeginPrint += (s, e) => { proxima = 1; pagina = 0; };
             doc.PrintPage += (s, e) =>
             {
                 Font fonteCab = PrintParameters.HeaderFont ?? Font, fonteRod = PrintParameters.FooterFont ?? Font;
@@ -434,10 +434,15 @@ namespace C1.Win.C1FlexGrid
                     }
                     y += alturaLinha;
                 };
+                float limite = e.MarginBounds.Bottom - fonteRod.GetHeight(e.Graphics);
+                int porPagina = 0;
+                for (float yy = y + alturaLinha; yy + alturaLinha < limite; yy += alturaLinha) porPagina++;
+                int paginas = Math.Max(1, (texto.Count - 1 + Math.Max(1, porPagina) - 1) / Math.Max(1, porPagina));
+                pagina++;
                 desenha(texto[0]);
-                while (proxima < texto.Count && y + alturaLinha < e.MarginBounds.Bottom - fonteRod.GetHeight(e.Graphics)) desenha(texto[proxima++]);
+                while (proxima < texto.Count && y + alturaLinha < limite) desenha(texto[proxima++]);
                 foreach (string linha in (footer ?? "").Split('\n').Reverse())
-                    e.Graphics.DrawString(linha.Replace("\t", "   "), fonteRod, Brushes.Black, x0, e.MarginBounds.Bottom - fonteRod.GetHeight(e.Graphics));
+                    e.Graphics.DrawString(string.Format(linha, pagina, paginas).Replace("\t", "   "), fonteRod, Brushes.Black, x0, limite);
                 e.HasMorePages = proxima < texto.Count;
             };
             PrintParameters.PrintDocument = doc;

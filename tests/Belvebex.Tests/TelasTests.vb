@@ -248,22 +248,27 @@ Public Class TelasTests
             Assert.Equal({"Código de produto não existe."}, Dialogos.Mensagens)
             Assert.Equal("-1", Dialogos.Campo(Of ComboBox)(f, "cbProduto").SelectedValue)
 
-            Dim pasta As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))
-            Directory.CreateDirectory(pasta)
-            Dialogos.Campo(Of SaveFileDialog)(f, "DialogoBox").InitialDirectory = pasta
-            Dialogos.Respostas.Enqueue("Save")
             Consulta(f)
-            Dialogos.Campo(Of Button)(f, "c1Button1").PerformClick()
+            Dim folha = Exporta(f, "c1Button1", "Rel1153.xls")
             Assert.Equal("Planilha exportada com sucesso", Dialogos.Mensagens.Last())
-            Using arquivo As FileStream = File.OpenRead(Path.Combine(pasta, "Rel1153.xls"))
-                Dim folha = New NPOI.HSSF.UserModel.HSSFWorkbook(arquivo).GetSheetAt(0)
-                Assert.Equal(5, folha.LastRowNum + 1)
-                Assert.Equal("PARAFUSO", folha.GetRow(2).GetCell(2).ToString())
-            End Using
+            Assert.Equal(5, folha.LastRowNum + 1)
+            Assert.Equal("PARAFUSO", folha.GetRow(2).GetCell(2).ToString())
         Finally
             f.Close()
         End Try
     End Sub
+    ''' <summary>Exports through the button, saving in a new folder as the user answers the dialog, and reads the sheet.</summary>
+    Private Function Exporta(ByVal f As Form, ByVal botao As String, ByVal arquivo As String) As NPOI.SS.UserModel.ISheet
+        Dim pasta As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(pasta)
+        Dialogos.Campo(Of SaveFileDialog)(f, "DialogoBox").InitialDirectory = pasta
+        Dialogos.Respostas.Enqueue("Save")
+        Dialogos.Campo(Of Button)(f, botao).PerformClick()
+        Using planilha As FileStream = File.OpenRead(Path.Combine(pasta, arquivo))
+            Return New NPOI.HSSF.UserModel.HSSFWorkbook(planilha).GetSheetAt(0)
+        End Using
+    End Function
+
     Private Shared Function Linhas(ByVal f As Form, ByVal tabela As String) As CurrencyManager
         Return CType(f.BindingContext(Dialogos.Campo(Of DataSet)(f, "ds"), tabela), CurrencyManager)
     End Function
@@ -366,6 +371,163 @@ Public Class TelasTests
             Assert.Equal("Cadastro salvo com sucesso", Dialogos.Mensagens.Last())
             Assert.Equal("PRODUTO 1|4 INVERNO,5 VERAO|7890010000014", ErpValor("select (select t.descricao||' '||e.estoque from enge_produto_tipo t, enge_produto_tipo_estoque e where e.tipo = t.codigo)||'|'||" &
                 "(select string_agg(codigo||' '||nome, ',' order by codigo) from enge_colecao)||'|'||(select codigo_barra from admm_grupo) from dual"))
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The network of March 2025: ANA, sponsored by BRUNO, sells 150 and BRUNO 600, so ANA's plan is BRONZE
+    ''' (10% on level 1) and BRUNO's OURO (15% on level 1, 5% on level 2). ANA's title M1 of 200 and BRUNO's
+    ''' M2 of 100 are received in March; their customer's manager is GERENTE, at 3%. May has one order
+    ''' without a representative, April none.
+    ''' </summary>
+    Private Shared Function AbreMultinivel() As Form
+        Erp("delete from cpag_titulo_pagto; delete from cpag_titulo; delete from coml_multi_plano_comissao; delete from coml_multi_plano_competencia; " &
+            "delete from coml_multi_plano_nivel; delete from coml_multi_plano; delete from crec_titulo; delete from coml_pedido_itens where pedido in (900, 901); " &
+            "delete from coml_pedido where pedido in (900, 901, 902); delete from coml_cliente where codigo = 40; delete from coml_repres where codigo in (50, 51, 52); " &
+            "delete from sist_correntista where codigo in (40, 50, 51, 52); " &
+            "insert into sist_correntista (codigo, nome) values (40, 'CLIENTE M'), (50, 'ANA'), (51, 'BRUNO'), (52, 'GERENTE'); " &
+            "insert into coml_repres (codigo, patrocinador, comissao) values (51, null, null), (52, null, 3), (50, 51, null); " &
+            "insert into coml_cliente (codigo, vendedor_externo) values (40, 52); " &
+            "insert into coml_multi_plano values (1, 1, 1, 'BRONZE', 100), (1, 1, 2, 'OURO', 500); " &
+            "insert into coml_multi_plano_nivel values (1, 1, 1, 1, 10), (1, 1, 2, 1, 15), (1, 1, 2, 2, 5); " &
+            "insert into coml_pedido (empresa, filial, pedido, cliente, repres, data_sistema) values (1, 1, 900, 40, 50, to_date('10/03/2025', 'dd/mm/yyyy')), " &
+            "(1, 1, 901, 40, 51, to_date('12/03/2025', 'dd/mm/yyyy')), (1, 1, 902, 40, null, to_date('05/05/2025', 'dd/mm/yyyy')); " &
+            "insert into coml_pedido_itens (empresa, filial, pedido, produto, valor_item) values (1, 1, 900, 'P1', 150), (1, 1, 901, 'P1', 600); " &
+            "insert into crec_titulo (empresa, filial, titulo, emissao, cliente, repres, pedido, valor_titulo, saldo, data_pagto) values " &
+            "(1, 1, 'M1', to_date('10/03/2025', 'dd/mm/yyyy'), 40, 50, 900, 200, 0, to_date('20/03/2025', 'dd/mm/yyyy')), " &
+            "(1, 1, 'M2', to_date('12/03/2025', 'dd/mm/yyyy'), 40, 51, 901, 100, 0, to_date('22/03/2025', 'dd/mm/yyyy'))")
+        Dim f As Form = Abre("Cálculo Planos e Comissões - Multinivel")
+        For Each data As String In {"pdCompPlano", "pdCompComissao", "pdRelComissao"}
+            Dialogos.Campo(Of DateTimePicker)(f, data).Value = New Date(2025, 3, 15)
+        Next
+        Dialogos.Campo(Of DateTimePicker)(f, "pdVencimento").Value = New Date(2025, 4, 10)
+        Return f
+    End Function
+
+    Private Shared Sub Clica(ByVal f As Form, ParamArray botoes() As String)
+        For Each botao As String In botoes
+            Dialogos.Campo(Of Button)(f, botao).PerformClick()
+        Next
+    End Sub
+
+    ''' <summary>The grid's rows as "col|col|...", sorted.</summary>
+    Private Shared Function Grade(ByVal f As Form, ParamArray colunas() As Integer) As String()
+        Dim fg As C1.Win.C1FlexGrid.C1FlexGrid = Dialogos.Campo(Of C1.Win.C1FlexGrid.C1FlexGrid)(f, "fg")
+        Return Enumerable.Range(1, fg.Rows.Count - 1).Select(Function(r) String.Join("|", colunas.Select(Function(c) Convert.ToString(fg(r, c))))).OrderBy(Function(l) l).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub Multinivel_calcula_lista_e_reabre_os_planos_da_competencia()
+        Dim f As Form = AbreMultinivel()
+        Try
+            Clica(f, "btCalculaPlanos", "btCalculaPlanos")
+            Dialogos.Campo(Of DateTimePicker)(f, "pdCompPlano").Value = New Date(2025, 4, 1)
+            Clica(f, "btCalculaPlanos")
+            Dialogos.Campo(Of DateTimePicker)(f, "pdCompPlano").Value = New Date(2025, 5, 1)
+            Clica(f, "btCalculaPlanos")
+            Assert.Equal({"Cálculo dos planos efetuado com sucesso!", "Competência já calculada, deve ser reaberta antes do recálculo!",
+                          "Erro ao buscar vendas do periodo!", "Erro ao buscar vendas por consultor do periodo!"}, Dialogos.Mensagens)
+            Dialogos.Campo(Of DateTimePicker)(f, "pdCompPlano").Value = New Date(2025, 3, 1)
+            Clica(f, "btConsultaPlanos")
+            Assert.Equal({"50|ANA|03/2025|1|BRONZE|N", "51|BRUNO|03/2025|2|OURO|N"}, Grade(f, 1, 2, 3, 4, 5, 6))
+
+            Dialogos.Mensagens.Clear()
+            Clica(f, "bt_reabrir")
+            Assert.Equal({"Confirma a reabertura da competência 03/2025 ? ", "Competência: 03/2025 reaberta com sucesso!"}, Dialogos.Mensagens)
+            Assert.Empty(Grade(f, 1))
+            Assert.Equal("0", ErpValor("select count(*) from coml_multi_plano_competencia"))
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Multinivel_calcula_comissoes_por_nivel_e_gera_titulos_das_marcadas()
+        Dim f As Form = AbreMultinivel()
+        Try
+            Clica(f, "btCalculaPlanos", "btCalculoComissao", "btCalculoComissao", "btConsultaComissoes")
+            Assert.Equal({"Cálculo dos planos efetuado com sucesso!", "Cálculo das comissões efetuado com sucesso!", "Deve ser estornado o cálculo antes de ser recalculado!"}, Dialogos.Mensagens)
+            Assert.Equal({"M1|50|ANA|1|BRONZE|200,00|10|20,00|O|CLIENTE M", "M1|51|BRUNO|2|OURO|200,00|5|10,00|O|CLIENTE M", "M2|51|BRUNO|1|OURO|100,00|15|15,00|O|CLIENTE M"},
+                         Grade(f, 1, 5, 6, 9, 10, 12, 13, 14, 16, 19))
+
+            ' M2 is marked; M1 of ANA is marked and unmarked.
+            Dim fg As C1.Win.C1FlexGrid.C1FlexGrid = Dialogos.Campo(Of C1.Win.C1FlexGrid.C1FlexGrid)(f, "fg")
+            For Each titulo As String In {"M2", "M1", "M1"}
+                fg.Row = Enumerable.Range(1, fg.Rows.Count - 1).First(Function(r) fg(r, 1).ToString() = titulo AndAlso fg(r, 9).ToString() = "1")
+                fg.Col = 15
+                Dialogos.Chama(fg, "OnClick", EventArgs.Empty)
+            Next
+            Assert.Equal({"M1|O", "M1|O", "M2|X"}, Grade(f, 1, 16))
+
+            Dialogos.Mensagens.Clear()
+            Clica(f, "btComissaoSel")
+            Assert.Equal({"Gerar titulo das comissões selecionadas?", "Titulos gerados com sucesso!"}, Dialogos.Mensagens)
+            Assert.Equal("1|51|15|10/04/2025", ErpValor("select titulo||'|'||fornecedor||'|'||valor_titulo||'|'||to_char(vencto, 'dd/mm/yyyy') from cpag_titulo"))
+            Clica(f, "btConsultaComissoes")
+            Assert.Equal({"M1|50|O|", "M1|51|O|", "M2|51|G|1"}, Grade(f, 1, 5, 16, 17))
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Multinivel_gera_titulos_de_todas_e_so_reabre_comissoes_sem_pagamentos()
+        Dim f As Form = AbreMultinivel()
+        Try
+            Clica(f, "btCalculaPlanos", "btCalculoComissao", "btConsultaComissoes", "btComissaoTodas")
+            Assert.Equal("50 20|51 25", ErpValor("select string_agg(fornecedor||' '||valor_titulo, '|' order by fornecedor) from cpag_titulo"))
+            Dialogos.Mensagens.Clear()
+            Clica(f, "bt_reabrir")
+            Assert.StartsWith("Existem titulos gerados para a competencia 03/2025.", Dialogos.Mensagens.Single())
+
+            Erp("insert into cpag_titulo_pagto select empresa, filial, titulo, current_date, 5 from cpag_titulo where fornecedor = 50")
+            Dialogos.Mensagens.Clear()
+            Clica(f, "btReabrirComissoes")
+            Assert.StartsWith("Existem titulos gerados para a competencia 03/2025.", Dialogos.Mensagens(0))
+            Assert.StartsWith("Erro: devem existir titulos das comissões com pagamentos realizados", Dialogos.Mensagens(2))
+            Assert.Equal("2|3", ErpValor("select (select count(*) from cpag_titulo)||'|'||(select count(*) from coml_multi_plano_comissao) from dual"))
+
+            Erp("delete from cpag_titulo_pagto")
+            Dialogos.Mensagens.Clear()
+            Clica(f, "btReabrirComissoes")
+            Assert.Equal("Competência: 03/2025 reaberta com sucesso!", Dialogos.Mensagens.Last())
+            Assert.Equal("0|0|N", ErpValor("select (select count(*) from cpag_titulo)||'|'||(select count(*) from coml_multi_plano_comissao)||'|'||" &
+                                           "(select string_agg(distinct titulo_gerado, '') from coml_multi_plano_competencia) from dual"))
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Multinivel_lista_as_comissoes_do_gerente_com_a_sua_taxa_e_totais()
+        Dim f As Form = AbreMultinivel()
+        Try
+            Clica(f, "btCalculaPlanos", "btCalculoComissao")
+            Dialogos.Mensagens.Clear()
+            Clica(f, "btConsultaComGerentes")
+            Assert.Equal({"Selecione um Gerente para emissão deste relatório!"}, Dialogos.Mensagens)
+            Dialogos.Campo(Of C1.Win.C1List.C1Combo)(f, "cbGerente").SelectedValue = 52
+            Clica(f, "btConsultaComGerentes")
+            Assert.Equal({"M1|51|2|200,00|200,00|3|6,00|40", "M2|51|1|100,00|100,00|3|3,00|40", "TOTAIS|||300,00|275,00||8,25|"},
+                         Grade(f, 1, 5, 9, 11, 12, 13, 14, 15))
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Multinivel_imprime_e_exporta_a_grade()
+        Dim f As Form = AbreMultinivel()
+        Try
+            Clica(f, "btCalculaPlanos", "btConsultaPlanos", "btImprimir")
+            Assert.Equal("[rel2183]", Dialogos.Mensagens.Last())
+
+            Dim folha = Exporta(f, "BtExportarExcel_1", "rel2183.xls")
+            Assert.Equal("Relatório exportado com sucesso", Dialogos.Mensagens.Last())
+            Assert.Equal(3, folha.LastRowNum + 1)
+            Assert.Equal("Nome Plano", folha.GetRow(0).GetCell(4).ToString())
         Finally
             f.Close()
         End Try
