@@ -371,6 +371,16 @@ namespace C1.Win.C1TrueDBGrid
 
         protected virtual void Estiliza(DataGridViewCellFormattingEventArgs e, C1DataColumn c) { }
 
+        /// <summary>Mono writes the edited text into the cell without CellParsing: a translated column's shown text goes back to its value.</summary>
+        protected void Traduz(int linha, int coluna)
+        {
+            C1DataColumn c = DaCelula(coluna);
+            if (c == null || !c.ValueItems.Translate || linha < 0) return;
+            DataGridViewCell celula = Rows[linha].Cells[coluna];
+            ValueItem item = c.ValueItems.Procura(celula.Value, false) == null ? c.ValueItems.Procura(celula.Value, true) : null;
+            if (item != null) celula.Value = item.Value;
+        }
+
         void Interpreta(object sender, DataGridViewCellParsingEventArgs e)
         {
             C1DataColumn c = DaCelula(e.ColumnIndex);
@@ -463,16 +473,45 @@ namespace C1.Win.C1TrueDBGrid
             };
             CellEndEdit += (s, e) =>
             {
+                Traduz(e.RowIndex, e.ColumnIndex);
                 var a = new ColEventArgs(IndiceDe(e.ColumnIndex), Coluna(e.ColumnIndex));
                 if (AfterColUpdate != null) AfterColUpdate(this, a);
                 if (AfterColEdit != null) AfterColEdit(this, a);
             };
-            UserAddedRow += (s, e) => { if (OnAddNew != null) OnAddNew(this, EventArgs.Empty); };
             CellContentClick += (s, e) =>
             {
                 C1DataColumn c = Coluna(e.ColumnIndex);
                 if (c != null && c.Exibicao.Button && ButtonClick != null) ButtonClick(this, new ColEventArgs(IndiceDe(e.ColumnIndex), c));
             };
+        }
+
+        // OnAddNew: a row the bound list added (a navigator's "+") is handed to the screen once the grid
+        // has taken it in; raised from inside the list's or the grid's own events, Mono's DataGridView fails.
+        IBindingList ouvida;
+        protected override void OnBindingContextChanged(EventArgs e) { base.OnBindingContextChanged(e); Ouve(); }
+        protected override void OnDataSourceChanged(EventArgs e) { base.OnDataSourceChanged(e); Ouve(); }
+
+        void Ouve()
+        {
+            CurrencyManager m = BindingContext == null ? null : Gerente();
+            var lista = m == null ? null : m.List as IBindingList;
+            if (lista == ouvida) return;
+            if (ouvida != null) ouvida.ListChanged -= Adicionou;
+            ouvida = lista;
+            if (ouvida != null) ouvida.ListChanged += Adicionou;
+        }
+
+        void Adicionou(object sender, ListChangedEventArgs e)
+        {
+            if (e.ListChangedType != ListChangedType.ItemAdded || OnAddNew == null || !IsHandleCreated) return;
+            var novo = e.NewIndex >= 0 && e.NewIndex < ouvida.Count ? ouvida[e.NewIndex] as DataRowView : null;
+            if (novo == null || !novo.IsNew) return;
+            BeginInvoke((Action)(() =>
+            {
+                CurrencyManager m = Gerente();
+                var atual = m == null || m.Position < 0 ? null : m.Current as DataRowView;
+                if (atual != null && atual.Row == novo.Row && atual.IsNew) OnAddNew(this, EventArgs.Empty);
+            }));
         }
 
         int IndiceDe(int visual) { C1DataColumn c = Coluna(visual); return c == null ? -1 : Colunas.IndexOf(c); }

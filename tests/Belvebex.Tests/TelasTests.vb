@@ -273,6 +273,14 @@ Public Class TelasTests
         Return CType(f.BindingContext(Dialogos.Campo(Of DataSet)(f, "ds"), tabela), CurrencyManager)
     End Function
 
+    ''' <summary>Types into the first row's cell of the column, as the user does in the grid.</summary>
+    Private Shared Sub Digita(ByVal grade As DataGridView, ByVal coluna As String, ByVal texto As String)
+        grade.CurrentCell = grade.Rows(0).Cells(grade.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.DataPropertyName.ToLower() = coluna).Index)
+        grade.BeginEdit(True)
+        grade.EditingControl.Text = texto
+        grade.EndEdit()
+    End Sub
+
     Private Shared Sub Nova(ByVal lista As CurrencyManager, ByVal ParamArray valores() As Object)
         lista.AddNew()
         For i As Integer = 0 To valores.Length - 1 Step 2
@@ -292,11 +300,7 @@ Public Class TelasTests
             Erp("update sist_ruas set descricao = 'RUA DOS IPES' where codigo = 1")
             Dialogos.Campo(Of C1.Win.C1InputPanel.InputButton)(f, "BtRefreshRuas").PerformClick()
             Assert.Equal("RUA DOS IPES", CType(Linhas(f, "SIST_RUAS").Current, DataRowView)("descricao"))
-            Dim ruas As DataGridView = Dialogos.Campo(Of DataGridView)(f, "c1TDBGridRua")
-            ruas.CurrentCell = ruas.Rows(0).Cells(ruas.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.DataPropertyName.ToLower() = "descricao").Index)
-            ruas.BeginEdit(True)
-            ruas.EditingControl.Text = "rua das acacias"
-            ruas.EndEdit()
+            Digita(Dialogos.Campo(Of DataGridView)(f, "c1TDBGridRua"), "descricao", "rua das acacias")
             Assert.Equal("RUA DAS ACACIAS", CType(Linhas(f, "SIST_RUAS").Current, DataRowView)("descricao"))
             Dialogos.Campo(Of C1.Win.C1InputPanel.InputButton)(f, "BtImprimirRua").PerformClick()
             Assert.Single(Dialogos.Mensagens)
@@ -349,6 +353,47 @@ Public Class TelasTests
         CType(pagina.Parent, TabControl).SelectedTab = CType(pagina, TabPage)
     End Sub
 
+    ''' <summary>Adds a row with the tab's navigator, as its user does, and lets the screen give it its defaults.</summary>
+    Private Shared Function NovaPeloNavegador(ByVal f As Form, ByVal navegador As String, ByVal tabela As String) As DataRowView
+        Dialogos.Campo(Of ToolStripButton)(Dialogos.Campo(Of Object)(f, navegador), "novo").PerformClick()
+        Application.DoEvents()
+        Return CType(Linhas(f, tabela).Current, DataRowView)
+    End Function
+
+    <Fact>
+    Public Sub Tabelas_do_pcp_dao_os_padroes_as_linhas_novas_datam_a_inativacao_e_gravam_ao_fechar()
+        Erp("delete from enge_aplicacao; delete from enge_disposicao; delete from enge_material_tipo; delete from sist_campo_oculto; " &
+            "insert into sist_campo_oculto values (1559, 'c1PainelGradeMedidas')")
+        Dim f As Form = Abre("Tabelas do PCP")
+        Try
+            MostraGuia(Dialogos.Campo(Of Control)(f, "c1PainelMedidas"))
+            Assert.Equal({True, False}, {Dialogos.Campo(Of Control)(f, "c1PainelMedidas").Visible, Dialogos.Campo(Of Control)(f, "c1PainelGradeMedidas").Visible})
+
+            MostraGuia(Dialogos.Campo(Of Control)(f, "c1TDBGridEngeAplicacao"))
+            Dim aplicacao As DataRowView = NovaPeloNavegador(f, "NavEnge_aplicacao", "enge_aplicacao")
+            aplicacao("codigo") = 1
+            aplicacao("descricao") = "FACHADA"
+            MostraGuia(Dialogos.Campo(Of Control)(f, "c1TDBGridEngeDisposicao"))
+            Dim disposicao As DataRowView = NovaPeloNavegador(f, "NavEnge_disposicao", "enge_disposicao")
+            disposicao("codigo") = 2
+            disposicao("descricao") = "REFAZER"
+            MostraGuia(Dialogos.Campo(Of Control)(f, "c1TDBGridEngeMaterialTipo"))
+            Dim material As DataRowView = NovaPeloNavegador(f, "Nav_enge_material_tipo", "enge_material_tipo")
+            material("codigo") = 3
+            material("descricao") = "ACO 1020"
+            Linhas(f, "enge_material_tipo").EndCurrentEdit()
+            Digita(Dialogos.Campo(Of DataGridView)(f, "c1TDBGridEngeMaterialTipo"), "ativo", "Não")
+
+            Dialogos.Respostas.Enqueue("Yes")
+            f.Close()
+            Assert.Equal({"Deseja gravar antes de sair? ", "Cadastro salvo com sucesso"}, Dialogos.Mensagens)
+            Assert.Equal("FACHADA S|1 REFAZER 1|1 ACO 1020 N " & Date.Today.ToString("dd/MM/yyyy"), ErpValor("select (select descricao||' '||ativo from enge_aplicacao)||'|'||" &
+                "(select empresa||' '||descricao||' '||controle from enge_disposicao)||'|'||(select empresa||' '||descricao||' '||ativo||' '||to_char(data_inativo, 'dd/mm/yyyy') from enge_material_tipo) from dual"))
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
     <Fact>
     Public Sub Tabelas_do_produto_gravam_tipos_colecoes_numeradas_e_o_ean_do_grupo()
         Erp("delete from enge_produto_tipo_estoque; delete from enge_produto_tipo; delete from enge_linha; delete from enge_colecao; delete from admm_sub_grupo; delete from admm_grupo; " &
@@ -358,9 +403,12 @@ Public Class TelasTests
             Nova(Linhas(f, "enge_produto_tipo"), "codigo", "P", "descricao", "PRODUTO")
             Nova(Linhas(f, "enge_produto_tipo.TipoXEstoque"), "estoque", 1)
             MostraGuia(Dialogos.Campo(Of Control)(f, "c1TDBGridEngeColecao"))
-            Nova(Linhas(f, "enge_colecao"), "codigo", -1, "nome", "VERAO")
+            NovaPeloNavegador(f, "NavEnge_colecao", "enge_colecao")("nome") = "VERAO"
             MostraGuia(Dialogos.Campo(Of Control)(f, "c1TDBGridAdmmGrupoProduto"))
-            Nova(Linhas(f, "admm_grupo"), "empresa", 1, "codigo", 20, "nome", "FIXADORES")
+            Dim grupoNovo As DataRowView = NovaPeloNavegador(f, "NavAdmmGrupo", "admm_grupo")
+            grupoNovo("codigo") = 20
+            grupoNovo("nome") = "FIXADORES"
+            Linhas(f, "admm_grupo").EndCurrentEdit()
             Dim grupo As Control = Dialogos.Campo(Of Control)(f, "c1TDBGridAdmmGrupoProduto")
             Dialogos.Chama(f, "c1TDBGridAdmmGrupoProduto_ButtonClick", grupo, EventArgs.Empty)
             Assert.Equal("7890010000014", CType(Linhas(f, "admm_grupo").Current, DataRowView)("codigo_barra"))
@@ -369,8 +417,8 @@ Public Class TelasTests
             Dialogos.Respostas.Enqueue("Yes")
             Dialogos.Campo(Of C1.Win.C1InputPanel.InputButton)(f, "BtGravarGrupo").PerformClick()
             Assert.Equal("Cadastro salvo com sucesso", Dialogos.Mensagens.Last())
-            Assert.Equal("PRODUTO 1|4 INVERNO,5 VERAO|7890010000014", ErpValor("select (select t.descricao||' '||e.estoque from enge_produto_tipo t, enge_produto_tipo_estoque e where e.tipo = t.codigo)||'|'||" &
-                "(select string_agg(codigo||' '||nome, ',' order by codigo) from enge_colecao)||'|'||(select codigo_barra from admm_grupo) from dual"))
+            Assert.Equal("PRODUTO 1|4 INVERNO,5 VERAO|7890010000014 1 S", ErpValor("select (select t.descricao||' '||e.estoque from enge_produto_tipo t, enge_produto_tipo_estoque e where e.tipo = t.codigo)||'|'||" &
+                "(select string_agg(codigo||' '||nome, ',' order by codigo) from enge_colecao)||'|'||(select codigo_barra||' '||empresa||' '||ativo from admm_grupo) from dual"))
         Finally
             f.Close()
         End Try
