@@ -321,19 +321,7 @@ namespace C1.Win.C1TrueDBGrid
         {
             DataGridViewColumn v = Visual(c);
             if (v == null) return;
-            if (c.DropDown != null && !(v is DataGridViewComboBoxColumn))
-            {
-                var lista = new DataGridViewComboBoxColumn
-                {
-                    DataPropertyName = v.DataPropertyName, Name = v.Name, DataSource = ((CurrencyManager)new BindingContext()[c.DropDown.DataSource, c.DropDown.DataMember ?? ""]).List,
-                    ValueMember = c.DropDown.ValueMember, DisplayMember = c.DropDown.ValueTranslate ? c.DropDown.DisplayMember : c.DropDown.ValueMember,
-                    DisplayStyle = DataGridViewComboBoxDisplayStyle.Nothing, FlatStyle = FlatStyle.Flat
-                };
-                int indice = v.Index;
-                base.Columns.RemoveAt(indice);
-                base.Columns.Insert(indice, lista);
-                v = lista;
-            }
+            if (v.GetType() == typeof(DataGridViewTextBoxColumn) && !(v.CellTemplate is Celula)) v.CellTemplate = new Celula();
             v.HeaderText = c.Caption;
             v.Visible = c.Exibicao.Visible;
             v.ReadOnly = c.Exibicao.Locked;
@@ -361,7 +349,12 @@ namespace C1.Win.C1TrueDBGrid
             if (estilo.Font != null) e.CellStyle.Font = estilo.Font;
             if (c.Exibicao.HeadingStyle.HorizontalAlignment != AlignHorzEnum.General)
                 base.Columns[e.ColumnIndex].HeaderCell.Style.Alignment = Alinhamento(c.Exibicao.HeadingStyle.HorizontalAlignment);
-            if (c.ValueItems.Translate)
+            if (c.DropDown != null && c.DropDown.ValueTranslate)
+            {
+                int linha = LinhaDaLista(c.DropDown, e.Value, false);
+                if (linha >= 0) { e.Value = Convert.ToString(Celula(c.DropDown, linha, c.DropDown.DisplayMember)); e.FormattingApplied = true; }
+            }
+            else if (c.ValueItems.Translate)
             {
                 ValueItem item = c.ValueItems.Procura(e.Value, false);
                 if (item != null) { e.Value = Convert.ToString(item.DisplayValue); e.FormattingApplied = true; }
@@ -371,14 +364,49 @@ namespace C1.Win.C1TrueDBGrid
 
         protected virtual void Estiliza(DataGridViewCellFormattingEventArgs e, C1DataColumn c) { }
 
-        /// <summary>Mono writes the edited text into the cell without CellParsing: a translated column's shown text goes back to its value.</summary>
-        protected void Traduz(int linha, int coluna)
+        /// <summary>
+        /// The value for the text typed into a column that shows other text: a dropdown's shown column
+        /// (its row's value) or a value item's shown text. Null when the text already is a value.
+        /// Mono parses the edited text without CellParsing, so the grid's cells (Celula) ask for it.
+        /// </summary>
+        internal string Valor(int coluna, object texto)
         {
             C1DataColumn c = DaCelula(coluna);
-            if (c == null || !c.ValueItems.Translate || linha < 0) return;
-            DataGridViewCell celula = Rows[linha].Cells[coluna];
-            ValueItem item = c.ValueItems.Procura(celula.Value, false) == null ? c.ValueItems.Procura(celula.Value, true) : null;
-            if (item != null) celula.Value = item.Value;
+            if (c == null) return null;
+            if (c.DropDown != null)
+            {
+                if (LinhaDaLista(c.DropDown, texto, false) >= 0) return null;
+                int i = LinhaDaLista(c.DropDown, texto, true);
+                return i < 0 ? null : Convert.ToString(Celula(c.DropDown, i, c.DropDown.ValueMember));
+            }
+            if (!c.ValueItems.Translate || c.ValueItems.Procura(texto, false) != null) return null;
+            ValueItem item = c.ValueItems.Procura(texto, true);
+            return item == null ? null : Convert.ToString(item.Value);
+        }
+
+        /// <summary>The row of a dropdown's list whose value, or shown text, is the one given.</summary>
+        static int LinhaDaLista(C1TrueDBDropdown lista, object valor, bool peloTexto)
+        {
+            IList linhas = lista.Lista();
+            for (int i = 0; i < linhas.Count; i++)
+                if (Convert.ToString(Celula(lista, i, peloTexto ? lista.DisplayMember : lista.ValueMember)) == Convert.ToString(valor)) return i;
+            return -1;
+        }
+
+        static object Celula(C1TrueDBDropdown lista, int linha, string campo)
+        {
+            IList linhas = lista.Lista();
+            PropertyDescriptor p = Propriedades(linhas).Find(campo, true);
+            return p == null ? null : p.GetValue(linhas[linha]);
+        }
+
+        /// <summary>A dropdown follows the value of its column's current cell, as when the user picks it there.</summary>
+        protected void Posiciona(int linha, int coluna)
+        {
+            C1DataColumn c = DaCelula(coluna);
+            if (c == null || c.DropDown == null || linha < 0) return;
+            int i = LinhaDaLista(c.DropDown, Rows[linha].Cells[coluna].Value, false);
+            if (i >= 0) c.DropDown.Row = i;
         }
 
         void Interpreta(object sender, DataGridViewCellParsingEventArgs e)
@@ -448,6 +476,17 @@ namespace C1.Win.C1TrueDBGrid
 
     }
 
+    /// <summary>A grid cell whose typed text is first turned into the value that text shows (GradeBase.Valor).</summary>
+    class Celula : DataGridViewTextBoxCell
+    {
+        public override object ParseFormattedValue(object formattedValue, DataGridViewCellStyle cellStyle, TypeConverter formattedValueTypeConverter, TypeConverter valueTypeConverter)
+        {
+            var grade = DataGridView as GradeBase;
+            string valor = grade == null ? null : grade.Valor(ColumnIndex, formattedValue);
+            return base.ParseFormattedValue(valor ?? formattedValue, cellStyle, formattedValueTypeConverter, valueTypeConverter);
+        }
+    }
+
     public class C1TrueDBGrid : GradeBase
     {
         public C1TrueDBGrid()
@@ -466,6 +505,8 @@ namespace C1.Win.C1TrueDBGrid
             };
             CellValidating += (s, e) =>
             {
+                string valor = IsCurrentCellInEditMode ? Valor(e.ColumnIndex, e.FormattedValue) : null;
+                if (valor != null) EditingControl.Text = valor;
                 if (!IsCurrentCellDirty || BeforeColUpdate == null) return;
                 var a = new BeforeColUpdateEventArgs(IndiceDe(e.ColumnIndex), Coluna(e.ColumnIndex), Rows[e.RowIndex].Cells[e.ColumnIndex].Value);
                 BeforeColUpdate(this, a);
@@ -473,7 +514,7 @@ namespace C1.Win.C1TrueDBGrid
             };
             CellEndEdit += (s, e) =>
             {
-                Traduz(e.RowIndex, e.ColumnIndex);
+                Posiciona(e.RowIndex, e.ColumnIndex);
                 var a = new ColEventArgs(IndiceDe(e.ColumnIndex), Coluna(e.ColumnIndex));
                 if (AfterColUpdate != null) AfterColUpdate(this, a);
                 if (AfterColEdit != null) AfterColEdit(this, a);

@@ -315,22 +315,52 @@ Public Class TelasTests
     End Sub
 
     <Fact>
-    Public Sub Estados_gravam_com_os_cfop_de_cada_estado()
-        Erp("delete from sist_estado_cfop; delete from sist_estado")
+    Public Sub Cidades_tomam_o_estado_e_a_regiao_das_listas_e_enter_passa_ao_campo_seguinte()
+        Erp("delete from sist_cidade; delete from sist_estado_cfop; delete from sist_estado; delete from coml_regiao; " &
+            "insert into sist_estado (codigo, descricao, sigla) values (33, 'RIO DE JANEIRO', 'RJ'), (35, 'SAO PAULO', 'SP'); " &
+            "insert into coml_regiao values ('NE', 'NORDESTE'), ('SE', 'SUDESTE'); insert into sist_cidade (codigo, descricao) values (100, 'CAMPINAS'), (101, 'LIMEIRA')")
         Dim f As Form = Abre("Ruas, Bairros, Cidades, Regiões, UF e paises")
         Try
-            Nova(Linhas(f, "SIST_ESTADO"), "codigo", 35, "descricao", "SAO PAULO", "sigla", "SP")
-            Nova(Linhas(f, "SIST_ESTADO.EstadoCFOP"), "empresa", 1, "filial", 1, "cfop", 5102, "tipo_saida", "VENDA")
-            Dialogos.Campo(Of C1.Win.C1InputPanel.InputButton)(f, "BtGravarEstados").PerformClick()
-            Assert.Equal({"Tabela de estado gravada com sucesso"}, Dialogos.Mensagens)
-            Assert.Equal("SP 35 5102 VENDA", ErpValor("select e.sigla||' '||c.estado||' '||c.cfop||' '||c.tipo_saida from sist_estado e, sist_estado_cfop c where c.estado = e.codigo"))
+            Dim cidades As DataGridView = Dialogos.Campo(Of DataGridView)(f, "c1TDBGridCidade")
+            MostraGuia(cidades)
+            Digita(cidades, "estado", "SAO PAULO")
+            Digita(cidades, "regiao", "SUDESTE")
+            cidades.CurrentCell = cidades.Rows(1).Cells(cidades.CurrentCell.ColumnIndex)
+            ' Enter moves on, as Tab does.
+            Dim antes As Control = f.ActiveControl
+            Dialogos.Chama(f, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+            Assert.NotSame(antes, f.ActiveControl)
+            Dialogos.Campo(Of C1.Win.C1InputPanel.InputButton)(f, "BtGravarCidade").PerformClick()
+            Assert.Equal("CAMPINAS 35 SE", ErpValor("select descricao||' '||estado||' '||regiao from sist_cidade where codigo = 100"))
         Finally
             f.Close()
         End Try
     End Sub
 
     <Fact>
-    Public Sub Tabelas_do_financeiro_gravam_todas_depois_da_pergunta()
+    Public Sub Estados_gravam_com_os_cfop_escolhidos_na_lista()
+        Erp("delete from sist_cidade; delete from sist_estado_cfop; delete from sist_estado; delete from fisc_nat_operacao; " &
+            "insert into fisc_nat_operacao values (1, 5102, 1, 'VENDA', 'VENDA DE MERCADORIA'), (1, 5405, 2, 'ST', 'VENDA COM ST'); " &
+            "insert into sist_estado (codigo, descricao, sigla) values (35, 'SAO PAULO', 'SP')")
+        Dim f As Form = Abre("Ruas, Bairros, Cidades, Regiões, UF e paises")
+        Try
+            Nova(Linhas(f, "SIST_ESTADO"), "codigo", 33, "descricao", "RIO DE JANEIRO", "sigla", "RJ")
+            Linhas(f, "SIST_ESTADO").Position = 0
+            Dim cfops As DataGridView = Dialogos.Campo(Of DataGridView)(f, "c1TDBGridEstadoCFOP")
+            MostraGuia(cfops)
+            Linhas(f, "SIST_ESTADO.EstadoCFOP").AddNew()
+            Digita(cfops, "cfop", "VENDA DE MERCADORIA")
+            Linhas(f, "SIST_ESTADO.EstadoCFOP").EndCurrentEdit()
+            Dialogos.Campo(Of C1.Win.C1InputPanel.InputButton)(f, "BtGravarEstados").PerformClick()
+            Assert.Equal({"Tabela de estado gravada com sucesso"}, Dialogos.Mensagens)
+            Assert.Equal("RJ|SP 35 5102 1 VENDA 1 1", ErpValor("select (select string_agg(sigla, '|' order by sigla) from sist_estado)||' '||c.estado||' '||c.cfop||' '||c.cfop_seq||' '||c.tipo_saida||' '||c.empresa||' '||c.filial from sist_estado_cfop c"))
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Tabelas_do_financeiro_gravam_atualizam_e_imprimem_todas()
         Erp("delete from crec_cobranca; delete from crec_alinea")
         Dim f As Form = Abre("Cadastro de tabelas básicas do financeiro")
         Try
@@ -340,6 +370,11 @@ Public Class TelasTests
             Dialogos.Campo(Of C1.Win.C1InputPanel.InputButton)(f, "btGravarTipoCobranca").PerformClick()
             Assert.Equal({"Deseja gravar?", "Gravado com sucesso"}, Dialogos.Mensagens)
             Assert.Equal("CARTEIRA N|SEM FUNDOS S", ErpValor("select (select nome||' '||titulo_descontado from crec_cobranca)||'|'||(select nome||' '||cheque_devolvido from crec_alinea) from dual"))
+            Erp("update crec_alinea set nome = 'CONTA ENCERRADA'")
+            Dialogos.Campo(Of C1.Win.C1InputPanel.InputButton)(f, "BtAtualizaLocalEstoque").PerformClick()
+            Assert.Equal("CONTA ENCERRADA", CType(Linhas(f, "crec_alinea").Current, DataRowView)("nome"))
+            Dialogos.Campo(Of C1.Win.C1InputPanel.InputButton)(f, "BtImprimirCrecAlineas").PerformClick()
+            Assert.Contains("[Cadastro de tabelas básicas do financeiro]", Dialogos.Mensagens)
         Finally
             f.Close()
         End Try
@@ -361,13 +396,17 @@ Public Class TelasTests
     End Function
 
     <Fact>
-    Public Sub Tabelas_do_pcp_dao_os_padroes_as_linhas_novas_datam_a_inativacao_e_gravam_ao_fechar()
-        Erp("delete from enge_aplicacao; delete from enge_disposicao; delete from enge_material_tipo; delete from sist_campo_oculto; " &
+    Public Sub Tabelas_do_pcp_recarregam_dao_os_padroes_as_linhas_novas_datam_a_inativacao_e_gravam_ao_fechar()
+        Erp("delete from enge_aplicacao; delete from enge_disposicao; delete from enge_material_tipo; delete from enge_medidas; delete from sist_campo_oculto; " &
             "insert into sist_campo_oculto values (1559, 'c1PainelGradeMedidas')")
         Dim f As Form = Abre("Tabelas do PCP")
         Try
             MostraGuia(Dialogos.Campo(Of Control)(f, "c1PainelMedidas"))
             Assert.Equal({True, False}, {Dialogos.Campo(Of Control)(f, "c1PainelMedidas").Visible, Dialogos.Campo(Of Control)(f, "c1PainelGradeMedidas").Visible})
+
+            Erp("insert into enge_medidas values (9, 'MILIMETRO')")
+            Dialogos.Campo(Of C1.Win.C1InputPanel.InputButton)(f, "BtRefreshAplicacao").PerformClick()
+            Assert.Equal("MILIMETRO", CType(Linhas(f, "enge_medidas").Current, DataRowView)("descricao"))
 
             MostraGuia(Dialogos.Campo(Of Control)(f, "c1TDBGridEngeAplicacao"))
             Dim aplicacao As DataRowView = NovaPeloNavegador(f, "NavEnge_aplicacao", "enge_aplicacao")
@@ -394,8 +433,59 @@ Public Class TelasTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' The two report buttons start the reports runtime (stubs/Reports) as c:\Belvebex\oracle\bin\rwrun60.exe:
+    ''' Mono finds it at /Belvebex/oracle/bin and runs the name as written from the working folder, with
+    ''' its libraries; the session's objects folder H:\Belvebex\Objetos\ is /Belvebex/Objetos. The runtime
+    ''' keeps each report in REPORTS60_TMP while it shows it.
+    ''' </summary>
     <Fact>
-    Public Sub Tabelas_do_produto_gravam_tipos_colecoes_numeradas_e_o_ean_do_grupo()
+    Public Sub Relatorios_de_colecoes_e_grupos_saem_pelo_runtime_de_relatorios()
+        Erp("delete from enge_linha; delete from enge_colecao; delete from admm_sub_grupo; delete from admm_grupo; " &
+            "insert into enge_colecao values (4, 'INVERNO'); insert into enge_linha values (4, 'L1', 'LISA'); " &
+            "insert into admm_grupo (empresa, codigo, nome, codigo_barra) values (1, 20, 'FIXADORES', '7890010000014'), (2, 21, 'DE OUTRA EMPRESA', null); " &
+            "insert into admm_sub_grupo (empresa, grupo, sub_grupo, nome) values (1, 20, 'A', 'PARAFUSOS')")
+        Dim bin As String = AppDomain.CurrentDomain.BaseDirectory
+        Dim pasta As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(pasta)
+        Directory.CreateDirectory("/Belvebex/oracle/bin")
+        Directory.CreateDirectory("/Belvebex/Objetos")
+        File.Copy(Path.Combine(bin, "rwrun60.exe"), "/Belvebex/oracle/bin/rwrun60.exe", True)
+        File.Copy(Path.Combine(bin, "rwrun60.exe"), Path.Combine(pasta, "c:\Belvebex\oracle\bin\rwrun60.exe"))
+        For Each arquivo As String In Directory.GetFiles(bin, "*.dll").Concat({Path.Combine(bin, "OracleClient.xml")})
+            File.Copy(arquivo, Path.Combine(pasta, Path.GetFileName(arquivo)), True)
+        Next
+        For Each modulo As String In Directory.GetFiles(Path.Combine(bin, "Objetos"))
+            File.Copy(modulo, Path.Combine("/Belvebex/Objetos", Path.GetFileName(modulo)), True)
+        Next
+        Environment.SetEnvironmentVariable("REPORTS60_TMP", pasta)
+        Dim antes As String = Environment.CurrentDirectory
+        Environment.CurrentDirectory = pasta
+        Dim relatorio = Function(nome As String) As String()
+                            Dim arquivo As String = Path.Combine(pasta, nome & ".txt")
+                            Dim limite As Date = Date.Now.AddSeconds(60)
+                            Do Until File.Exists(arquivo) OrElse Date.Now > limite
+                                Threading.Thread.Sleep(200)
+                            Loop
+                            Threading.Thread.Sleep(200)
+                            Return File.ReadAllLines(arquivo)
+                        End Function
+        Dim f As Form = Abre("Tabelas do Produto")
+        Try
+            Dialogos.Campo(Of C1.Win.C1InputPanel.InputButton)(f, "BtImprimirColecao").PerformClick()
+            Dialogos.Campo(Of C1.Win.C1InputPanel.InputButton)(f, "BtImprimirGrupoSubGrupo").PerformClick()
+            Assert.Equal({"Coleções e suas linhas", f.Text, "", "Coleção" & vbTab & "Nome da coleção" & vbTab & "Linha" & vbTab & "Descrição da linha",
+                          "4" & vbTab & "INVERNO" & vbTab & "L1" & vbTab & "LISA"}, relatorio("rel0182"))
+            Assert.Equal("20" & vbTab & "FIXADORES" & vbTab & "7890010000014" & vbTab & "A" & vbTab & "PARAFUSOS", relatorio("rel0121").Skip(4).Single())
+        Finally
+            f.Close()
+            Environment.CurrentDirectory = antes
+            Process.Start("pkill", "-f rwrun60").WaitForExit()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Tabelas_do_produto_gravam_tipos_colecoes_numeradas_e_o_ean_do_grupo_e_imprimem()
         Erp("delete from enge_produto_tipo_estoque; delete from enge_produto_tipo; delete from enge_linha; delete from enge_colecao; delete from admm_sub_grupo; delete from admm_grupo; " &
             "delete from esto_tipo; insert into esto_tipo values (1, 'LOJA'); insert into enge_colecao values (4, 'INVERNO')")
         Dim f As Form = Abre("Tabelas do Produto")
@@ -417,6 +507,8 @@ Public Class TelasTests
             Dialogos.Respostas.Enqueue("Yes")
             Dialogos.Campo(Of C1.Win.C1InputPanel.InputButton)(f, "BtGravarGrupo").PerformClick()
             Assert.Equal("Cadastro salvo com sucesso", Dialogos.Mensagens.Last())
+            Dialogos.Campo(Of C1.Win.C1InputPanel.InputButton)(f, "BtImprimirTipoProduto").PerformClick()
+            Assert.Contains("[" & f.Text & "]", Dialogos.Mensagens)
             Assert.Equal("PRODUTO 1|4 INVERNO,5 VERAO|7890010000014 1 S", ErpValor("select (select t.descricao||' '||e.estoque from enge_produto_tipo t, enge_produto_tipo_estoque e where e.tipo = t.codigo)||'|'||" &
                 "(select string_agg(codigo||' '||nome, ',' order by codigo) from enge_colecao)||'|'||(select codigo_barra||' '||empresa||' '||ativo from admm_grupo) from dual"))
         Finally
