@@ -290,13 +290,16 @@ Public Class TelasTests
     End Sub
 
     <Fact>
-    Public Sub Enderecos_gravam_atualizam_e_imprimem_ruas_e_numeram_cidades_novas()
+    Public Sub Enderecos_gravam_apagam_atualizam_e_imprimem_ruas_e_numeram_cidades_novas()
         Erp("delete from sist_ruas; delete from sist_cidade; insert into sist_cidade (codigo, descricao) values (100, 'CAMPINAS')")
         Dim f As Form = Abre("Ruas, Bairros, Cidades, Regiões, UF e paises")
         Try
             Nova(Linhas(f, "SIST_RUAS"), "codigo", 1, "descricao", "RUA DAS FLORES")
+            Nova(Linhas(f, "SIST_RUAS"), "codigo", 2, "descricao", "RUA ERRADA")
             Dialogos.Campo(Of C1.Win.C1InputPanel.InputButton)(f, "BtGravarRuas").PerformClick()
-            Assert.Equal("RUA DAS FLORES", ErpValor("select descricao from sist_ruas where codigo = 1"))
+            Linhas(f, "SIST_RUAS").RemoveAt(1)
+            Dialogos.Campo(Of C1.Win.C1InputPanel.InputButton)(f, "BtGravarRuas").PerformClick()
+            Assert.Equal("1 RUA DAS FLORES", ErpValor("select string_agg(codigo||' '||descricao, ',') from sist_ruas"))
             Erp("update sist_ruas set descricao = 'RUA DOS IPES' where codigo = 1")
             Dialogos.Campo(Of C1.Win.C1InputPanel.InputButton)(f, "BtRefreshRuas").PerformClick()
             Assert.Equal("RUA DOS IPES", CType(Linhas(f, "SIST_RUAS").Current, DataRowView)("descricao"))
@@ -315,7 +318,7 @@ Public Class TelasTests
     End Sub
 
     <Fact>
-    Public Sub Cidades_tomam_o_estado_e_a_regiao_das_listas_e_enter_passa_ao_campo_seguinte()
+    Public Sub Cidades_tomam_o_estado_e_a_regiao_das_listas_imprimem_e_enter_passa_ao_campo_seguinte()
         Erp("delete from sist_cidade; delete from sist_estado_cfop; delete from sist_estado; delete from coml_regiao; " &
             "insert into sist_estado (codigo, descricao, sigla) values (33, 'RIO DE JANEIRO', 'RJ'), (35, 'SAO PAULO', 'SP'); " &
             "insert into coml_regiao values ('NE', 'NORDESTE'), ('SE', 'SUDESTE'); insert into sist_cidade (codigo, descricao) values (100, 'CAMPINAS'), (101, 'LIMEIRA')")
@@ -332,6 +335,9 @@ Public Class TelasTests
             Assert.NotSame(antes, f.ActiveControl)
             Dialogos.Campo(Of C1.Win.C1InputPanel.InputButton)(f, "BtGravarCidade").PerformClick()
             Assert.Equal("CAMPINAS 35 SE", ErpValor("select descricao||' '||estado||' '||regiao from sist_cidade where codigo = 100"))
+            Dialogos.Campo(Of C1.Win.C1InputPanel.InputButton)(f, "BtImprimirCidade").PerformClick()
+            Assert.Contains("[" & f.Text & "]", Dialogos.Mensagens)
+            Assert.True(Dialogos.Campo(Of DataGridView)(f, "c1TDBGridCidade").Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.DataPropertyName.ToLower() = "pib").Visible)
         Finally
             f.Close()
         End Try
@@ -485,7 +491,7 @@ Public Class TelasTests
     End Sub
 
     <Fact>
-    Public Sub Tabelas_do_produto_gravam_tipos_colecoes_numeradas_e_o_ean_do_grupo_e_imprimem()
+    Public Sub Tabelas_do_produto_gravam_tipos_colecoes_numeradas_e_o_ean_do_grupo_imprimem_recarregam_e_gravam_ao_fechar()
         Erp("delete from enge_produto_tipo_estoque; delete from enge_produto_tipo; delete from enge_linha; delete from enge_colecao; delete from admm_sub_grupo; delete from admm_grupo; " &
             "delete from esto_tipo; insert into esto_tipo values (1, 'LOJA'); insert into enge_colecao values (4, 'INVERNO')")
         Dim f As Form = Abre("Tabelas do Produto")
@@ -511,6 +517,16 @@ Public Class TelasTests
             Assert.Contains("[" & f.Text & "]", Dialogos.Mensagens)
             Assert.Equal("PRODUTO 1|4 INVERNO,5 VERAO|7890010000014 1 S", ErpValor("select (select t.descricao||' '||e.estoque from enge_produto_tipo t, enge_produto_tipo_estoque e where e.tipo = t.codigo)||'|'||" &
                 "(select string_agg(codigo||' '||nome, ',' order by codigo) from enge_colecao)||'|'||(select codigo_barra||' '||empresa||' '||ativo from admm_grupo) from dual"))
+
+            Erp("update enge_colecao set nome = 'OUTONO' where codigo = 4")
+            Dialogos.Campo(Of C1.Win.C1InputPanel.InputButton)(f, "BtRefreshColecao").PerformClick()
+            Assert.Equal("OUTONO", CType(Linhas(f, "enge_colecao").List(0), DataRowView)("nome"))
+            NovaPeloNavegador(f, "NavEnge_colecao", "enge_colecao")("nome") = "PRIMAVERA"
+            Dialogos.Mensagens.Clear()
+            Dialogos.Respostas.Enqueue("Yes")
+            f.Close()
+            Assert.Equal({"Deseja gravar antes de sair? ", "Cadastro salvo com sucesso"}, Dialogos.Mensagens)
+            Assert.Equal("6 PRIMAVERA", ErpValor("select codigo||' '||nome from enge_colecao where codigo = 6"))
         Finally
             f.Close()
         End Try
