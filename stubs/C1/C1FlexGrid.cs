@@ -435,9 +435,9 @@ namespace C1.Win.C1FlexGrid
                     y += alturaLinha;
                 };
                 float limite = e.MarginBounds.Bottom - fonteRod.GetHeight(e.Graphics);
-                int porPagina = 0;
-                for (float yy = y + alturaLinha; yy + alturaLinha < limite; yy += alturaLinha) porPagina++;
-                int paginas = Math.Max(1, (texto.Count - 1 + Math.Max(1, porPagina) - 1) / Math.Max(1, porPagina));
+                int porPagina = 1;
+                for (float yy = y + 2 * alturaLinha; yy + alturaLinha < limite; yy += alturaLinha) porPagina++;
+                int paginas = Math.Max(1, (texto.Count - 2 + porPagina) / porPagina);
                 pagina++;
                 desenha(texto[0]);
                 while (proxima < texto.Count && y + alturaLinha < limite) desenha(texto[proxima++]);

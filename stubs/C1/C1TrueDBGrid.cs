@@ -230,7 +230,6 @@ namespace C1.Win.C1TrueDBGrid
             Images = new List<Image>();
             ColumnAdded += (s, e) => { C1DataColumn c = Procura(e.Column.DataPropertyName); if (c != null) BeginInvokeAplica(c); };
             CellFormatting += Formata;
-            CellParsing += Interpreta;
             DataError += (s, e) => { e.ThrowException = false; };
         }
 
@@ -352,7 +351,7 @@ namespace C1.Win.C1TrueDBGrid
             if (c.DropDown != null && c.DropDown.ValueTranslate)
             {
                 int linha = LinhaDaLista(c.DropDown, e.Value, false);
-                if (linha >= 0) { e.Value = Convert.ToString(Celula(c.DropDown, linha, c.DropDown.DisplayMember)); e.FormattingApplied = true; }
+                if (linha >= 0) { e.Value = Convert.ToString(c.DropDown[linha, c.DropDown.DisplayMember]); e.FormattingApplied = true; }
             }
             else if (c.ValueItems.Translate)
             {
@@ -377,7 +376,7 @@ namespace C1.Win.C1TrueDBGrid
             {
                 if (LinhaDaLista(c.DropDown, texto, false) >= 0) return null;
                 int i = LinhaDaLista(c.DropDown, texto, true);
-                return i < 0 ? null : Convert.ToString(Celula(c.DropDown, i, c.DropDown.ValueMember));
+                return i < 0 ? null : Convert.ToString(c.DropDown[i, c.DropDown.ValueMember]);
             }
             if (!c.ValueItems.Translate || c.ValueItems.Procura(texto, false) != null) return null;
             ValueItem item = c.ValueItems.Procura(texto, true);
@@ -388,16 +387,10 @@ namespace C1.Win.C1TrueDBGrid
         static int LinhaDaLista(C1TrueDBDropdown lista, object valor, bool peloTexto)
         {
             IList linhas = lista.Lista();
-            for (int i = 0; i < linhas.Count; i++)
-                if (Convert.ToString(Celula(lista, i, peloTexto ? lista.DisplayMember : lista.ValueMember)) == Convert.ToString(valor)) return i;
+            PropertyDescriptor p = linhas.Count == 0 ? null : Propriedades(linhas).Find(peloTexto ? lista.DisplayMember : lista.ValueMember, true);
+            for (int i = 0; p != null && i < linhas.Count; i++)
+                if (Convert.ToString(p.GetValue(linhas[i])) == Convert.ToString(valor)) return i;
             return -1;
-        }
-
-        static object Celula(C1TrueDBDropdown lista, int linha, string campo)
-        {
-            IList linhas = lista.Lista();
-            PropertyDescriptor p = Propriedades(linhas).Find(campo, true);
-            return p == null ? null : p.GetValue(linhas[linha]);
         }
 
         /// <summary>A dropdown follows the value of its column's current cell, as when the user picks it there.</summary>
@@ -407,14 +400,6 @@ namespace C1.Win.C1TrueDBGrid
             if (c == null || c.DropDown == null || linha < 0) return;
             int i = LinhaDaLista(c.DropDown, Rows[linha].Cells[coluna].Value, false);
             if (i >= 0) c.DropDown.Row = i;
-        }
-
-        void Interpreta(object sender, DataGridViewCellParsingEventArgs e)
-        {
-            C1DataColumn c = DaCelula(e.ColumnIndex);
-            if (c == null || !c.ValueItems.Translate) return;
-            ValueItem item = c.ValueItems.Procura(e.Value, true);
-            if (item != null) { e.Value = item.Value; e.ParsingApplied = true; }
         }
 
         internal CurrencyManager Gerente()
@@ -505,8 +490,6 @@ namespace C1.Win.C1TrueDBGrid
             };
             CellValidating += (s, e) =>
             {
-                string valor = IsCurrentCellInEditMode ? Valor(e.ColumnIndex, e.FormattedValue) : null;
-                if (valor != null) EditingControl.Text = valor;
                 if (!IsCurrentCellDirty || BeforeColUpdate == null) return;
                 var a = new BeforeColUpdateEventArgs(IndiceDe(e.ColumnIndex), Coluna(e.ColumnIndex), Rows[e.RowIndex].Cells[e.ColumnIndex].Value);
                 BeforeColUpdate(this, a);

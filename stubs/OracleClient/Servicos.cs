@@ -1,6 +1,7 @@
 // Stand-in for Oracle's name resolution (tnsnames.ora): a TNS alias, or the SERVICE_NAME of a
 // (DESCRIPTION=...) descriptor, is looked up in OracleClient.xml in the given folder and gives the
-// host, port and PostgreSQL database that serve it. Shared by the client and the exp/imp stand-ins.
+// host, port and PostgreSQL database that serve it; an Oracle tool's login gives the client's connection
+// string. Shared by the client and the exp/imp, SQL*Plus and Reports stand-ins.
 using System.Data;
 using System.IO;
 using System.Text.RegularExpressions;
@@ -29,6 +30,14 @@ namespace System.Data.OracleClient
                     if (string.Equals(r["Nome"].ToString(), nome, StringComparison.OrdinalIgnoreCase))
                         return new[] { r["Host"].ToString(), r["Porta"].ToString(), r["Banco"].ToString() };
             return new[] { host, porta, nome.ToLower() };
+        }
+
+        /// <summary>The client's connection string for an Oracle tool's login "user/password[@alias]".</summary>
+        public static string Conexao(string login)
+        {
+            int barra = login.IndexOf('/'), arroba = login.LastIndexOf('@');
+            return "Data Source=" + (arroba > barra ? login.Substring(arroba + 1) : "") + ";User ID=" + login.Substring(0, Math.Max(0, barra))
+                + ";Password=" + (arroba > barra ? login.Substring(barra + 1, arroba - barra - 1) : login.Substring(barra + 1));
         }
     }
 }

@@ -49,11 +49,9 @@ namespace Reports
             string programa;
             if (parametros.TryGetValue("p_titulo_programa", out programa)) relatorio.Add(programa);
             relatorio.Add("");
-            int barra = login.IndexOf('/'), arroba = login.LastIndexOf('@');
             try
             {
-                using (var cn = new OracleConnection("Data Source=" + (arroba > barra ? login.Substring(arroba + 1) : "") + ";User ID=" + login.Substring(0, Math.Max(0, barra))
-                    + ";Password=" + (arroba > barra ? login.Substring(barra + 1, arroba - barra - 1) : login.Substring(barra + 1))))
+                using (var cn = new OracleConnection(Servicos.Conexao(login)))
                 using (var cmd = new OracleCommand(sql, cn))
                 {
                     foreach (Match m in Regex.Matches(sql, @":(\w+)"))

@@ -23,11 +23,7 @@ namespace SqlPlus
                 else if (!a.StartsWith("-")) login = a;
             }
             if (login == null || login.IndexOf('/') < 0) { Console.Error.WriteLine("SP2-0306: Invalid option."); return 1; }
-            int barra = login.IndexOf('/'), arroba = login.LastIndexOf('@');
-            string usuario = login.Substring(0, barra);
-            string senha = arroba > barra ? login.Substring(barra + 1, arroba - barra - 1) : login.Substring(barra + 1);
-            string banco = arroba > barra ? login.Substring(arroba + 1) : "";
-            using (var cn = new OracleConnection("Data Source=" + banco + ";User ID=" + usuario + ";Password=" + senha))
+            using (var cn = new OracleConnection(Servicos.Conexao(login)))
             {
                 try { cn.Open(); }
                 catch (Exception e) { Console.Error.WriteLine(e.Message); return 1; }

@@ -122,16 +122,9 @@ Public Class TelasTests
             Assert.Equal({100.0, 50.0, 30.0, 20.0, 50.0}, pontos.Select(Function(p) p.Value).ToArray())
             grafico.Close()
 
-            Dim pasta As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))
-            Directory.CreateDirectory(pasta)
-            Dialogos.Campo(Of SaveFileDialog)(f, "DialogoBox").InitialDirectory = pasta
-            Dialogos.Respostas.Enqueue("Save")
-            Dialogos.Campo(Of Button)(f, "BtExportarExcel_1").PerformClick()
-            Using arquivo As FileStream = File.OpenRead(Path.Combine(pasta, "rel0952.xls"))
-                Dim folha = New NPOI.HSSF.UserModel.HSSFWorkbook(arquivo).GetSheetAt(0)
-                Assert.Equal(9, folha.LastRowNum + 1)
-                Assert.Equal("T6", folha.GetRow(8).Cells.Select(Function(c) c.ToString()).First(Function(t) t.StartsWith("T")))
-            End Using
+            Dim folha = Exporta(f, "BtExportarExcel_1", "rel0952.xls")
+            Assert.Equal(9, folha.LastRowNum + 1)
+            Assert.Equal("T6", folha.GetRow(8).Cells.Select(Function(c) c.ToString()).First(Function(t) t.StartsWith("T")))
         Finally
             f.Close()
         End Try
