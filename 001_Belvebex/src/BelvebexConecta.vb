@@ -71,6 +71,7 @@ Public Class BelvebexConecta
     End Sub
 
     Private Sub BelvebexConecta_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
+        Classe.VariaveisAmbiente()
         Dim sessoes As New DataSet()
         sessoes.ReadXml(Classe.VerificaArquivoDBA())
         cbSessao.DisplayMember = "NOME"

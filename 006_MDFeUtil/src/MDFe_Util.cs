@@ -411,7 +411,9 @@ namespace MDFe_Util
             int contados = 0;
             try
             {
+                // Warnings count too: an element the schema doesn't declare (another namespace) is not valid.
                 var ajustes = new XmlReaderSettings { ValidationType = ValidationType.Schema };
+                ajustes.ValidationFlags |= XmlSchemaValidationFlags.ReportValidationWarnings;
                 ajustes.Schemas.Add(null, XSD);
                 ajustes.ValidationEventHandler += (s, e) => { contados++; erros.AppendLine(e.Message); };
                 using (XmlReader r = XmlReader.Create(new StringReader(XML), ajustes)) while (r.Read()) { }
@@ -420,6 +422,11 @@ namespace MDFe_Util
             {
                 msgResultado = "XML inválido: " + e.Message;
                 return 1;
+            }
+            catch (XmlSchemaException e)
+            {
+                msgResultado = "Schema inválido: " + e.Message;
+                return 2;
             }
             qtdeErros = contados;
             erroXML = erros.ToString().TrimEnd();

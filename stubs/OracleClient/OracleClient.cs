@@ -79,6 +79,10 @@ namespace System.Data.OracleClient
             conexao = new NpgsqlConnection(b.ConnectionString);
             try { conexao.Open(); }
             catch (Exception e) { conexao = null; throw new OracleException("ORA-12541: " + e.Message, e); }
+            // NLS_LANG's language names the months and days of to_char.
+            string idioma = Environment.GetEnvironmentVariable("NLS_LANG") ?? "";
+            if (idioma.StartsWith("BRAZILIAN PORTUGUESE", StringComparison.OrdinalIgnoreCase))
+                using (var c = new NpgsqlCommand("set lc_time = 'pt_BR.UTF-8'", conexao)) c.ExecuteNonQuery();
         }
 
         public override void Close()

@@ -60,3 +60,6 @@ create or replace function public.lpad(a numeric, n integer) returns text
   language sql immutable as $$ select pg_catalog.lpad(a::text, n) $$;
 create or replace function public.to_char(a text) returns text
   language sql immutable as $$ select a $$;
+-- Month and day names in the session's language (lc_time, which the client sets from NLS_LANG).
+create or replace function public.to_char(a timestamp, f text) returns text language sql stable as
+  $$ select pg_catalog.to_char(a, regexp_replace(f, '(?<!tm)(month|mon|day|dy)', 'TM\1', 'gi')) $$;

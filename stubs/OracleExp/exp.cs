@@ -1,5 +1,6 @@
-// Stand-in for Oracle's exp.exe in user mode: writes the connecting user's schema (tables with their
-// rows, views, sequences, functions and procedures) into the dump named by file=.
+// Stand-in for Oracle's exp.exe in user mode: writes the schemas the connecting user owns (his own, with
+// tables and their rows, views, sequences, functions and procedures, and his packages' schemas such as
+// pkgbelvebex) into the dump named by file=.
 using System;
 
 namespace OracleExp
@@ -14,7 +15,8 @@ namespace OracleExp
                 exp = new Ferramenta(args);
                 string arquivo = exp.Chave("file").Length > 0 ? exp.Chave("file") : "expdat.dmp";
                 exp.Escreve("Export: exportando o usuário " + exp.Usuario.ToUpper() + " de " + exp.Banco);
-                exp.Executa("pg_dump", "-d " + exp.Banco + " -n " + exp.Usuario + " -Fc --no-owner --no-privileges -f \"" + arquivo + "\"");
+                string esquemas = exp.Sql("select string_agg('-n ' || nspname, ' ') from pg_namespace where nspowner = (select oid from pg_roles where rolname = '" + exp.Usuario + "')").Trim();
+                exp.Executa("pg_dump", "-d " + exp.Banco + " " + esquemas + " -Fc --no-owner --no-privileges -f \"" + arquivo + "\"");
                 foreach (string tabela in exp.Sql("select tablename from pg_tables where schemaname = '" + exp.Usuario + "' order by 1").Split(new[] { '\n' }, StringSplitOptions.RemoveEmptyEntries))
                     exp.Escreve(". . exporting table " + tabela.ToUpper().PadRight(30) + exp.Sql("select count(*) from " + exp.Usuario + "." + tabela).Trim() + " rows exported");
                 exp.Escreve("Export terminated successfully without warnings.");

@@ -105,6 +105,7 @@ Public Class TelasTests
             Dim fg As C1.Win.C1FlexGrid.C1FlexGrid = Dialogos.Campo(Of C1.Win.C1FlexGrid.C1FlexGrid)(f, "fgVencto")
             Dim titulos = Enumerable.Range(1, fg.Rows.Count - 1).Select(Function(r) Convert.ToString(fg(r, "titulo")) & "=" & CDec(fg(r, "valor_aberto")).ToString("0.##")).ToArray()
             Assert.Equal({"=250", "=150", "T1=100", "T2=50", "=100", "T3=30", "T5=20", "T6=50"}, titulos)
+            Assert.Equal({"2025/março", "2025/abril"}, {fg(3, "quebra_vencto"), fg(6, "quebra_vencto")})
             Dim visiveis = Function() Enumerable.Range(1, fg.Rows.Count - 1).Where(Function(r) fg.Rows(r).Visible).Count()
             Assert.Equal(3, visiveis())
             Dialogos.Campo(Of Button)(f, "bt_expandir").PerformClick()

@@ -147,6 +147,9 @@ namespace ExportaBanco.Tests
             var local = new ClasseBelvebex.ClasseBelvebex { Sessao = "NOTEBOOK" };
             Assert.Equal(1m, local.RetornaNumero("select count(*) from sist_programas"));
             Assert.Equal("BELVEBEX MATRIZ", local.DBRetornaValor("select fantasia from v_enge_produto_cadastro p right join sist_empresa e on e.empresa = p.empresa where e.filial = 1"));
+            // The user's package comes along: the notebook's EAN answers as the server's.
+            const string ean = "select p_codigo_barras from pkgbelvebex.codigo_barras_ean(1, 1)";
+            Assert.Equal(new ClasseBelvebex.ClasseBelvebex { Sessao = "BELVEBEX" }.DBRetornaValor(ean), local.DBRetornaValor(ean));
             Assert.Contains("rows imported", File.ReadAllText("c:belvebeximpzenthi.log"));
             Assert.Equal("relatorio", File.ReadAllText(@"C:\Belvebex\Objetos\rel0182.rep"));
             Assert.Equal("logo", File.ReadAllText(@"C:\Belvebex\Objetos\\logomarcas\logo.bmp"));

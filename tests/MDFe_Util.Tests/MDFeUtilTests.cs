@@ -197,6 +197,22 @@ namespace MDFe_Util.Tests
         }
 
         [Fact]
+        public void Validacao_recusa_o_documento_que_o_schema_nao_cobre_e_o_schema_que_nao_compila()
+        {
+            string xsd = Path.Combine(Programa.Pasta, "mdfe.xsd"), msg, erros;
+            int qtde;
+            string outro = Manifesto(Chave("8")).Replace("http://www.portalfiscal.inf.br/mdfe", "urn:outro");
+            Assert.Equal(4, mdfe.ValidaXML(outro, xsd, out msg, out qtde, out erros));
+            Assert.NotEqual(0, qtde);
+            Assert.Equal(4, mdfe.ValidaXML(Manifesto(Chave("8")).Replace(" xmlns=\"http://www.portalfiscal.inf.br/mdfe\"", ""), xsd, out msg, out qtde, out erros));
+
+            string quebrado = Path.Combine(Programa.Pasta, "quebrado.xsd");
+            File.WriteAllText(quebrado, File.ReadAllText(xsd).Replace("base=\"xs:string\"", "base=\"xs:naoexiste\""));
+            Assert.Equal(2, mdfe.ValidaXML(Manifesto(Chave("8")), quebrado, out msg, out qtde, out erros));
+            Assert.StartsWith("Schema inválido", msg);
+        }
+
+        [Fact]
         public void Envio_autorizacao_eventos_e_consulta_nos_servicos()
         {
             string dados, ret, msg, tMed, dhRet, xObs, assinado, nRec, dhRec, prot, nProt, dhProt, nProtEv, dhEv;
