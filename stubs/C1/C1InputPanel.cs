@@ -5,6 +5,7 @@ using System.Collections.ObjectModel;
 using System.ComponentModel;
 using System.Drawing;
 using System.Windows.Forms;
+using System.Windows.Forms.Layout;
 
 namespace C1.Win.C1InputPanel
 {
@@ -13,17 +14,29 @@ namespace C1.Win.C1InputPanel
     [Flags]
     public enum InputNavigatorItems
     {
-        None = 0, MoveFirst = 1, MovePrevious = 2, Position = 4, CountLabel = 8, Count = 16, MoveNext = 32, MoveLast = 64,
-        AddNew = 128, Delete = 256, Apply = 512, Cancel = 1024, MoveButtons = MoveFirst | MovePrevious | MoveNext | MoveLast,
-        Full = MoveButtons | Position | CountLabel | Count | AddNew | Delete | Apply | Cancel
+        None = 0, MoveFirst = 1, MovePrevious = 2, Position = 4, Count = 8, CountLabel = Count, MoveNext = 16, MoveLast = 32,
+        AddNew = 64, Delete = 128, Apply = 256, Cancel = 512, MoveButtons = MoveFirst | MovePrevious | MoveNext | MoveLast,
+        Full = MoveButtons | Position | Count | AddNew | Delete | Apply | Cancel
     }
 
     public class C1InputPanel : FlowLayoutPanel, ISupportInitialize
     {
+        // A panel holding a docked control (a grid filling it) lays it out as a plain panel does:
+        // Mono's flow layout leaves a docked child unmapped.
+        static readonly LayoutEngine Encaixe = new Panel().LayoutEngine;
+
         public C1InputPanel()
         {
             Items = new InputComponentCollection(this);
             WrapContents = true;
+        }
+        public override LayoutEngine LayoutEngine
+        {
+            get
+            {
+                foreach (Control c in Controls) if (c.Dock != DockStyle.None) return Encaixe;
+                return base.LayoutEngine;
+            }
         }
         public InputComponentCollection Items { get; private set; }
         public VisualStyle VisualStyle { get; set; }
@@ -117,6 +130,8 @@ namespace C1.Win.C1InputPanel
         public InputDataNavigator()
         {
             barra.Items.AddRange(new ToolStripItem[] { primeiro, anterior, posicao, contagem, proximo, ultimo, novo, apaga, aplica, cancela });
+            // A click on the bar takes no focus: the cell being typed in a grid is committed first.
+            barra.ItemClicked += (s, e) => ConfirmaEdicao();
             primeiro.Click += (s, e) => Move(m => 0);
             anterior.Click += (s, e) => Move(m => m.Position - 1);
             proximo.Click += (s, e) => Move(m => m.Position + 1);
@@ -141,7 +156,7 @@ namespace C1.Win.C1InputPanel
                 itens = value;
                 primeiro.Visible = (value & InputNavigatorItems.MoveFirst) != 0; anterior.Visible = (value & InputNavigatorItems.MovePrevious) != 0;
                 proximo.Visible = (value & InputNavigatorItems.MoveNext) != 0; ultimo.Visible = (value & InputNavigatorItems.MoveLast) != 0;
-                posicao.Visible = (value & InputNavigatorItems.Position) != 0; contagem.Visible = (value & (InputNavigatorItems.Count | InputNavigatorItems.CountLabel)) != 0;
+                posicao.Visible = (value & InputNavigatorItems.Position) != 0; contagem.Visible = (value & InputNavigatorItems.Count) != 0;
                 novo.Visible = (value & InputNavigatorItems.AddNew) != 0; apaga.Visible = (value & InputNavigatorItems.Delete) != 0;
                 aplica.Visible = (value & InputNavigatorItems.Apply) != 0; cancela.Visible = (value & InputNavigatorItems.Cancel) != 0;
             }
@@ -193,6 +208,13 @@ namespace C1.Win.C1InputPanel
         }
 
         void Mudou(object sender, EventArgs e) { Atualiza(); }
+
+        void ConfirmaEdicao()
+        {
+            Form dono = Painel == null ? null : Painel.FindForm();
+            for (Control c = dono == null ? null : dono.ActiveControl; c != null; c = c.Parent)
+                if (c is DataGridView) { ((DataGridView)c).EndEdit(); return; }
+        }
 
         void Move(Func<CurrencyManager, int> destino)
         {

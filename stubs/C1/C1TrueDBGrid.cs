@@ -138,11 +138,11 @@ namespace C1.Win.C1TrueDBGrid
         public string NumberFormat { get; set; }
         public C1TrueDBDropdown DropDown { get { return lista; } set { lista = value; Grade.Aplica(this); } }
 
-        /// <summary>The cell of this column in the current row, as text.</summary>
+        /// <summary>The cell of this column in the current row, as text; while it is being edited, the text typed.</summary>
         public string Text
         {
-            get { return Convert.ToString(Grade[Grade.Row, DataField]); }
-            set { Grade[Grade.Row, DataField] = value; }
+            get { Control editor = Grade.Editor(this); return editor != null ? editor.Text : Convert.ToString(Grade[Grade.Row, DataField]); }
+            set { Control editor = Grade.Editor(this); if (editor != null) editor.Text = value; else Grade[Grade.Row, DataField] = value; }
         }
 
         public object Value { get { return Grade[Grade.Row, DataField]; } set { Grade[Grade.Row, DataField] = value; } }
@@ -255,8 +255,9 @@ namespace C1.Win.C1TrueDBGrid
             membro = dataMember ?? "";
             if (fonte is DataSet && membro.Length == 0 && ((DataSet)fonte).Tables.Count > 0) membro = ((DataSet)fonte).Tables[0].TableName;
             base.DataSource = null;
-            base.DataMember = membro;
-            try { base.DataSource = fonte; }
+            base.DataMember = "";
+            // The source first, then its member: Mono drops a member given before the source.
+            try { base.DataSource = fonte; base.DataMember = membro; }
             catch (IndexOutOfRangeException)
             {
                 // Mono cannot bind a relation's rows while its parent list is empty: nothing shows.
@@ -306,6 +307,12 @@ namespace C1.Win.C1TrueDBGrid
             C1DataColumn c = Procura(nome) ?? Colunas.FirstOrDefault(x => string.Equals(x.Caption, nome, StringComparison.OrdinalIgnoreCase));
             if (c == null) throw new ArgumentException("Coluna não encontrada: " + nome);
             return c;
+        }
+
+        /// <summary>The editor of the column's current cell while the user edits it.</summary>
+        internal Control Editor(C1DataColumn c)
+        {
+            return IsCurrentCellInEditMode && CurrentCell != null && DaCelula(CurrentCell.ColumnIndex) == c ? EditingControl : null;
         }
 
         DataGridViewColumn Visual(C1DataColumn c)
@@ -478,8 +485,6 @@ namespace C1.Win.C1TrueDBGrid
         {
             PreviewInfo = new PreviewInfo();
             PrintInfo = new PrintInfo();
-            // Rows are added through the bound list (the screens' navigators): Mono's DataGridView fails
-            // when its list adds a row while the grid shows its own new-row line.
             AllowUserToAddRows = false;
             AllowUserToDeleteRows = true;
             CellBeginEdit += (s, e) =>
@@ -502,33 +507,39 @@ namespace C1.Win.C1TrueDBGrid
                 if (AfterColUpdate != null) AfterColUpdate(this, a);
                 if (AfterColEdit != null) AfterColEdit(this, a);
             };
-            CellContentClick += (s, e) =>
+            CellClick += (s, e) =>
             {
                 C1DataColumn c = Coluna(e.ColumnIndex);
-                if (c != null && c.Exibicao.Button && ButtonClick != null) ButtonClick(this, new ColEventArgs(IndiceDe(e.ColumnIndex), c));
+                if (e.RowIndex >= 0 && c != null && c.Exibicao.Button && ButtonClick != null) ButtonClick(this, new ColEventArgs(IndiceDe(e.ColumnIndex), c));
             };
         }
 
-        // OnAddNew: a row the bound list added (a navigator's "+") is handed to the screen once the grid
-        // has taken it in; raised from inside the list's or the grid's own events, Mono's DataGridView fails.
-        IBindingList ouvida;
+        // OnAddNew: a row the bound list added (a navigator's "+" or the new-row line) is handed to the
+        // screen once the grid has taken it in; raised from inside the list's or the grid's own events,
+        // Mono's DataGridView fails. The rows' manager is heard, not its list: a grid bound through a
+        // relation gets another list each time the parent row moves.
+        CurrencyManager ouvido;
         protected override void OnBindingContextChanged(EventArgs e) { base.OnBindingContextChanged(e); Ouve(); }
         protected override void OnDataSourceChanged(EventArgs e) { base.OnDataSourceChanged(e); Ouve(); }
+        // Heard after the grid itself, which takes up its list's events when it binds.
+        protected override void OnDataBindingComplete(DataGridViewBindingCompleteEventArgs e) { base.OnDataBindingComplete(e); Ouve(); }
 
         void Ouve()
         {
             CurrencyManager m = BindingContext == null ? null : Gerente();
-            var lista = m == null ? null : m.List as IBindingList;
-            if (lista == ouvida) return;
-            if (ouvida != null) ouvida.ListChanged -= Adicionou;
-            ouvida = lista;
-            if (ouvida != null) ouvida.ListChanged += Adicionou;
+            if (ouvido != null) ouvido.ListChanged -= Adicionou;
+            ouvido = m;
+            if (ouvido != null) ouvido.ListChanged += Adicionou;
         }
 
         void Adicionou(object sender, ListChangedEventArgs e)
         {
-            if (e.ListChangedType != ListChangedType.ItemAdded || OnAddNew == null || !IsHandleCreated) return;
-            var novo = e.NewIndex >= 0 && e.NewIndex < ouvida.Count ? ouvida[e.NewIndex] as DataRowView : null;
+            if (!IsHandleCreated) return;
+            // Mono's DataView announces a committed new row as added once more, and its grid then shows a
+            // row more than the list, at its end: that row goes, through the grid's own removal.
+            if (e.ListChangedType == ListChangedType.ItemAdded && Rows.Count > ouvido.Count) RemoveUltima.Invoke(Rows, new object[] { Rows.Count - 1 });
+            if (e.ListChangedType != ListChangedType.ItemAdded || OnAddNew == null) return;
+            var novo = e.NewIndex >= 0 && e.NewIndex < ouvido.Count ? ouvido.List[e.NewIndex] as DataRowView : null;
             if (novo == null || !novo.IsNew) return;
             BeginInvoke((Action)(() =>
             {
@@ -538,10 +549,98 @@ namespace C1.Win.C1TrueDBGrid
             }));
         }
 
+        static readonly System.Reflection.MethodInfo RemoveUltima = typeof(DataGridViewRowCollection).GetMethod("RemoveAtInternal", System.Reflection.BindingFlags.NonPublic | System.Reflection.BindingFlags.Instance);
+
+        // The new-row line. Mono's DataGridView mishandles its own when bound (the list's rows land after
+        // it, and each cell left in it adds another row), so the grid draws the line below its rows and a
+        // click there, or Down on the last row, adds the row through the bound list as a navigator's "+" does.
+        bool adicionaLinhas = true;
+
+        Rectangle LinhaNova()
+        {
+            if (!adicionaLinhas || ReadOnly || ColumnCount == 0 || Gerente() == null) return Rectangle.Empty;
+            int topo = ColumnHeadersVisible ? ColumnHeadersHeight : 0;
+            if (Rows.Count > 0)
+            {
+                Rectangle ultima = GetRowDisplayRectangle(Rows.Count - 1, false);
+                if (ultima.Height == 0) return Rectangle.Empty;
+                topo = ultima.Bottom;
+            }
+            return topo + RowTemplate.Height > ClientSize.Height ? Rectangle.Empty : new Rectangle(0, topo, ClientSize.Width, RowTemplate.Height);
+        }
+
+        protected override void OnPaint(PaintEventArgs e)
+        {
+            base.OnPaint(e);
+            Rectangle linha = LinhaNova();
+            if (linha.IsEmpty) return;
+            using (var grade = new Pen(GridColor))
+            using (var fundo = new SolidBrush(DefaultCellStyle.BackColor))
+            {
+                if (RowHeadersVisible)
+                {
+                    var cabeca = new Rectangle(0, linha.Y, RowHeadersWidth - 1, linha.Height - 1);
+                    e.Graphics.FillRectangle(SystemBrushes.Control, cabeca);
+                    e.Graphics.DrawRectangle(grade, cabeca);
+                    TextRenderer.DrawText(e.Graphics, "*", Font, cabeca, ForeColor);
+                }
+                foreach (DataGridViewColumn c in ColunasDaGrade)
+                {
+                    Rectangle r = c.Visible ? GetColumnDisplayRectangle(c.Index, true) : Rectangle.Empty;
+                    if (r.Width == 0) continue;
+                    var celula = new Rectangle(r.X, linha.Y, r.Width - 1, linha.Height - 1);
+                    e.Graphics.FillRectangle(fundo, celula);
+                    e.Graphics.DrawRectangle(grade, celula);
+                }
+            }
+        }
+
+        protected override void OnMouseDown(MouseEventArgs e)
+        {
+            base.OnMouseDown(e);
+            if (e.Button != MouseButtons.Left || !LinhaNova().Contains(e.Location)) return;
+            foreach (DataGridViewColumn c in ColunasDaGrade)
+            {
+                Rectangle r = c.Visible ? GetColumnDisplayRectangle(c.Index, true) : Rectangle.Empty;
+                if (e.X >= r.Left && e.X < r.Right) { AdicionaLinha(c.Index); return; }
+            }
+        }
+
+        protected override void OnKeyDown(KeyEventArgs e)
+        {
+            if (e.KeyData == Keys.Down && DaUltimaLinha()) { e.Handled = true; return; }
+            base.OnKeyDown(e);
+        }
+
+        protected override bool ProcessKeyPreview(ref Message m)
+        {
+            if (m.Msg == 0x100 && (Keys)(int)m.WParam == Keys.Down && ModifierKeys == Keys.None && IsCurrentCellInEditMode && DaUltimaLinha()) return true;
+            return base.ProcessKeyPreview(ref m);
+        }
+
+        /// <summary>Down on the last row goes on to a new row, where rows may be added.</summary>
+        bool DaUltimaLinha()
+        {
+            if (!adicionaLinhas || ReadOnly || CurrentCell == null || CurrentCell.RowIndex != Rows.Count - 1) return false;
+            AdicionaLinha(CurrentCell.ColumnIndex);
+            return true;
+        }
+
+        void AdicionaLinha(int coluna)
+        {
+            CurrencyManager m = Gerente();
+            if (m == null) return;
+            if (IsCurrentCellInEditMode) EndEdit();
+            m.AddNew();
+            if (m.Position < 0 || m.Position >= Rows.Count) return;
+            Focus();
+            CurrentCell = Rows[m.Position].Cells[coluna];
+        }
+
         int IndiceDe(int visual) { C1DataColumn c = Coluna(visual); return c == null ? -1 : Colunas.IndexOf(c); }
         C1DataColumn Coluna(int visual) { return visual < 0 || visual >= ColunasDaGrade.Count ? null : Procura(ColunasDaGrade[visual].DataPropertyName); }
 
-        public bool AllowAddNew { get; set; } = true;
+        public bool AllowAddNew { get { return adicionaLinhas; } set { adicionaLinhas = value; Invalidate(); } }
         public bool AllowDelete { get { return AllowUserToDeleteRows; } set { AllowUserToDeleteRows = value; } }
         public bool AllowUpdate { get { return !ReadOnly; } set { ReadOnly = !value; } }
         public bool AllowSort { get; set; } = true;
@@ -565,6 +664,13 @@ namespace C1.Win.C1TrueDBGrid
             if (IsCurrentCellInEditMode) EndEdit();
             CurrencyManager m = Gerente();
             if (m != null && m.Count > 0) m.EndCurrentEdit();
+        }
+
+        /// <summary>Leaving the grid commits the cell and the row being edited, as the screens' buttons expect.</summary>
+        protected override void OnLeave(EventArgs e)
+        {
+            base.OnLeave(e);
+            UpdateData();
         }
 
         public event ColEventHandler AfterColEdit;
