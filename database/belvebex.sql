@@ -198,6 +198,28 @@ create table enge_produto_cor (empresa numeric(3), cor varchar(10), descricao va
 create table admm_familia_produto (empresa numeric(3), codigo numeric, nome varchar(60), codigo_barras varchar(20), conta_contabil varchar(20), pontos_fidelidade numeric, codigo_pai varchar(10), primary key (empresa, codigo));
 create table admm_grupo (empresa numeric(3), codigo numeric, nome varchar(60), codigo_barra varchar(20), descricao_tabela_preco varchar(60), gerar_codigo varchar(1), ativo varchar(1), primary key (empresa, codigo));
 create table admm_sub_grupo (empresa numeric(3), grupo numeric, sub_grupo varchar(3), nome varchar(60), permite_desconto varchar(1), conta_contabil varchar(20), ativo varchar(1), primary key (empresa, grupo, sub_grupo));
+
+-- As telas travam o código destas tabelas: a linha nova chega sem ele e toma, no insert, o próximo da
+-- sequência da tabela (<tabela>_seq), como um gatilho "before insert" com a sequência no Oracle.
+create function numera_codigo() returns trigger language plpgsql as $$
+begin
+  if to_jsonb(new) ->> tg_argv[0] is null then
+    new := jsonb_populate_record(new, jsonb_build_object(tg_argv[0], nextval(tg_table_name || '_seq')));
+  end if;
+  return new;
+end $$;
+do $$
+declare t text[];
+begin
+  foreach t slice 1 in array array[['enge_aplicacao', 'codigo'], ['enge_tipo_protecao', 'codigo'], ['enge_laudo_inspecao', 'codigo'],
+    ['enge_medidas', 'codigo'], ['enge_nao_conformidade', 'codigo'], ['enge_op_situacao', 'codigo'], ['enge_parada_motivo', 'codigo'],
+    ['enge_defeito', 'codigo'], ['enge_solucao', 'codigo'], ['enge_acao_preventiva', 'codigo'], ['enge_disposicao', 'codigo'],
+    ['enge_grau_dificuldade', 'codigo'], ['coml_ambientes', 'ambiente'], ['enge_produto_marca', 'codigo'], ['enge_formato', 'codigo']]
+  loop
+    execute format('create sequence %I', t[1] || '_seq');
+    execute format('create trigger %I before insert on %I for each row execute function numera_codigo(%L)', t[1] || '_numera', t[1], t[2]);
+  end loop;
+end $$;
 create table enge_colecao (codigo numeric, nome varchar(60), primary key (codigo));
 create table enge_linha (colecao numeric, linha varchar(10), descricao varchar(60), primary key (colecao, linha));
 create table enge_produto_tipo_estoque (tipo varchar(5), estoque numeric(4), primary key (tipo, estoque));
@@ -298,15 +320,15 @@ create table enge_produto_agregado (
   foreign key (empresa, produto) references enge_produto on delete cascade);
 
 -- Pacote pkgBelvebex: código de barras EAN-13 de um grupo de produtos, 789 + empresa (3) + sequência (6)
--- + dígito; p_mensagem diz por que não houve código.
+-- + dígito, a sequência tirada de pkgbelvebex.codigo_barras_seq, um número novo a cada chamada;
+-- p_mensagem diz por que não houve código.
+create sequence pkgbelvebex.codigo_barras_seq;
 create or replace function pkgbelvebex.codigo_barras_ean(p_empresa numeric, p_filial numeric, out p_codigo_barras text, out p_mensagem text)
   language plpgsql as $$
 declare
   v_base text := '789' || lpad(p_empresa::text, 3, '0');
-  v_seq numeric;
+  v_seq numeric := nextval('pkgbelvebex.codigo_barras_seq');
 begin
-  select coalesce(max(substr(codigo_barra, 7, 6)::numeric), 0) + 1 into v_seq
-    from admm_grupo where empresa = p_empresa and length(codigo_barra) = 13 and codigo_barra like v_base || '%';
   if v_seq > 999999 then
     p_mensagem := 'Não há mais códigos de barras livres para a empresa ' || p_empresa || '.';
     return;

@@ -185,6 +185,7 @@ namespace C1.Win.C1InputPanel
         public void MoveLast() { ultimo.PerformClick(); }
 
         CurrencyManager ligado;
+        Action esperaPai;
 
         CurrencyManager Gerente()
         {
@@ -199,7 +200,13 @@ namespace C1.Win.C1InputPanel
 
         void Liga()
         {
+            if (esperaPai != null) { esperaPai(); esperaPai = null; }
             CurrencyManager m = Gerente();
+            if (m == null && fonte != null)
+            {
+                Control dono = Painel == null ? null : (Control)Painel.FindForm() ?? Painel;
+                esperaPai = C1.Win.C1TrueDBGrid.Relacao.QuandoHouverPai(dono == null ? null : dono.BindingContext, fonte, membro, Liga);
+            }
             if (m == ligado) { Atualiza(); return; }
             if (ligado != null) { ligado.PositionChanged -= Mudou; ligado.ItemChanged -= Mudou; }
             ligado = m;

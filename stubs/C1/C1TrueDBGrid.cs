@@ -11,6 +11,7 @@ using System.Data;
 using System.Drawing;
 using System.Drawing.Printing;
 using System.Linq;
+using System.Reflection;
 using System.Windows.Forms;
 
 namespace C1.Win.C1TrueDBGrid
@@ -249,20 +250,29 @@ namespace C1.Win.C1TrueDBGrid
         public new object DataSource { get { return fonte; } set { SetDataBinding(value, membro); } }
         public new string DataMember { get { return membro; } set { SetDataBinding(fonte, value); } }
 
+        Action esperaPai;
+
         public void SetDataBinding(object dataSource, string dataMember)
         {
+            if (esperaPai != null) { esperaPai(); esperaPai = null; }
             fonte = dataSource;
             membro = dataMember ?? "";
             if (fonte is DataSet && membro.Length == 0 && ((DataSet)fonte).Tables.Count > 0) membro = ((DataSet)fonte).Tables[0].TableName;
             base.DataSource = null;
             base.DataMember = "";
-            // The source first, then its member: Mono drops a member given before the source.
-            try { base.DataSource = fonte; base.DataMember = membro; }
-            catch (IndexOutOfRangeException)
+            if (fonte != null && Gerente() == null)
             {
-                // Mono cannot bind a relation's rows while its parent list is empty: nothing shows.
-                try { base.DataSource = null; } catch (IndexOutOfRangeException) { }
-                try { base.DataMember = ""; } catch (IndexOutOfRangeException) { }
+                // Mono cannot bind a relation's rows while its parent list is empty, and its grid, once it
+                // has tried, binds no more: the grid binds once the parent has a row.
+                object f = fonte; string m = membro;
+                esperaPai = Relacao.QuandoHouverPai(BindingContext, f, m, () => SetDataBinding(f, m));
+            }
+            else
+            {
+                // The source first, then its member: Mono drops a member given before the source.
+                base.DataSource = fonte;
+                base.DataMember = membro;
+                esperaPai = Relacao.SegueOPai(BindingContext, fonte, membro);
             }
             Sincroniza();
         }
@@ -468,6 +478,52 @@ namespace C1.Win.C1TrueDBGrid
 
     }
 
+    /// <summary>
+    /// Mono cannot bind a relation's rows ("Table.Relation") while its parent list is empty, or while the
+    /// parent's current row is not yet in its table: the action runs once the parent's current row is.
+    /// Returns what stops the waiting.
+    /// </summary>
+    internal static class Relacao
+    {
+        public static Action QuandoHouverPai(BindingContext contexto, object fonte, string membro, Action acao)
+        {
+            int ponto = membro.LastIndexOf('.');
+            var pai = contexto == null || ponto < 0 ? null : contexto[fonte, membro.Substring(0, ponto)] as CurrencyManager;
+            if (pai == null) return null;
+            ListChangedEventHandler ouve = null;
+            ouve = (s, e) =>
+            {
+                var atual = pai.Position < 0 ? null : pai.Current as DataRowView;
+                if (atual == null || atual.Row.RowState == DataRowState.Detached) return;
+                pai.ListChanged -= ouve;
+                acao();
+            };
+            pai.ListChanged += ouve;
+            return () => pai.ListChanged -= ouve;
+        }
+
+        /// <summary>
+        /// A relation's rows follow the parent's current row when it changes, as in .NET (a new parent row
+        /// given its key after the rows were bound): Mono's related manager follows the position only.
+        /// Returns what stops the following.
+        /// </summary>
+        public static Action SegueOPai(BindingContext contexto, object fonte, string membro)
+        {
+            int ponto = membro.LastIndexOf('.');
+            if (contexto == null || ponto < 0) return null;
+            var pai = contexto[fonte, membro.Substring(0, ponto)] as CurrencyManager;
+            BindingManagerBase filhas = contexto[fonte, membro];
+            MethodInfo segue = filhas.GetType().GetMethod("parent_PositionChanged", BindingFlags.NonPublic | BindingFlags.Instance);
+            if (pai == null || segue == null) return null;
+            ListChangedEventHandler mudou = (s, e) =>
+            {
+                if (e.ListChangedType == ListChangedType.ItemChanged && e.NewIndex == pai.Position) segue.Invoke(filhas, new object[] { s, EventArgs.Empty });
+            };
+            pai.ListChanged += mudou;
+            return () => pai.ListChanged -= mudou;
+        }
+    }
+
     /// <summary>A grid cell whose typed text is first turned into the value that text shows (GradeBase.Valor).</summary>
     class Celula : DataGridViewTextBoxCell
     {
@@ -493,12 +549,16 @@ namespace C1.Win.C1TrueDBGrid
                 if (BeforeColEdit != null) BeforeColEdit(this, a);
                 e.Cancel = a.Cancel;
             };
+            // A changed cell is offered to BeforeColUpdate (Mono never marks the cell dirty; it hands the
+            // parsed value); a cancelled change gives the editor its old value back.
             CellValidating += (s, e) =>
             {
-                if (!IsCurrentCellDirty || BeforeColUpdate == null) return;
-                var a = new BeforeColUpdateEventArgs(IndiceDe(e.ColumnIndex), Coluna(e.ColumnIndex), Rows[e.RowIndex].Cells[e.ColumnIndex].Value);
+                DataGridViewCell celula = Rows[e.RowIndex].Cells[e.ColumnIndex];
+                if (BeforeColUpdate == null || Convert.ToString(e.FormattedValue) == Convert.ToString(celula.Value)) return;
+                var a = new BeforeColUpdateEventArgs(IndiceDe(e.ColumnIndex), Coluna(e.ColumnIndex), celula.Value);
                 BeforeColUpdate(this, a);
                 e.Cancel = a.Cancel;
+                if (a.Cancel && EditingControl != null) EditingControl.Text = Convert.ToString(celula.FormattedValue);
             };
             CellEndEdit += (s, e) =>
             {
@@ -549,7 +609,7 @@ namespace C1.Win.C1TrueDBGrid
             }));
         }
 
-        static readonly System.Reflection.MethodInfo RemoveUltima = typeof(DataGridViewRowCollection).GetMethod("RemoveAtInternal", System.Reflection.BindingFlags.NonPublic | System.Reflection.BindingFlags.Instance);
+        static readonly MethodInfo RemoveUltima = typeof(DataGridViewRowCollection).GetMethod("RemoveAtInternal", BindingFlags.NonPublic | BindingFlags.Instance);
 
         // The new-row line. Mono's DataGridView mishandles its own when bound (the list's rows land after
         // it, and each cell left in it adds another row), so the grid draws the line below its rows and a
