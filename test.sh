@@ -1,9 +1,13 @@
 #!/bin/bash
 # Builds every part and runs every test assembly under Mono in Xvfb, after (re)loading the database
-# stand-in. Ends with "N passed, N failed" and a non-zero exit on any failure.
+# stand-in and starting the printer. Ends with "N passed, N failed" and a non-zero exit on any failure.
 set -u
 cd "$(dirname "$0")"
 database/carrega.sh || exit 1
+# The machine's printer: CUPS with the PDF printer "PDF", which writes what is printed into ~/PDF.
+pgrep -x cupsd >/dev/null || cupsd || exit 1
+for i in $(seq 30); do lpstat -r >/dev/null 2>&1 && break; sleep 1; done
+lpstat -p PDF >/dev/null 2>&1 || { lpadmin -p PDF -v cups-pdf:/ -E -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd 2>/dev/null && lpadmin -d PDF; } || exit 1
 dotnet build Belvebex.slnx -nologo -v q -clp:ErrorsOnly || exit 1
 pacotes=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')
 runner="$pacotes/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"

@@ -32,6 +32,9 @@ Public Class Belvebex
     <STAThread()>
     Public Shared Sub Main()
         Application.EnableVisualStyles()
+        ' As Windows Forms does by default: an error a screen lets through is shown and the ERP goes on
+        ' (Mono would end the program).
+        AddHandler Application.ThreadException, Sub(sender, e) MessageBox.Show(e.Exception.Message, "Belvebex", MessageBoxButtons.OK, MessageBoxIcon.Error)
         If BelvebexConecta.Default.ShowDialog() = DialogResult.OK Then
             Application.Run(Belvebex.Default)
         End If

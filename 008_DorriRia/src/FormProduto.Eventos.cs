@@ -26,6 +26,8 @@ namespace DorriRia
         readonly DataSet ds = new DataSet();
         readonly Dictionary<string, OracleDataAdapter> adapters = new Dictionary<string, OracleDataAdapter>();
         readonly Dictionary<string, byte[]> fotos = new Dictionary<string, byte[]>();
+        readonly List<C1TrueDBGrid> grades = new List<C1TrueDBGrid>();
+        readonly List<Control> campos = new List<Control>();
         bool sincronizando;
 
         CurrencyManager Atual { get { return (CurrencyManager)BindingContext[ds, Produtos]; } }
@@ -64,8 +66,8 @@ namespace DorriRia
             Lista(cbFamiliaConsulta, "select codigo, nome descricao from admm_familia_produto where empresa = :p0 union all select -1, 'Todas' from dual order by 2", Program.Empresa);
             Lista(cbGrupoConsulta, "select codigo, nome descricao from admm_grupo where empresa = :p0 union all select -1, 'Todos' from dual order by 2", Program.Empresa);
             Lista(cbAtivoInativo, "select 'A' codigo, 'Ativos' descricao from dual union all select 'I', 'Inativos' from dual union all select 'T', 'Todos' from dual");
-            cbFamiliaConsulta.SelectedValue = -1;
-            cbGrupoConsulta.SelectedValue = -1;
+            cbFamiliaConsulta.SelectedValue = -1m;
+            cbGrupoConsulta.SelectedValue = -1m;
             cbAtivoInativo.SelectedValue = "A";
 
             adapters[Produtos] = SEngenharia.SEngenharia.ENGE_PRODUTO(Program.Sessao);
@@ -78,6 +80,7 @@ namespace DorriRia
             adapters["estoque_total"] = Adaptador.Consulta(Program.Sessao, "select e.produto, t.nome desc_estoque, sum(e.qtde) qtde from esto_estoque e, esto_tipo t where t.estoque = e.estoque and e.empresa = :empresa group by e.produto, t.nome order by t.nome");
             foreach (string consulta in new[] { "estoque", "estoque_total" })
                 adapters[consulta].SelectCommand.Parameters.Add(new OracleParameter("empresa", Program.Empresa));
+            Filtros();
             foreach (var a in adapters)
             {
                 a.Value.SelectCommand.Parameters["empresa"].Value = Program.Empresa;
@@ -216,26 +219,37 @@ namespace DorriRia
             combo.DataSource = tabela;
         }
 
-        /// <summary>A grid of the house's style on the member of ds, in the panel; rows are added with the tab's navigator.</summary>
+        /// <summary>A grid of the house's style on the member of ds, in the panel; an editable one takes new rows in its new-row line.</summary>
         C1TrueDBGrid Grade(Panel painel, string membro, bool editavel)
         {
             C1TrueDBGrid grade = Classe.CriaGrade(0);
-            grade.AllowAddNew = false;
-            grade.AllowDelete = grade.AllowUpdate = editavel;
+            if (!editavel) grade.AllowAddNew = grade.AllowDelete = grade.AllowUpdate = false;
             painel.Controls.Add(grade);
             grade.SetDataBinding(ds, membro);
+            grades.Add(grade);
             return grade;
         }
 
-        /// <summary>Binds the controls to a column of the current product, a text box by its text and a combo by its value.</summary>
+        /// <summary>
+        /// Binds the controls to a column of the current product, a text box by its text and a combo by its
+        /// value. The row takes a field's value when the user changes it, not when a product is shown
+        /// (Mono's binding writes back each value it shows); an empty field is NULL (Mono parses it as 0001-01-01 or fails).
+        /// </summary>
         void Liga(string coluna, params Control[] controles)
         {
             foreach (Control c in controles)
             {
-                Binding b = c.DataBindings.Add(c is ComboBox ? "SelectedValue" : "Text", ds, Produtos + "." + coluna, true, DataSourceUpdateMode.OnPropertyChanged);
+                campos.Add(c);
+                Binding b = c.DataBindings.Add(c is ComboBox ? "SelectedValue" : "Text", ds, Produtos + "." + coluna, true, DataSourceUpdateMode.Never);
                 b.NullValue = c is ComboBox ? null : "";
                 b.DataSourceNullValue = DBNull.Value;
                 if (ds.Tables[Produtos].Columns[coluna].DataType == typeof(DateTime)) b.FormatString = "d";
+                b.Parse += (s, e) => { if (e.Value is string && ((string)e.Value).Trim().Length == 0) e.Value = DBNull.Value; };
+                bool mostrando = false;
+                b.Format += (s, e) => mostrando = true;
+                b.BindingComplete += (s, e) => { if (e.BindingCompleteContext == BindingCompleteContext.ControlUpdate) mostrando = false; };
+                EventHandler mudou = (s, e) => { if (!mostrando && !sincronizando && Linha != null) b.WriteValue(); };
+                if (c is ComboBox) ((ComboBox)c).SelectedValueChanged += mudou; else c.TextChanged += mudou;
             }
         }
 
@@ -246,6 +260,9 @@ namespace DorriRia
             try
             {
                 DataRowView linha = Linha;
+                if (linha == null)
+                    foreach (Control c in campos)
+                        if (c is ComboBox) ((ComboBox)c).SelectedValue = null; else c.Text = "";
                 cbAtivo.SelectedValue = linha == null ? null : linha["data_inativo"] is DBNull ? "S" : "N";
                 cbGrupoSubGrupo.SelectedValue = linha == null ? "" : Convert.ToString(linha["grupo"]).PadRight(4) + Convert.ToString(linha["sub_grupo"]).PadRight(4);
                 cbColecaoLinha.SelectedValue = linha == null ? "" : Convert.ToString(linha["colecao"]).PadRight(4) + Convert.ToString(linha["linha"]);
@@ -270,6 +287,17 @@ namespace DorriRia
         private void BtRefresh_Click(object sender, EventArgs e)
         {
             if (!VerificaGravacao()) return;
+            Filtros();
+            fotos.Clear();
+            ds.Tables[Produtos].Clear();
+            adapters[Produtos].Fill(ds, Produtos);
+            Atual.Position = 0;
+            MostraAtual();
+        }
+
+        /// <summary>The product query takes the filters as the screen shows them.</summary>
+        void Filtros()
+        {
             OracleParameterCollection p = adapters[Produtos].SelectCommand.Parameters;
             p["descricao"].Value = Filtro(TxtFiltrarDescricao.Text);
             p["parte"].Value = Filtro(TxtFiltroParteDescricao.Text);
@@ -279,11 +307,6 @@ namespace DorriRia
             p["familia"].Value = Convert.ToString(cbFamiliaConsulta.SelectedValue) == "-1" ? DBNull.Value : cbFamiliaConsulta.SelectedValue;
             p["grupo"].Value = Convert.ToString(cbGrupoConsulta.SelectedValue) == "-1" ? DBNull.Value : cbGrupoConsulta.SelectedValue;
             p["situacao"].Value = cbAtivoInativo.SelectedValue ?? "T";
-            fotos.Clear();
-            ds.Tables[Produtos].Clear();
-            adapters[Produtos].Fill(ds, Produtos);
-            Atual.Position = 0;
-            MostraAtual();
         }
 
         static object Filtro(string texto) { return texto.Trim().Length == 0 ? (object)DBNull.Value : texto.Trim(); }
@@ -301,8 +324,7 @@ namespace DorriRia
         /// <summary>Saves the products and their details after checking the required fields; false when nothing was saved.</summary>
         bool Gravar()
         {
-            Validate();
-            Atual.EndCurrentEdit();
+            Confirma();
             foreach (DataRow r in ds.Tables[Produtos].Rows)
             {
                 if (r.RowState != DataRowState.Added && r.RowState != DataRowState.Modified) continue;
@@ -338,8 +360,7 @@ namespace DorriRia
         /// <summary>Offers to save pending changes; false when the user's save failed a required field.</summary>
         bool VerificaGravacao()
         {
-            Validate();
-            Atual.EndCurrentEdit();
+            Confirma();
             if (!ds.HasChanges() && fotos.Count == 0) return true;
             if (MessageBox.Show("Deseja gravar antes de sair? ", "Salvar Cadastro", MessageBoxButtons.YesNo, MessageBoxIcon.Question) != DialogResult.Yes)
             {
@@ -348,6 +369,13 @@ namespace DorriRia
                 return true;
             }
             return Gravar();
+        }
+
+        /// <summary>Ends the pending edits of the product and of its detail grids, so that they are saved or offered.</summary>
+        void Confirma()
+        {
+            foreach (C1TrueDBGrid grade in grades) grade.UpdateData();
+            Atual.EndCurrentEdit();
         }
 
         private void FormProduto_FormClosing(object sender, FormClosingEventArgs e)
@@ -363,6 +391,8 @@ namespace DorriRia
             if (e.KeyCode == Keys.F6) BtInserir_Click(sender, e);
             else if (e.KeyCode == Keys.F8) BtRefresh_Click(sender, e);
             else if (e.KeyCode == Keys.F10) BtGravar_Click(sender, e);
+            else return;
+            e.Handled = true;
         }
 
         /// <summary>Positions on the first product whose code starts with the text typed.</summary>

@@ -74,41 +74,54 @@ namespace ClasseBelvebex
         /// Prints the grid as it shows (visible columns, their captions and widths) under a header
         /// with the company and branch and the title, in a print preview; True prints portrait.
         /// </summary>
+        /// <summary>Points (1/72 inch) of a screen pixel (1/96 inch).</summary>
+        const float Pontos = 72f / 96f;
+
         public void ImprimeGrade(C1TrueDBGrid grade, int empresa, int filial, string titulo, bool retrato)
         {
             string nomeEmpresa = DBRetornaValor("select fantasia||' ('||empresa||'/'||filial||')' from sist_empresa where empresa = :p0 and filial = :p1", empresa, filial);
             var colunas = grade.Columns.Where(c => grade.Splits[0].DisplayColumns[c.DataField].Visible).ToList();
             var linhas = new System.Collections.Generic.List<string[]>();
-            for (int r = 0; r < Grade.Linhas(grade); r++)
-                linhas.Add(colunas.Select(c => Convert.ToString(Grade.Texto(grade, r, c))).ToArray());
+            for (int r = 0; r < grade.RowCount; r++)
+                linhas.Add(colunas.Select(c => c.CellText(r)).ToArray());
             var doc = new PrintDocument { DocumentName = titulo };
             doc.DefaultPageSettings.Landscape = !retrato;
             int proxima = 0;
             doc.BeginPrint += (s, e) => proxima = 0;
             doc.PrintPage += (s, e) =>
             {
-                Font fonte = grade.Font, negrito = new Font(grade.Font, FontStyle.Bold);
-                float y = e.MarginBounds.Top, x0 = e.MarginBounds.Left, altura = fonte.GetHeight(e.Graphics) + 2;
-                float escala = Math.Min(1f, e.MarginBounds.Width / (float)Math.Max(1, colunas.Sum(c => grade.Splits[0].DisplayColumns[c.DataField].Width)));
-                e.Graphics.DrawString(nomeEmpresa, negrito, Brushes.Black, x0, y); y += altura;
-                e.Graphics.DrawString(titulo, negrito, Brushes.Black, x0, y); y += altura * 1.5f;
+                // Drawn in points: on Mono's printer, text placed in hundredths of an inch lands as if they were points.
+                e.Graphics.PageUnit = GraphicsUnit.Point;
+                var margem = new RectangleF(e.MarginBounds.X * .72f, e.MarginBounds.Y * .72f, e.MarginBounds.Width * .72f, e.MarginBounds.Height * .72f);
+                // Columns and text shrink together to the page's width, so every value prints whole.
+                float escala = Math.Min(1f, margem.Width / (Pontos * Math.Max(1, colunas.Sum(c => grade.Splits[0].DisplayColumns[c.DataField].Width))));
+                Font fonte = new Font(grade.Font.FontFamily, grade.Font.Size * escala, grade.Font.Style), negrito = new Font(fonte, FontStyle.Bold);
+                Font cabecalho = new Font(grade.Font, FontStyle.Bold);
+                float y = margem.Top, x0 = margem.Left, altura = fonte.GetHeight(e.Graphics) + 2;
+                e.Graphics.DrawString(nomeEmpresa, cabecalho, Brushes.Black, x0, y); y += cabecalho.GetHeight(e.Graphics) + 2;
+                e.Graphics.DrawString(titulo, cabecalho, Brushes.Black, x0, y); y += cabecalho.GetHeight(e.Graphics) * 1.5f;
                 Action<string[], Font> linha = (celulas, f) =>
                 {
                     float x = x0;
                     for (int c = 0; c < colunas.Count; c++)
                     {
-                        var area = new RectangleF(x, y, grade.Splits[0].DisplayColumns[colunas[c].DataField].Width * escala, altura);
+                        var area = new RectangleF(x, y, grade.Splits[0].DisplayColumns[colunas[c].DataField].Width * Pontos * escala, altura);
                         e.Graphics.DrawString(celulas[c], f, Brushes.Black, area);
                         x += area.Width;
                     }
                     y += altura;
                 };
                 linha(colunas.Select(c => c.Caption).ToArray(), negrito);
-                while (proxima < linhas.Count && y + altura < e.MarginBounds.Bottom) linha(linhas[proxima++], fonte);
+                while (proxima < linhas.Count && y + altura < margem.Bottom) linha(linhas[proxima++], fonte);
                 e.HasMorePages = proxima < linhas.Count;
             };
             using (var previa = new PrintPreviewDialog { Document = doc, Text = titulo })
+            {
+                // Mono's preview only writes "do print here" for its print button (tag 0): it prints here.
+                ToolBar barra = previa.Controls.OfType<ToolBar>().First();
+                barra.ButtonClick += (s, e) => { if (Equals(e.Button.Tag, 0)) { doc.PrintController = new StandardPrintController(); doc.Print(); } };
                 previa.ShowDialog();
+            }
         }
 
         /// <summary>Hides the controls of the form that sist_campo_oculto lists for the program.</summary>
@@ -129,19 +142,6 @@ namespace ClasseBelvebex
         public void GeraRelatorioReports(string argumentos)
         {
             Process.Start(@"c:\Belvebex\oracle\bin\rwrun60.exe", argumentos);
-        }
-
-        /// <summary>Cells of a grid as its printout reads them.</summary>
-        static class Grade
-        {
-            public static int Linhas(C1TrueDBGrid g) { return ((System.Collections.IList)TabelaDe(g)).Count; }
-            public static object Texto(C1TrueDBGrid g, int linha, C1DataColumn c)
-            {
-                object v = g[linha, c.DataField];
-                ValueItem item = c.ValueItems.Translate ? c.ValueItems.Values.FirstOrDefault(x => Convert.ToString(x.Value) == Convert.ToString(v)) : null;
-                return item != null ? item.DisplayValue : v;
-            }
-            static object TabelaDe(C1TrueDBGrid g) { return ((CurrencyManager)new BindingContext()[g.DataSource, g.DataMember ?? ""]).List; }
         }
     }
 }

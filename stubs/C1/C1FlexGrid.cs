@@ -417,24 +417,30 @@ namespace C1.Win.C1FlexGrid
             doc.BeginPrint += (s, e) => { proxima = 1; pagina = 0; };
             doc.PrintPage += (s, e) =>
             {
+                // Drawn in points: on Mono's printer, text placed in hundredths of an inch lands as if they were points.
+                e.Graphics.PageUnit = GraphicsUnit.Point;
+                var margem = new RectangleF(e.MarginBounds.X * .72f, e.MarginBounds.Y * .72f, e.MarginBounds.Width * .72f, e.MarginBounds.Height * .72f);
                 Font fonteCab = PrintParameters.HeaderFont ?? Font, fonteRod = PrintParameters.FooterFont ?? Font;
-                float y = e.MarginBounds.Top, x0 = e.MarginBounds.Left;
-                float escala = Math.Min(1f, e.MarginBounds.Width / (float)Math.Max(1, colunas.Sum(c => c.Width)));
+                float y = margem.Top, x0 = margem.Left;
+                // Columns (screen pixels, 1/96 inch, 3/4 of a point) and text shrink together to the page's
+                // width, so every value prints whole.
+                float escala = Math.Min(1f, margem.Width / (.75f * Math.Max(1, colunas.Sum(c => c.Width))));
+                Font fonte = new Font(Font.FontFamily, Font.Size * escala, Font.Style);
                 foreach (string linha in (header ?? "").Split('\n')) { e.Graphics.DrawString(linha.Replace("\t", "   "), fonteCab, Brushes.Black, x0, y); y += fonteCab.GetHeight(e.Graphics); }
                 y += 4;
-                float alturaLinha = Font.GetHeight(e.Graphics) + 2;
+                float alturaLinha = fonte.GetHeight(e.Graphics) + 2;
                 Action<string[]> desenha = celulas =>
                 {
                     float x = x0;
                     for (int c = 0; c < colunas.Count; c++)
                     {
-                        var area = new RectangleF(x, y, colunas[c].Width * escala, alturaLinha);
-                        e.Graphics.DrawString(celulas[c], Font, Brushes.Black, area);
+                        var area = new RectangleF(x, y, colunas[c].Width * .75f * escala, alturaLinha);
+                        e.Graphics.DrawString(celulas[c], fonte, Brushes.Black, area);
                         x += area.Width;
                     }
                     y += alturaLinha;
                 };
-                float limite = e.MarginBounds.Bottom - fonteRod.GetHeight(e.Graphics);
+                float limite = margem.Bottom - fonteRod.GetHeight(e.Graphics);
                 int porPagina = 1;
                 for (float yy = y + 2 * alturaLinha; yy + alturaLinha < limite; yy += alturaLinha) porPagina++;
                 int paginas = Math.Max(1, (texto.Count - 2 + porPagina) / porPagina);
@@ -447,7 +453,12 @@ namespace C1.Win.C1FlexGrid
             };
             PrintParameters.PrintDocument = doc;
             using (var previa = new PrintPreviewDialog { Document = doc, Text = docName })
+            {
+                // Mono's preview only writes "do print here" for its print button (tag 0): it prints here.
+                ToolBar barra = previa.Controls.OfType<ToolBar>().First();
+                barra.ButtonClick += (s, e) => { if (Equals(e.Button.Tag, 0)) { doc.PrintController = new StandardPrintController(); doc.Print(); } };
                 previa.ShowDialog();
+            }
             return true;
         }
 

@@ -208,9 +208,9 @@ namespace C1.Win.C1InputPanel
                 esperaPai = C1.Win.C1TrueDBGrid.Relacao.QuandoHouverPai(dono == null ? null : dono.BindingContext, fonte, membro, Liga);
             }
             if (m == ligado) { Atualiza(); return; }
-            if (ligado != null) { ligado.PositionChanged -= Mudou; ligado.ItemChanged -= Mudou; }
+            if (ligado != null) { ligado.PositionChanged -= Mudou; ligado.ItemChanged -= Mudou; ligado.ListChanged -= Mudou; }
             ligado = m;
-            if (m != null) { m.PositionChanged += Mudou; m.ItemChanged += Mudou; }
+            if (m != null) { m.PositionChanged += Mudou; m.ItemChanged += Mudou; m.ListChanged += Mudou; }
             Atualiza();
         }
 

@@ -62,7 +62,12 @@ namespace C1.Win.C1List
         public new FlatModeEnum FlatStyle { get; set; }
         /// <summary>The selected row changed.</summary>
         public event CancelEventHandler SelChange;
-        protected override void OnSelectedIndexChanged(EventArgs e) { base.OnSelectedIndexChanged(e); SelChange?.Invoke(this, new CancelEventArgs()); }
+        /// <summary>No row selected stays so: Mono's list would move its rows' position, and the selection, back to the first row.</summary>
+        protected override void OnSelectedIndexChanged(EventArgs e)
+        {
+            if (SelectedIndex >= 0 || DataSource == null) base.OnSelectedIndexChanged(e);
+            SelChange?.Invoke(this, new CancelEventArgs());
+        }
         public void BeginInit() { }
         public void EndInit() { }
 

@@ -149,7 +149,8 @@ namespace C1.Win.C1TrueDBGrid
         public object Value { get { return Grade[Grade.Row, DataField]; } set { Grade[Grade.Row, DataField] = value; } }
 
         public object CellValue(int row) { return Grade[row, DataField]; }
-        public string CellText(int row) { return Convert.ToString(Grade[row, DataField]); }
+        /// <summary>The cell's text as the grid shows it: a translated value shows its dropdown's or value item's text.</summary>
+        public string CellText(int row) { object valor = Grade[row, DataField]; return Grade.Traduz(this, valor) ?? Convert.ToString(valor); }
     }
 
     /// <summary>How a column shows: width, visibility, lock, alignment and colours.</summary>
@@ -365,17 +366,21 @@ namespace C1.Win.C1TrueDBGrid
             if (estilo.Font != null) e.CellStyle.Font = estilo.Font;
             if (c.Exibicao.HeadingStyle.HorizontalAlignment != AlignHorzEnum.General)
                 base.Columns[e.ColumnIndex].HeaderCell.Style.Alignment = Alinhamento(c.Exibicao.HeadingStyle.HorizontalAlignment);
+            string texto = Traduz(c, e.Value);
+            if (texto != null) { e.Value = texto; e.FormattingApplied = true; }
+            Estiliza(e, c);
+        }
+
+        /// <summary>The text a column shows for a value: its dropdown's or value item's text; null when it shows the value itself.</summary>
+        internal string Traduz(C1DataColumn c, object valor)
+        {
             if (c.DropDown != null && c.DropDown.ValueTranslate)
             {
-                int linha = LinhaDaLista(c.DropDown, e.Value, false);
-                if (linha >= 0) { e.Value = Convert.ToString(c.DropDown[linha, c.DropDown.DisplayMember]); e.FormattingApplied = true; }
+                int linha = LinhaDaLista(c.DropDown, valor, false);
+                return linha < 0 ? null : Convert.ToString(c.DropDown[linha, c.DropDown.DisplayMember]);
             }
-            else if (c.ValueItems.Translate)
-            {
-                ValueItem item = c.ValueItems.Procura(e.Value, false);
-                if (item != null) { e.Value = Convert.ToString(item.DisplayValue); e.FormattingApplied = true; }
-            }
-            Estiliza(e, c);
+            ValueItem item = c.ValueItems.Translate ? c.ValueItems.Procura(valor, false) : null;
+            return item == null ? null : Convert.ToString(item.DisplayValue);
         }
 
         protected virtual void Estiliza(DataGridViewCellFormattingEventArgs e, C1DataColumn c) { }
@@ -543,8 +548,11 @@ namespace C1.Win.C1TrueDBGrid
             PrintInfo = new PrintInfo();
             AllowUserToAddRows = false;
             AllowUserToDeleteRows = true;
+            // Without AllowUpdate only a new row takes typing.
             CellBeginEdit += (s, e) =>
             {
+                var linha = e.RowIndex < Lista().Count ? Lista()[e.RowIndex] as DataRowView : null;
+                if (!alteraLinhas && (linha == null || !linha.IsNew)) { e.Cancel = true; return; }
                 var a = new BeforeColEditEventArgs(IndiceDe(e.ColumnIndex), Coluna(e.ColumnIndex));
                 if (BeforeColEdit != null) BeforeColEdit(this, a);
                 e.Cancel = a.Cancel;
@@ -614,7 +622,7 @@ namespace C1.Win.C1TrueDBGrid
         // The new-row line. Mono's DataGridView mishandles its own when bound (the list's rows land after
         // it, and each cell left in it adds another row), so the grid draws the line below its rows and a
         // click there, or Down on the last row, adds the row through the bound list as a navigator's "+" does.
-        bool adicionaLinhas = true;
+        bool adicionaLinhas, alteraLinhas = true;
 
         Rectangle LinhaNova()
         {
@@ -702,7 +710,7 @@ namespace C1.Win.C1TrueDBGrid
 
         public bool AllowAddNew { get { return adicionaLinhas; } set { adicionaLinhas = value; Invalidate(); } }
         public bool AllowDelete { get { return AllowUserToDeleteRows; } set { AllowUserToDeleteRows = value; } }
-        public bool AllowUpdate { get { return !ReadOnly; } set { ReadOnly = !value; } }
+        public bool AllowUpdate { get { return alteraLinhas; } set { alteraLinhas = value; } }
         public bool AllowSort { get; set; } = true;
         public bool AllowDrag { get; set; }
         public bool AllowRowSelect { get; set; }

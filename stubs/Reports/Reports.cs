@@ -95,19 +95,26 @@ namespace Reports
             doc.BeginPrint += (s, e) => proxima = 0;
             doc.PrintPage += (s, e) =>
             {
+                // Drawn in points: on Mono's printer, text placed in hundredths of an inch lands as if they were points.
+                e.Graphics.PageUnit = GraphicsUnit.Point;
                 using (var fonte = new Font(FontFamily.GenericMonospace, 8))
                 {
-                    float y = e.MarginBounds.Top, altura = fonte.GetHeight(e.Graphics);
-                    while (proxima < relatorio.Count && y + altura < e.MarginBounds.Bottom)
+                    float y = e.MarginBounds.Top * .72f, altura = fonte.GetHeight(e.Graphics);
+                    while (proxima < relatorio.Count && y + altura < e.MarginBounds.Bottom * .72f)
                     {
-                        e.Graphics.DrawString(relatorio[proxima++].Replace("\t", "  |  "), fonte, Brushes.Black, e.MarginBounds.Left, y);
+                        e.Graphics.DrawString(relatorio[proxima++].Replace("\t", "  |  "), fonte, Brushes.Black, e.MarginBounds.Left * .72f, y);
                         y += altura;
                     }
                 }
                 e.HasMorePages = proxima < relatorio.Count;
             };
             using (var previa = new PrintPreviewDialog { Document = doc, Text = titulo })
+            {
+                // Mono's preview only writes "do print here" for its print button (tag 0): it prints here.
+                ToolBar barra = previa.Controls.OfType<ToolBar>().First();
+                barra.ButtonClick += (s, e) => { if (Equals(e.Button.Tag, 0)) { doc.PrintController = new StandardPrintController(); doc.Print(); } };
                 previa.ShowDialog();
+            }
         }
     }
 }
