@@ -104,9 +104,10 @@ namespace C1.Win.C1InputPanel
         public bool Pressed { get { return botao.Checked; } set { botao.Checked = value; } }
         public event EventHandler Click;
         protected virtual void OnClick(EventArgs e) { if (Click != null) Click(this, e); }
-        /// <summary>Clicks the button as its user would.</summary>
+        /// <summary>Clicks the button as its user would: the focus comes to it first.</summary>
         public void PerformClick()
         {
+            botao.Focus();
             if (CheckOnClick) botao.Checked = !botao.Checked;
             OnClick(EventArgs.Empty);
         }
@@ -202,11 +203,11 @@ namespace C1.Win.C1InputPanel
         {
             if (esperaPai != null) { esperaPai(); esperaPai = null; }
             CurrencyManager m = Gerente();
+            Control dono = Painel == null ? null : (Control)Painel.FindForm() ?? Painel;
             if (m == null && fonte != null)
-            {
-                Control dono = Painel == null ? null : (Control)Painel.FindForm() ?? Painel;
                 esperaPai = C1.Win.C1TrueDBGrid.Relacao.QuandoHouverPai(dono == null ? null : dono.BindingContext, fonte, membro, Liga);
-            }
+            else if (m != null)
+                C1.Win.C1TrueDBGrid.Relacao.SegueOPai(dono.BindingContext, fonte, membro);
             if (m == ligado) { Atualiza(); return; }
             if (ligado != null) { ligado.PositionChanged -= Mudou; ligado.ItemChanged -= Mudou; ligado.ListChanged -= Mudou; }
             ligado = m;

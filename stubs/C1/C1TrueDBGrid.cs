@@ -273,7 +273,7 @@ namespace C1.Win.C1TrueDBGrid
                 // The source first, then its member: Mono drops a member given before the source.
                 base.DataSource = fonte;
                 base.DataMember = membro;
-                esperaPai = Relacao.SegueOPai(BindingContext, fonte, membro);
+                Relacao.SegueOPai(BindingContext, fonte, membro);
             }
             Sincroniza();
         }
@@ -508,25 +508,28 @@ namespace C1.Win.C1TrueDBGrid
         }
 
         /// <summary>
-        /// A relation's rows follow the parent's current row when it changes, as in .NET (a new parent row
-        /// given its key after the rows were bound): Mono's related manager follows the position only.
-        /// Returns what stops the following.
+        /// A relation's rows follow the parent's current row, once per relation: also when that row's key
+        /// changes, as in .NET (a new parent row given its key after the rows were bound), and not while the
+        /// parent has no current row (cleared for a refresh): Mono's related manager then throws, and the
+        /// parent's manager stops before its grids hear of the change.
         /// </summary>
-        public static Action SegueOPai(BindingContext contexto, object fonte, string membro)
+        public static void SegueOPai(BindingContext contexto, object fonte, string membro)
         {
             int ponto = membro.LastIndexOf('.');
-            if (contexto == null || ponto < 0) return null;
+            if (contexto == null || ponto < 0) return;
             var pai = contexto[fonte, membro.Substring(0, ponto)] as CurrencyManager;
             BindingManagerBase filhas = contexto[fonte, membro];
             MethodInfo segue = filhas.GetType().GetMethod("parent_PositionChanged", BindingFlags.NonPublic | BindingFlags.Instance);
-            if (pai == null || segue == null) return null;
-            ListChangedEventHandler mudou = (s, e) =>
-            {
-                if (e.ListChangedType == ListChangedType.ItemChanged && e.NewIndex == pai.Position) segue.Invoke(filhas, new object[] { s, EventArgs.Empty });
-            };
-            pai.ListChanged += mudou;
-            return () => pai.ListChanged -= mudou;
+            object marca;
+            if (pai == null || segue == null || seguidas.TryGetValue(filhas, out marca)) return;
+            seguidas.Add(filhas, pai);
+            var original = (EventHandler)Delegate.CreateDelegate(typeof(EventHandler), filhas, segue);
+            pai.PositionChanged -= original;
+            pai.PositionChanged += (s, e) => { if (pai.Position >= 0) original(s, e); };
+            pai.ListChanged += (s, e) => { if (e.ListChangedType == ListChangedType.ItemChanged && e.NewIndex == pai.Position) original(s, EventArgs.Empty); };
         }
+
+        static readonly System.Runtime.CompilerServices.ConditionalWeakTable<BindingManagerBase, object> seguidas = new System.Runtime.CompilerServices.ConditionalWeakTable<BindingManagerBase, object>();
     }
 
     /// <summary>A grid cell whose typed text is first turned into the value that text shows (GradeBase.Valor).</summary>

@@ -267,20 +267,43 @@ Public Class TelasTests
         Return CType(f.BindingContext(Dialogos.Campo(Of DataSet)(f, "ds"), tabela), CurrencyManager)
     End Function
 
-    ''' <summary>Types into the first row's cell of the column, as the user does in the grid.</summary>
+    Private Shared Function IndiceDa(ByVal grade As DataGridView, ByVal nome As String) As Integer
+        Return grade.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.DataPropertyName.ToLower() = nome).Index
+    End Function
+
+    ''' <summary>Types into the current row's cell of the column (the first row's when none), through the grid's editor.</summary>
     Private Shared Sub Digita(ByVal grade As DataGridView, ByVal coluna As String, ByVal texto As String)
-        grade.CurrentCell = grade.Rows(0).Cells(grade.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.DataPropertyName.ToLower() = coluna).Index)
+        grade.CurrentCell = grade.Rows(If(grade.CurrentCell Is Nothing, 0, grade.CurrentCell.RowIndex)).Cells(IndiceDa(grade, coluna))
         grade.BeginEdit(True)
         grade.EditingControl.Text = texto
         grade.EndEdit()
     End Sub
 
-    Private Shared Sub Nova(ByVal lista As CurrencyManager, ByVal ParamArray valores() As Object)
-        lista.AddNew()
-        For i As Integer = 0 To valores.Length - 1 Step 2
-            CType(lista.Current, DataRowView)(CStr(valores(i))) = valores(i + 1)
+    ''' <summary>Clicks the grid's new-row line under the first column given and types the row's cells (column, text, ...).</summary>
+    Private Shared Sub NovaNaGrade(ByVal grade As DataGridView, ByVal ParamArray celulas() As String)
+        grade.Focus()
+        Dim y As Integer = If(grade.Rows.Count = 0, grade.ColumnHeadersHeight, grade.GetRowDisplayRectangle(grade.Rows.Count - 1, False).Bottom) + 3
+        Dialogos.Chama(grade, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, grade.GetColumnDisplayRectangle(IndiceDa(grade, celulas(0)), True).X + 3, y, 0))
+        Application.DoEvents()
+        For i As Integer = 0 To celulas.Length - 1 Step 2
+            Digita(grade, celulas(i), celulas(i + 1))
         Next
-        lista.EndCurrentEdit()
+    End Sub
+
+    ''' <summary>What the grid shows in the column, row by row.</summary>
+    Private Shared Function Mostra(ByVal grade As DataGridView, ByVal coluna As String) As String()
+        Return grade.Rows.Cast(Of DataGridViewRow)().Select(Function(r) Convert.ToString(r.Cells(IndiceDa(grade, coluna)).FormattedValue)).ToArray()
+    End Function
+
+    ''' <summary>Clicks a button of the screen's input panels.</summary>
+    Private Shared Sub Aperta(ByVal f As Form, ByVal botao As String)
+        Dialogos.Campo(Of C1.Win.C1InputPanel.InputButton)(f, botao).PerformClick()
+    End Sub
+
+    ''' <summary>Clicks an item of a navigator ("novo", "apaga", "ultimo"...).</summary>
+    Private Shared Sub Navega(ByVal f As Form, ByVal navegador As String, ByVal item As String)
+        Dialogos.Campo(Of ToolStripButton)(Dialogos.Campo(Of Object)(f, navegador), item).PerformClick()
+        Application.DoEvents()
     End Sub
 
     <Fact>
@@ -288,23 +311,29 @@ Public Class TelasTests
         Erp("delete from sist_ruas; delete from sist_cidade; insert into sist_cidade (codigo, descricao) values (100, 'CAMPINAS')")
         Dim f As Form = Abre("Ruas, Bairros, Cidades, Regiões, UF e paises")
         Try
-            Nova(Linhas(f, "SIST_RUAS"), "codigo", 1, "descricao", "RUA DAS FLORES")
-            Nova(Linhas(f, "SIST_RUAS"), "codigo", 2, "descricao", "RUA ERRADA")
-            Dialogos.Campo(Of C1.Win.C1InputPanel.InputButton)(f, "BtGravarRuas").PerformClick()
-            Linhas(f, "SIST_RUAS").RemoveAt(1)
-            Dialogos.Campo(Of C1.Win.C1InputPanel.InputButton)(f, "BtGravarRuas").PerformClick()
+            Dim ruas As DataGridView = Dialogos.Campo(Of DataGridView)(f, "c1TDBGridRua")
+            NovaNaGrade(ruas, "codigo", "1", "descricao", "rua das flores")
+            NovaNaGrade(ruas, "codigo", "2", "descricao", "rua errada")
+            ' Gravar takes the row still being typed: the click leaves the grid.
+            Aperta(f, "BtGravarRuas")
+            Assert.Equal("1 RUA DAS FLORES,2 RUA ERRADA", ErpValor("select string_agg(codigo||' '||descricao, ',' order by codigo) from sist_ruas"))
+            Navega(f, "NavSIST_RUA", "apaga")
+            Aperta(f, "BtGravarRuas")
             Assert.Equal("1 RUA DAS FLORES", ErpValor("select string_agg(codigo||' '||descricao, ',') from sist_ruas"))
             Erp("update sist_ruas set descricao = 'RUA DOS IPES' where codigo = 1")
-            Dialogos.Campo(Of C1.Win.C1InputPanel.InputButton)(f, "BtRefreshRuas").PerformClick()
-            Assert.Equal("RUA DOS IPES", CType(Linhas(f, "SIST_RUAS").Current, DataRowView)("descricao"))
-            Digita(Dialogos.Campo(Of DataGridView)(f, "c1TDBGridRua"), "descricao", "rua das acacias")
-            Assert.Equal("RUA DAS ACACIAS", CType(Linhas(f, "SIST_RUAS").Current, DataRowView)("descricao"))
-            Dialogos.Campo(Of C1.Win.C1InputPanel.InputButton)(f, "BtImprimirRua").PerformClick()
+            Aperta(f, "BtRefreshRuas")
+            Assert.Equal({"RUA DOS IPES"}, Mostra(ruas, "descricao"))
+            Digita(ruas, "descricao", "rua das acacias")
+            Assert.Equal({"RUA DAS ACACIAS"}, Mostra(ruas, "descricao"))
+            Aperta(f, "BtImprimirRua")
             Assert.Single(Dialogos.Mensagens)
 
-            Nova(Linhas(f, "SIST_CIDADE"), "descricao", "LIMEIRA")
-            Nova(Linhas(f, "SIST_CIDADE"), "descricao", "AMPARO")
-            Dialogos.Campo(Of C1.Win.C1InputPanel.InputButton)(f, "BtGravarCidade").PerformClick()
+            Dim cidades As DataGridView = Dialogos.Campo(Of DataGridView)(f, "c1TDBGridCidade")
+            MostraGuia(cidades)
+            Assert.Equal(cidades.Parent.ClientSize, cidades.Size)
+            NovaNaGrade(cidades, "descricao", "LIMEIRA")
+            NovaNaGrade(cidades, "descricao", "AMPARO")
+            Aperta(f, "BtGravarCidade")
             Assert.Equal("100 CAMPINAS,101 LIMEIRA,102 AMPARO", ErpValor("select string_agg(codigo||' '||descricao, ',' order by codigo) from sist_cidade"))
         Finally
             f.Close()
@@ -338,22 +367,30 @@ Public Class TelasTests
     End Sub
 
     <Fact>
-    Public Sub Estados_gravam_com_os_cfop_escolhidos_na_lista()
+    Public Sub Estados_gravam_com_os_cfop_escolhidos_na_lista_e_recarregam()
         Erp("delete from sist_cidade; delete from sist_estado_cfop; delete from sist_estado; delete from fisc_nat_operacao; " &
             "insert into fisc_nat_operacao values (1, 5102, 1, 'VENDA', 'VENDA DE MERCADORIA'), (1, 5405, 2, 'ST', 'VENDA COM ST'); " &
             "insert into sist_estado (codigo, descricao, sigla) values (35, 'SAO PAULO', 'SP')")
         Dim f As Form = Abre("Ruas, Bairros, Cidades, Regiões, UF e paises")
         Try
-            Nova(Linhas(f, "SIST_ESTADO"), "codigo", 33, "descricao", "RIO DE JANEIRO", "sigla", "RJ")
-            Linhas(f, "SIST_ESTADO").Position = 0
-            Dim cfops As DataGridView = Dialogos.Campo(Of DataGridView)(f, "c1TDBGridEstadoCFOP")
-            MostraGuia(cfops)
-            Linhas(f, "SIST_ESTADO.EstadoCFOP").AddNew()
-            Digita(cfops, "cfop", "VENDA DE MERCADORIA")
-            Linhas(f, "SIST_ESTADO.EstadoCFOP").EndCurrentEdit()
-            Dialogos.Campo(Of C1.Win.C1InputPanel.InputButton)(f, "BtGravarEstados").PerformClick()
+            Dim estados As DataGridView = Dialogos.Campo(Of DataGridView)(f, "c1TDBGridEstado")
+            MostraGuia(estados)
+            Navega(f, "NavSIST_ESTADO", "novo")
+            Digita(estados, "codigo", "33")
+            Digita(estados, "descricao", "rio de janeiro")
+            Digita(estados, "sigla", "RJ")
+            estados.CurrentCell = estados.Rows(0).Cells(IndiceDa(estados, "sigla"))
+            NovaNaGrade(Dialogos.Campo(Of DataGridView)(f, "c1TDBGridEstadoCFOP"), "cfop", "VENDA DE MERCADORIA")
+            Aperta(f, "BtGravarEstados")
             Assert.Equal({"Tabela de estado gravada com sucesso"}, Dialogos.Mensagens)
             Assert.Equal("RJ|SP 35 5102 1 VENDA 1 1", ErpValor("select (select string_agg(sigla, '|' order by sigla) from sist_estado)||' '||c.estado||' '||c.cfop||' '||c.cfop_seq||' '||c.tipo_saida||' '||c.empresa||' '||c.filial from sist_estado_cfop c"))
+
+            ' A refresh lays the grid again from its rows: the last one is reached.
+            Erp("insert into sist_estado (codigo, descricao, sigla) values (41, 'PARANA', 'PR')")
+            Aperta(f, "BtRefreshEstados")
+            Navega(f, "NavSIST_ESTADO", "ultimo")
+            Assert.Equal({"SP", "RJ", "PR"}.OrderBy(Function(x) x), Mostra(estados, "sigla").OrderBy(Function(x) x))
+            Assert.Equal(2, estados.CurrentCell.RowIndex)
         Finally
             f.Close()
         End Try
@@ -364,16 +401,18 @@ Public Class TelasTests
         Erp("delete from crec_cobranca; delete from crec_alinea")
         Dim f As Form = Abre("Cadastro de tabelas básicas do financeiro")
         Try
-            Nova(Linhas(f, "CREC_COBRANCA"), "codigo", 1, "nome", "CARTEIRA")
-            Nova(Linhas(f, "crec_alinea"), "codigo", 11, "nome", "SEM FUNDOS")
+            NovaNaGrade(Dialogos.Campo(Of DataGridView)(f, "c1TDBGridCobranca"), "codigo", "1", "nome", "carteira")
+            Dim alineas As DataGridView = Dialogos.Campo(Of DataGridView)(f, "c1TDBGridCrecAlinea")
+            MostraGuia(alineas)
+            NovaNaGrade(alineas, "codigo", "11", "nome", "SEM FUNDOS")
             Dialogos.Respostas.Enqueue("Yes")
-            Dialogos.Campo(Of C1.Win.C1InputPanel.InputButton)(f, "btGravarTipoCobranca").PerformClick()
+            Aperta(f, "BtGravarCrecAlineas")
             Assert.Equal({"Deseja gravar?", "Gravado com sucesso"}, Dialogos.Mensagens)
             Assert.Equal("CARTEIRA N|SEM FUNDOS S", ErpValor("select (select nome||' '||titulo_descontado from crec_cobranca)||'|'||(select nome||' '||cheque_devolvido from crec_alinea) from dual"))
             Erp("update crec_alinea set nome = 'CONTA ENCERRADA'")
-            Dialogos.Campo(Of C1.Win.C1InputPanel.InputButton)(f, "BtAtualizaLocalEstoque").PerformClick()
-            Assert.Equal("CONTA ENCERRADA", CType(Linhas(f, "crec_alinea").Current, DataRowView)("nome"))
-            Dialogos.Campo(Of C1.Win.C1InputPanel.InputButton)(f, "BtImprimirCrecAlineas").PerformClick()
+            Aperta(f, "BtAtualizaLocalEstoque")
+            Assert.Equal({"CONTA ENCERRADA"}, Mostra(alineas, "nome"))
+            Aperta(f, "BtImprimirCrecAlineas")
             Assert.Contains("[Cadastro de tabelas básicas do financeiro]", Dialogos.Mensagens)
         Finally
             f.Close()
@@ -388,46 +427,46 @@ Public Class TelasTests
         CType(pagina.Parent, TabControl).SelectedTab = CType(pagina, TabPage)
     End Sub
 
-    ''' <summary>Adds a row with the tab's navigator, as its user does, and lets the screen give it its defaults.</summary>
-    Private Shared Function NovaPeloNavegador(ByVal f As Form, ByVal navegador As String, ByVal tabela As String) As DataRowView
-        Dialogos.Campo(Of ToolStripButton)(Dialogos.Campo(Of Object)(f, navegador), "novo").PerformClick()
-        Application.DoEvents()
-        Return CType(Linhas(f, tabela).Current, DataRowView)
-    End Function
-
     <Fact>
-    Public Sub Tabelas_do_pcp_recarregam_dao_os_padroes_as_linhas_novas_datam_a_inativacao_e_gravam_ao_fechar()
+    Public Sub Tabelas_do_pcp_recarregam_numeram_as_linhas_novas_dao_os_padroes_datam_a_inativacao_e_gravam_ao_fechar()
         Erp("delete from enge_aplicacao; delete from enge_disposicao; delete from enge_material_tipo; delete from enge_medidas; delete from sist_campo_oculto; " &
-            "insert into sist_campo_oculto values (1559, 'c1PainelGradeMedidas')")
+            "alter sequence enge_aplicacao_seq restart; alter sequence enge_disposicao_seq restart; insert into sist_campo_oculto values (1559, 'c1PainelGradeMedidas')")
         Dim f As Form = Abre("Tabelas do PCP")
         Try
             MostraGuia(Dialogos.Campo(Of Control)(f, "c1PainelMedidas"))
             Assert.Equal({True, False}, {Dialogos.Campo(Of Control)(f, "c1PainelMedidas").Visible, Dialogos.Campo(Of Control)(f, "c1PainelGradeMedidas").Visible})
-
             Erp("insert into enge_medidas values (9, 'MILIMETRO')")
-            Dialogos.Campo(Of C1.Win.C1InputPanel.InputButton)(f, "BtRefreshAplicacao").PerformClick()
+            Aperta(f, "BtRefreshAplicacao")
             Assert.Equal("MILIMETRO", CType(Linhas(f, "enge_medidas").Current, DataRowView)("descricao"))
 
-            MostraGuia(Dialogos.Campo(Of Control)(f, "c1TDBGridEngeAplicacao"))
-            Dim aplicacao As DataRowView = NovaPeloNavegador(f, "NavEnge_aplicacao", "enge_aplicacao")
-            aplicacao("codigo") = 1
-            aplicacao("descricao") = "FACHADA"
-            MostraGuia(Dialogos.Campo(Of Control)(f, "c1TDBGridEngeDisposicao"))
-            Dim disposicao As DataRowView = NovaPeloNavegador(f, "NavEnge_disposicao", "enge_disposicao")
-            disposicao("codigo") = 2
-            disposicao("descricao") = "REFAZER"
-            MostraGuia(Dialogos.Campo(Of Control)(f, "c1TDBGridEngeMaterialTipo"))
-            Dim material As DataRowView = NovaPeloNavegador(f, "Nav_enge_material_tipo", "enge_material_tipo")
-            material("codigo") = 3
-            material("descricao") = "ACO 1020"
-            Linhas(f, "enge_material_tipo").EndCurrentEdit()
-            Digita(Dialogos.Campo(Of DataGridView)(f, "c1TDBGridEngeMaterialTipo"), "ativo", "Não")
+            ' The codes are locked: the database numbers the new rows, the screen shows them after its reload.
+            Dim aplicacao As DataGridView = Dialogos.Campo(Of DataGridView)(f, "c1TDBGridEngeAplicacao")
+            MostraGuia(aplicacao)
+            NovaNaGrade(aplicacao, "descricao", "FACHADA")
+            NovaNaGrade(aplicacao, "descricao", "PAINEL")
+            Dim disposicao As DataGridView = Dialogos.Campo(Of DataGridView)(f, "c1TDBGridEngeDisposicao")
+            MostraGuia(disposicao)
+            NovaNaGrade(disposicao, "descricao", "REFAZER")
+            NovaNaGrade(disposicao, "descricao", "SUCATA")
+            Dialogos.Respostas.Enqueue("Yes")
+            Aperta(f, "BtGravarAplicacao")
+            Assert.Equal({"Deseja gravar?", "Cadastro salvo com sucesso"}, Dialogos.Mensagens)
+            Assert.Equal({"1", "2"}, Mostra(aplicacao, "codigo"))
+            Assert.Equal("1 FACHADA S,2 PAINEL S|1 1 REFAZER 1,1 2 SUCATA 1", ErpValor("select (select string_agg(codigo||' '||descricao||' '||ativo, ',' order by codigo) from enge_aplicacao)||'|'||" &
+                "(select string_agg(empresa||' '||codigo||' '||descricao||' '||controle, ',' order by codigo) from enge_disposicao) from dual"))
 
+            MostraGuia(aplicacao)
+            Digita(aplicacao, "descricao", "FACHADA VENTILADA")
+            Dim material As DataGridView = Dialogos.Campo(Of DataGridView)(f, "c1TDBGridEngeMaterialTipo")
+            MostraGuia(material)
+            NovaNaGrade(material, "codigo", "3", "descricao", "ACO 1020")
+            Digita(material, "ativo", "Não")
+            Dialogos.Mensagens.Clear()
             Dialogos.Respostas.Enqueue("Yes")
             f.Close()
             Assert.Equal({"Deseja gravar antes de sair? ", "Cadastro salvo com sucesso"}, Dialogos.Mensagens)
-            Assert.Equal("FACHADA S|1 REFAZER 1|1 ACO 1020 N " & Date.Today.ToString("dd/MM/yyyy"), ErpValor("select (select descricao||' '||ativo from enge_aplicacao)||'|'||" &
-                "(select empresa||' '||descricao||' '||controle from enge_disposicao)||'|'||(select empresa||' '||descricao||' '||ativo||' '||to_char(data_inativo, 'dd/mm/yyyy') from enge_material_tipo) from dual"))
+            Assert.Equal("FACHADA VENTILADA|1 ACO 1020 N " & Date.Today.ToString("dd/MM/yyyy"), ErpValor("select (select descricao from enge_aplicacao where codigo = 1)||'|'||" &
+                "(select empresa||' '||descricao||' '||ativo||' '||to_char(data_inativo, 'dd/mm/yyyy') from enge_material_tipo) from dual"))
         Finally
             f.Close()
         End Try
@@ -485,37 +524,51 @@ Public Class TelasTests
     End Sub
 
     <Fact>
-    Public Sub Tabelas_do_produto_gravam_tipos_colecoes_numeradas_e_o_ean_do_grupo_imprimem_recarregam_e_gravam_ao_fechar()
+    Public Sub Tabelas_do_produto_gravam_tipos_colecoes_numeradas_grupos_com_ean_e_subgrupos_imprimem_recarregam_e_gravam_ao_fechar()
         Erp("delete from enge_produto_tipo_estoque; delete from enge_produto_tipo; delete from enge_linha; delete from enge_colecao; delete from admm_sub_grupo; delete from admm_grupo; " &
-            "delete from esto_tipo; insert into esto_tipo values (1, 'LOJA'); insert into enge_colecao values (4, 'INVERNO')")
+            "delete from esto_tipo; insert into esto_tipo values (1, 'LOJA'); insert into enge_colecao values (4, 'INVERNO'); alter sequence pkgbelvebex.codigo_barras_seq restart")
         Dim f As Form = Abre("Tabelas do Produto")
         Try
-            Nova(Linhas(f, "enge_produto_tipo"), "codigo", "P", "descricao", "PRODUTO")
-            Nova(Linhas(f, "enge_produto_tipo.TipoXEstoque"), "estoque", 1)
-            MostraGuia(Dialogos.Campo(Of Control)(f, "c1TDBGridEngeColecao"))
-            NovaPeloNavegador(f, "NavEnge_colecao", "enge_colecao")("nome") = "VERAO"
-            MostraGuia(Dialogos.Campo(Of Control)(f, "c1TDBGridAdmmGrupoProduto"))
-            Dim grupoNovo As DataRowView = NovaPeloNavegador(f, "NavAdmmGrupo", "admm_grupo")
-            grupoNovo("codigo") = 20
-            grupoNovo("nome") = "FIXADORES"
-            Linhas(f, "admm_grupo").EndCurrentEdit()
-            Dim grupo As Control = Dialogos.Campo(Of Control)(f, "c1TDBGridAdmmGrupoProduto")
-            Dialogos.Chama(f, "c1TDBGridAdmmGrupoProduto_ButtonClick", grupo, EventArgs.Empty)
-            Assert.Equal("7890010000014", CType(Linhas(f, "admm_grupo").Current, DataRowView)("codigo_barra"))
-            Dialogos.Chama(f, "c1TDBGridAdmmGrupoProduto_ButtonClick", grupo, EventArgs.Empty)
-            Assert.Equal({"Este grupo já possui código de barras gerado"}, Dialogos.Mensagens)
-            Dialogos.Respostas.Enqueue("Yes")
-            Dialogos.Campo(Of C1.Win.C1InputPanel.InputButton)(f, "BtGravarGrupo").PerformClick()
-            Assert.Equal("Cadastro salvo com sucesso", Dialogos.Mensagens.Last())
-            Dialogos.Campo(Of C1.Win.C1InputPanel.InputButton)(f, "BtImprimirTipoProduto").PerformClick()
-            Assert.Contains("[" & f.Text & "]", Dialogos.Mensagens)
-            Assert.Equal("PRODUTO 1|4 INVERNO,5 VERAO|7890010000014 1 S", ErpValor("select (select t.descricao||' '||e.estoque from enge_produto_tipo t, enge_produto_tipo_estoque e where e.tipo = t.codigo)||'|'||" &
-                "(select string_agg(codigo||' '||nome, ',' order by codigo) from enge_colecao)||'|'||(select codigo_barra||' '||empresa||' '||ativo from admm_grupo) from dual"))
+            NovaNaGrade(Dialogos.Campo(Of DataGridView)(f, "c1TDBGridEngeProdutoTipo"), "codigo", "P", "descricao", "PRODUTO")
+            NovaNaGrade(Dialogos.Campo(Of DataGridView)(f, "c1TDBGridEngeProdutoTipoEstoque"), "estoque", "LOJA")
+            Dim colecoes As DataGridView = Dialogos.Campo(Of DataGridView)(f, "c1TDBGridEngeColecao")
+            MostraGuia(colecoes)
+            NovaNaGrade(colecoes, "nome", "VERAO")
 
+            ' Two groups coded before one save get different codes; the button cell answers a click.
+            Dim grupos As DataGridView = Dialogos.Campo(Of DataGridView)(f, "c1TDBGridAdmmGrupoProduto")
+            MostraGuia(grupos)
+            For Each grupo As String() In {New String() {"20", "FIXADORES"}, New String() {"21", "PORCAS"}}
+                NovaNaGrade(grupos, "codigo", grupo(0), "nome", grupo(1))
+                Dialogos.Chama(grupos, "OnCellClick", New DataGridViewCellEventArgs(IndiceDa(grupos, "gerar_codigo"), grupos.CurrentCell.RowIndex))
+            Next
+            Assert.Equal({"7890010000014", "7890010000021"}, Mostra(grupos, "codigo_barra"))
+            Dialogos.Chama(grupos, "OnCellClick", New DataGridViewCellEventArgs(IndiceDa(grupos, "gerar_codigo"), 1))
+            Assert.Equal({"Este grupo já possui código de barras gerado"}, Dialogos.Mensagens)
+
+            ' A sub-group code of more than 3 characters is refused as it is typed; the new row takes its group, company and Ativo.
+            grupos.CurrentCell = grupos.Rows(0).Cells(IndiceDa(grupos, "nome"))
+            Dim subgrupos As DataGridView = Dialogos.Campo(Of DataGridView)(f, "c1TDBGridAdmmSubGrupoProduto")
+            NovaNaGrade(subgrupos, "sub_grupo", "ABCD")
+            Assert.Equal("O limite máximo para o código do sub-grupo é de 3 caracteres", Dialogos.Mensagens.Last())
+            Digita(subgrupos, "sub_grupo", "A")
+            Digita(subgrupos, "nome", "PARAFUSOS")
+            Dialogos.Respostas.Enqueue("Yes")
+            Aperta(f, "BtGravarGrupo")
+            Assert.Equal("Cadastro salvo com sucesso", Dialogos.Mensagens.Last())
+            Aperta(f, "BtImprimirTipoProduto")
+            Assert.Contains("[" & f.Text & "]", Dialogos.Mensagens)
+            Assert.Equal("PRODUTO 1|4 INVERNO,5 VERAO|20 7890010000014 1 S,21 7890010000021 1 S|1 20 A PARAFUSOS S", ErpValor("select (select t.descricao||' '||e.estoque from enge_produto_tipo t, enge_produto_tipo_estoque e where e.tipo = t.codigo)||'|'||" &
+                "(select string_agg(codigo||' '||nome, ',' order by codigo) from enge_colecao)||'|'||(select string_agg(codigo||' '||codigo_barra||' '||empresa||' '||ativo, ',' order by codigo) from admm_grupo)||'|'||" &
+                "(select empresa||' '||grupo||' '||sub_grupo||' '||nome||' '||ativo from admm_sub_grupo) from dual"))
+
+            ' After a refresh the grid follows its rows: moving on and adding a row keep the screen working.
             Erp("update enge_colecao set nome = 'OUTONO' where codigo = 4")
-            Dialogos.Campo(Of C1.Win.C1InputPanel.InputButton)(f, "BtRefreshColecao").PerformClick()
-            Assert.Equal("OUTONO", CType(Linhas(f, "enge_colecao").List(0), DataRowView)("nome"))
-            NovaPeloNavegador(f, "NavEnge_colecao", "enge_colecao")("nome") = "PRIMAVERA"
+            MostraGuia(colecoes)
+            Aperta(f, "BtRefreshColecao")
+            Navega(f, "NavEnge_colecao", "proximo")
+            NovaNaGrade(colecoes, "nome", "PRIMAVERA")
+            Assert.Equal({"OUTONO", "VERAO", "PRIMAVERA"}, Mostra(colecoes, "nome"))
             Dialogos.Mensagens.Clear()
             Dialogos.Respostas.Enqueue("Yes")
             f.Close()
