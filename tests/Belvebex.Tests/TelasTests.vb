@@ -73,6 +73,48 @@ Public Class TelasTests
     End Sub
 
     ''' <summary>
+    ''' The ERP as Belvebex.exe starts it (Main): a neighbourhood saved with a code that exists fails in
+    ''' the screen's handler, reached by a real click on Gravar; the error is shown and the ERP goes on.
+    ''' </summary>
+    <Fact>
+    Public Sub Erro_de_uma_tela_e_mostrado_e_o_erp_continua()
+        Erp("delete from sist_bairro; insert into sist_bairro values (1, 'CENTRO')")
+        Dim passo As Integer = 0
+        Dim continua As Boolean = False
+        Dim roteiro As New Timer() With {.Interval = 300}
+        AddHandler roteiro.Tick,
+            Sub()
+                Dim conecta As Form = Global.Belvebex.BelvebexConecta.Default
+                If passo = 0 AndAlso conecta.Visible Then
+                    passo = 1
+                    Dialogos.Campo(Of TextBox)(conecta, "txtUsuario").Text = "suporte"
+                    Dialogos.Campo(Of TextBox)(conecta, "txtSenha").Text = "suporte"
+                    Dialogos.Campo(Of Button)(conecta, "btConectar").PerformClick()
+                ElseIf passo = 1 AndAlso Global.Belvebex.Belvebex.Default.Visible Then
+                    passo = 2
+                    Dim principal As Form = Global.Belvebex.Belvebex.Default
+                    principal.MainMenuStrip.Items.Cast(Of ToolStripMenuItem)().SelectMany(Function(m) m.DropDownItems.Cast(Of ToolStripMenuItem)()).Single(Function(i) i.Text.StartsWith("Ruas")).PerformClick()
+                    Dim bairros As DataGridView = Dialogos.Campo(Of DataGridView)(principal.ActiveMdiChild, "c1TDBGridBairro")
+                    MostraGuia(bairros)
+                    NovaNaGrade(bairros, "codigo", "1", "descricao", "JARDIM")
+                    Dim gravar As Control = principal.ActiveMdiChild.Controls.Find("BtGravarBairro", True).Single()
+                    Dim ponto As Drawing.Point = gravar.PointToScreen(New Drawing.Point(gravar.Width \ 2, gravar.Height \ 2))
+                    Process.Start("xdotool", "mousemove " & ponto.X & " " & ponto.Y & " click 1").WaitForExit()
+                ElseIf passo = 2 AndAlso Dialogos.Mensagens.Count > 0 Then
+                    passo = 3
+                    continua = Global.Belvebex.Belvebex.Default.ActiveMdiChild IsNot Nothing AndAlso Global.Belvebex.Belvebex.Default.ActiveMdiChild.Visible
+                    Global.Belvebex.Belvebex.Default.Close()
+                End If
+            End Sub
+        roteiro.Start()
+        Global.Belvebex.Belvebex.Main()
+        roteiro.Dispose()
+        Assert.Equal(3, passo)
+        Assert.True(continua)
+        Assert.Matches("duplicate key value violates unique constraint ""sist_bairro_pkey""", Dialogos.Mensagens.Single())
+    End Sub
+
+    ''' <summary>
     ''' Five open titles of 2025, two due in March and three in April (one with no representative, one
     ''' in dollars at 5 reais), T1
     ''' split 40/60 between two revenue accounts; a cancelled title stays out. Then the report, for 2025.
@@ -103,6 +145,7 @@ Public Class TelasTests
         Try
             Dialogos.Campo(Of Button)(f, "BtGerarConsulta_1").PerformClick()
             Dim fg As C1.Win.C1FlexGrid.C1FlexGrid = Dialogos.Campo(Of C1.Win.C1FlexGrid.C1FlexGrid)(f, "fgVencto")
+            Assert.Equal(fg.Parent.ClientSize, fg.Size)
             Dim titulos = Enumerable.Range(1, fg.Rows.Count - 1).Select(Function(r) Convert.ToString(fg(r, "titulo")) & "=" & CDec(fg(r, "valor_aberto")).ToString("0.##")).ToArray()
             Assert.Equal({"=250", "=150", "T1=100", "T2=50", "=100", "T3=30", "T5=20", "T6=50"}, titulos)
             Assert.Equal({"2025/março", "2025/abril"}, {fg(3, "quebra_vencto"), fg(6, "quebra_vencto")})
@@ -179,8 +222,14 @@ Public Class TelasTests
     Public Sub Contas_a_receber_imprime_a_guia_e_procura_o_cliente_pelo_nome()
         Dim f As Form = AbreContasReceber()
         Try
-            Dialogos.Campo(Of Button)(f, "BtImprimir_1").PerformClick()
+            ' Values print whole though the columns shrink to the page.
+            Erp("update crec_titulo set saldo = 12000 where titulo = 'T1'")
+            Dialogos.Campo(Of Button)(f, "BtGerarConsulta_1").PerformClick()
+            Dialogos.Campo(Of Button)(f, "bt_expandir").PerformClick()
+            Dim pagina As String = ImprimeEmPdf(Sub() Dialogos.Campo(Of Button)(f, "BtImprimir_1").PerformClick())
             Assert.Equal({"[rel0952]"}, Dialogos.Mensagens)
+            Assert.Contains("12.150,00", pagina)
+            Assert.Matches("T1 .* 12.000,00", pagina)
 
             Dialogos.Campo(Of TextBox)(f, "tbCliente").Text = "b"
             Dim clientes As ComboBox = Dialogos.Campo(Of ComboBox)(f, "cbCliente")
@@ -251,6 +300,29 @@ Public Class TelasTests
             f.Close()
         End Try
     End Sub
+    ''' <summary>
+    ''' Prints from the preview that the action opens, as its user does with the preview's print button, and
+    ''' reads the pages that the machine's PDF printer wrote into ~/PDF.
+    ''' </summary>
+    Private Function ImprimeEmPdf(ByVal imprime As Action) As String
+        Dim pasta As String = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
+        Dim antes As String() = If(Directory.Exists(pasta), Directory.GetFiles(pasta), New String() {})
+        Dialogos.Imprime = True
+        imprime()
+        Dialogos.Imprime = False
+        Dim pdf As String = Nothing
+        Dim limite As Date = Date.Now.AddSeconds(60)
+        Do Until pdf IsNot Nothing OrElse Date.Now > limite
+            Threading.Thread.Sleep(500)
+            If Directory.Exists(pasta) Then pdf = Directory.GetFiles(pasta, "*.pdf").Except(antes).FirstOrDefault()
+        Loop
+        Assert.NotNull(pdf)
+        Threading.Thread.Sleep(1000)
+        Using texto As Process = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Return texto.StandardOutput.ReadToEnd()
+        End Using
+    End Function
+
     ''' <summary>Exports through the button, saving in a new folder as the user answers the dialog, and reads the sheet.</summary>
     Private Function Exporta(ByVal f As Form, ByVal botao As String, ByVal arquivo As String) As NPOI.SS.UserModel.ISheet
         Dim pasta As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))
@@ -358,8 +430,10 @@ Public Class TelasTests
             Assert.NotSame(antes, f.ActiveControl)
             Dialogos.Campo(Of C1.Win.C1InputPanel.InputButton)(f, "BtGravarCidade").PerformClick()
             Assert.Equal("CAMPINAS 35 SE", ErpValor("select descricao||' '||estado||' '||regiao from sist_cidade where codigo = 100"))
-            Dialogos.Campo(Of C1.Win.C1InputPanel.InputButton)(f, "BtImprimirCidade").PerformClick()
+            ' The print shows what the grid shows: the state's name, whole.
+            Dim pagina As String = ImprimeEmPdf(Sub() Aperta(f, "BtImprimirCidade"))
             Assert.Contains("[" & f.Text & "]", Dialogos.Mensagens)
+            Assert.Matches("CAMPINAS +SAO PAULO +SUDESTE", pagina)
             Assert.True(Dialogos.Campo(Of DataGridView)(f, "c1TDBGridCidade").Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.DataPropertyName.ToLower() = "pib").Visible)
         Finally
             f.Close()

@@ -3,13 +3,15 @@ Imports System.Reflection
 ''' <summary>
 ''' Answers the message boxes a form shows while a test acts on it, as its user would: each is
 ''' recorded and answered with the next button text queued in Respostas ("OK", "Yes" when none);
-''' a print preview is recorded by its title and closed.
+''' a print preview is recorded by its title, printed when Imprime is set, and closed.
 ''' </summary>
 Friend NotInheritable Class Dialogos
     Implements IDisposable
 
     Public ReadOnly Mensagens As New List(Of String)
     Public ReadOnly Respostas As New Queue(Of String)
+    ''' <summary>Set, a print preview is printed with its print button before it is closed.</summary>
+    Public Imprime As Boolean
     Private WithEvents Relogio As New Timer() With {.Interval = 150}
 
     Public Sub New()
@@ -25,6 +27,10 @@ Friend NotInheritable Class Dialogos
                 Mensagens.Add("[" & f.Text & "]")
             ElseIf TypeOf f Is PrintPreviewDialog Then
                 Mensagens.Add("[" & f.Text & "]")
+                If Imprime Then
+                    Dim barra As ToolBar = f.Controls.OfType(Of ToolBar)().First()
+                    Chama(barra, "OnButtonClick", New ToolBarButtonClickEventArgs(barra.Buttons.Cast(Of ToolBarButton)().First(Function(b) Equals(b.Tag, 0))))
+                End If
                 f.Close()
                 Continue For
             Else
