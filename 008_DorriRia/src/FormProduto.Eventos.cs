@@ -262,7 +262,7 @@ namespace DorriRia
                 DataRowView linha = Linha;
                 if (linha == null)
                     foreach (Control c in campos)
-                        if (c is ComboBox) ((ComboBox)c).SelectedValue = null; else c.Text = "";
+                        if (c is ComboBox) ((ComboBox)c).SelectedIndex = -1; else c.Text = "";
                 cbAtivo.SelectedValue = linha == null ? null : linha["data_inativo"] is DBNull ? "S" : "N";
                 cbGrupoSubGrupo.SelectedValue = linha == null ? "" : Convert.ToString(linha["grupo"]).PadRight(4) + Convert.ToString(linha["sub_grupo"]).PadRight(4);
                 cbColecaoLinha.SelectedValue = linha == null ? "" : Convert.ToString(linha["colecao"]).PadRight(4) + Convert.ToString(linha["linha"]);

@@ -27,12 +27,12 @@ namespace DorriRia.Tests
 
         public DorriRiaTests()
         {
-            Banco.Executa("delete from enge_produto; delete from admm_produto_fornecedor; delete from esto_estoque; delete from esto_tipo; delete from enge_produto_tipo; delete from sist_unidade; " +
+            Banco.Executa("delete from enge_produto; delete from admm_produto_fornecedor; delete from esto_local_armazenagem; insert into esto_local_armazenagem values (2, 'GALPAO'); delete from esto_estoque; delete from esto_tipo; delete from enge_produto_tipo; delete from sist_unidade; " +
                 "insert into enge_produto_tipo values ('P', 'PRODUTO'); insert into sist_unidade values ('UN', 'UNIDADE'), ('CX', 'CAIXA'); insert into esto_tipo values (1, 'LOJA'); " +
-                "insert into enge_produto (empresa, produto, desc_produto, complemento, tipo_produto, unidade_compra, unidade_uso, tolerancia, data_cadastro, data_inativo, tipo_embalagem, grupo, sub_grupo) values " +
-                "(1, 'P1', 'PARAFUSO SEXTAVADO', 'ACO', 'P', 'UN', 'UN', 5, to_date('10/01/2025', 'dd/mm/yyyy'), null, 'PA', 10, 'A'), " +
-                "(1, 'P2', 'PORCA', 'LATAO', 'P', 'UN', 'UN', 5, to_date('11/01/2025', 'dd/mm/yyyy'), to_date('01/02/2025', 'dd/mm/yyyy'), null, null, null), " +
-                "(1, 'P3', 'ARRUELA LISA', 'ACO', 'P', 'CX', 'UN', 5, to_date('10/01/2025', 'dd/mm/yyyy'), null, null, null, null); " +
+                "insert into enge_produto (empresa, produto, desc_produto, complemento, tipo_produto, unidade_compra, unidade_uso, tolerancia, data_cadastro, data_inativo, tipo_embalagem, grupo, sub_grupo, comissao) values " +
+                "(1, 'P1', 'PARAFUSO SEXTAVADO', 'ACO', 'P', 'UN', 'UN', 5, to_date('10/01/2025', 'dd/mm/yyyy'), null, 'PA', 10, 'A', 5), " +
+                "(1, 'P2', 'PORCA', 'LATAO', 'P', 'UN', 'UN', 5, to_date('11/01/2025', 'dd/mm/yyyy'), to_date('01/02/2025', 'dd/mm/yyyy'), null, null, null, null), " +
+                "(1, 'P3', 'ARRUELA LISA', 'ACO', 'P', 'CX', 'UN', 5, to_date('10/01/2025', 'dd/mm/yyyy'), null, null, null, null, null); " +
                 "insert into enge_produto_certificado values (1, 'P1', 'ISO-1', 'QUALIDADE', null), (1, 'P3', 'ISO-3', 'QUALIDADE', null); " +
                 "insert into esto_estoque (empresa, filial, estoque, produto, qtde) values (1, 1, 1, 'P1', 7)");
             Type Programa = typeof(FormProduto).Assembly.GetType("DorriRia.Program");
@@ -57,28 +57,68 @@ namespace DorriRia.Tests
 
         void Clica(string botao) { Campo<InputButton>(botao).PerformClick(); }
 
-        [Fact]
-        public void Abre_com_os_produtos_ativos_e_navega_por_botoes_e_codigo()
+        /// <summary>A key pressed on the screen (F6, F8, F10), as the form sees it before its fields.</summary>
+        void Tecla(Keys tecla) { typeof(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic | BindingFlags.Instance).Invoke(tela, new object[] { new KeyEventArgs(tecla) }); }
+
+        /// <summary>The grid the screen put in the panel, its tab shown as its user shows it.</summary>
+        DataGridView Grade(string painel)
         {
-            Assert.Equal("P1", Texto("prodCodigo"));
+            Control grade = Campo<Control>(painel).Controls.OfType<DataGridView>().Single(), pagina = grade;
+            while (!(pagina is TabPage) && pagina != null) pagina = pagina.Parent;
+            if (pagina != null) ((TabControl)pagina.Parent).SelectedTab = (TabPage)pagina;
+            return (DataGridView)grade;
+        }
+
+        static int Indice(DataGridView grade, string coluna) { return grade.Columns.Cast<DataGridViewColumn>().First(c => c.DataPropertyName == coluna).Index; }
+
+        /// <summary>Types into the current row's cell of the column through the grid's editor.</summary>
+        static void Digita(DataGridView grade, string coluna, string texto)
+        {
+            grade.CurrentCell = grade.Rows[grade.CurrentCell == null ? 0 : grade.CurrentCell.RowIndex].Cells[Indice(grade, coluna)];
+            grade.BeginEdit(true);
+            grade.EditingControl.Text = texto;
+            grade.EndEdit();
+        }
+
+        /// <summary>Clicks the grid's new-row line under the first column given and types the row's cells (column, text, ...).</summary>
+        static void NovaNaGrade(DataGridView grade, params string[] celulas)
+        {
+            grade.Focus();
+            int y = (grade.Rows.Count == 0 ? grade.ColumnHeadersHeight : grade.GetRowDisplayRectangle(grade.Rows.Count - 1, false).Bottom) + 3;
+            typeof(Control).GetMethod("OnMouseDown", BindingFlags.NonPublic | BindingFlags.Instance)
+                .Invoke(grade, new object[] { new MouseEventArgs(MouseButtons.Left, 1, grade.GetColumnDisplayRectangle(Indice(grade, celulas[0]), true).X + 3, y, 0) });
+            Application.DoEvents();
+            for (int i = 0; i < celulas.Length; i += 2) Digita(grade, celulas[i], celulas[i + 1]);
+        }
+
+        static string[] Mostra(DataGridView grade, string coluna) { return grade.Rows.Cast<DataGridViewRow>().Select(r => Convert.ToString(r.Cells[Indice(grade, coluna)].FormattedValue)).ToArray(); }
+
+        [Fact]
+        public void Abre_com_os_produtos_ativos_pelos_filtros_navega_e_fecha_sem_perguntar()
+        {
+            Assert.Equal(new[] { "Todas", "Todos", "Ativos" }, new[] { Texto("cbFamiliaConsulta"), Texto("cbGrupoConsulta"), Texto("cbAtivoInativo") });
+            Assert.Equal(new[] { "P1", "P3" }, Mostra(Grade("painelPrincipal"), "produto"));
             Assert.Equal("PARAFUSO SEXTAVADO", Texto("prodDescricao"));
             Assert.Equal("Sim", Campo<C1Combo>("cbAtivo").Text);
             Clica("BtProximo");
-            Assert.Equal("P2", Texto("prodCodigo"));
-            Assert.Equal("Não", Campo<C1Combo>("cbAtivo").Text);
-            Clica("BtUltimo");
             Assert.Equal("P3", Texto("prodCodigo"));
             Assert.Equal("CAIXA", Campo<C1Combo>("cbUnidadeCompra").Text);
+            Assert.Equal("", Campo<C1Combo>("cbLocalArmazenagem").Text);
             Clica("BtPrimeiro");
             Assert.True(Campo<RadioButton>("RBEmbPallet").Checked);
             Campo<C1TextBox>("TxtCodigoProcurar").Text = "p3";
             Assert.Equal("ARRUELA LISA", Texto("prodDescricao"));
             Campo<C1TextBox>("TxtCodigoProcurar").Text = "X9";
             Assert.Equal("P3", Texto("prodCodigo"));
+            Assert.Equal(new[] { "ISO-3" }, Mostra(Grade("painelCertificado"), "certificado"));
+            Assert.NotEqual(0, Grade("painelAgregados").ColumnCount);
+            // Products shown, nothing changed: closing asks nothing.
+            tela.Close();
+            Assert.Empty(dialogos.Mensagens);
         }
 
         [Fact]
-        public void Consulta_filtra_por_parte_da_descricao_complemento_data_e_situacao()
+        public void Consulta_filtra_por_parte_da_descricao_complemento_data_e_situacao_e_limpa_os_campos_sem_produtos()
         {
             Campo<C1TextBox>("TxtFiltroParteDescricao").Text = "ARR";
             Clica("BtAtualizar");
@@ -94,12 +134,17 @@ namespace DorriRia.Tests
             Campo<ComboBox>("cbAtivoInativo").SelectedValue = "I";
             Clica("BtAtualizar");
             Assert.Equal(new[] { "P2" }, Codigos());
+            Campo<C1TextBox>("TxtFiltroParteDescricao").Text = "NADA";
+            Clica("BtAtualizar");
+            Assert.Empty(Codigos());
+            Assert.Equal(new[] { "", "", "" }, new[] { Texto("prodCodigo"), Texto("prodDescricao"), Texto("prodInativadoEm") });
+            Assert.Equal("de 0", Tela.Campo<ToolStripLabel>(Campo<InputDataNavigator>("NavEnge_produto"), "contagem").Text);
         }
 
         string[] Codigos() { return Campo<DataSet>("ds").Tables["enge_produto"].Rows.Cast<DataRow>().Select(r => (string)r["produto"]).ToArray(); }
 
         [Fact]
-        public void Novo_produto_exige_os_obrigatorios_e_grava_com_o_usuario_e_a_data()
+        public void Novo_produto_exige_os_obrigatorios_e_grava_so_o_digitado_com_o_usuario_e_a_data()
         {
             Clica("BtInserir");
             Campo<C1TextBox>("prodCodigo").Text = "P9";
@@ -111,8 +156,43 @@ namespace DorriRia.Tests
             Campo<C1Combo>("cbUnidadeUso").SelectedValue = "UN";
             Campo<C1TextBox>("prodTolerancia").Text = "2";
             Clica("BtGravar");
-            Assert.Equal("REBITE|P|UN|2|SUPORTE|" + DateTime.Today.ToString("dd/MM/yyyy") + "|S",
-                Banco.Valor("select desc_produto||'|'||tipo_produto||'|'||unidade_compra||'|'||tolerancia||'|'||cadastrado_por||'|'||to_char(data_cadastro, 'dd/mm/yyyy')||'|'||portifolio from enge_produto where produto = 'P9'"));
+            Assert.Equal("REBITE|P|UN|2|SUPORTE|" + DateTime.Today.ToString("dd/MM/yyyy") + "|S||||",
+                Banco.Valor("select desc_produto||'|'||tipo_produto||'|'||unidade_compra||'|'||tolerancia||'|'||cadastrado_por||'|'||to_char(data_cadastro, 'dd/mm/yyyy')||'|'||portifolio||'|'||" +
+                    "data_inativo||'|'||local_armazenagem||'|'||pei||'|'||classif_fiscal from enge_produto where produto = 'P9'"));
+        }
+
+        [Fact]
+        public void Editar_grava_o_digitado_campo_vazio_como_nulo_e_nada_nos_produtos_so_vistos()
+        {
+            Clica("BtProximo");
+            Clica("BtPrimeiro");
+            Campo<C1TextBox>("prodNomePopular").Text = "SEXTAVADO";
+            Campo<C1TextBox>("prodComissao").Text = "";
+            Tecla(Keys.F10);
+            Assert.Equal("SEXTAVADO||||", Banco.Valor("select nome_popular||'|'||comissao||'|'||data_inativo||'|'||local_armazenagem||'|'||pei from enge_produto where produto = 'P1'"));
+            Assert.Equal("0", Banco.Valor("select count(*) from enge_produto where produto = 'P3' and (nome_popular is not null or data_inativo is not null or local_armazenagem is not null or pei is not null)"));
+        }
+
+        [Fact]
+        public void Guias_de_detalhe_tomam_linhas_novas_e_editadas_na_grade_e_as_gravam()
+        {
+            NovaNaGrade(Grade("painelMedidasConversao"), "unidade", "CX", "fator", "12");
+            NovaNaGrade(Grade("PainelFornecedor"), "fornecedor", "77");
+            DataGridView certificados = Grade("painelCertificado");
+            Digita(certificados, "descricao", "QUALIDADE TOTAL");
+            NovaNaGrade(certificados, "certificado", "ISO-9", "descricao", "MEIO AMBIENTE");
+            NovaNaGrade(Grade("painelSimilar"), "produto_similar", "P3");
+            // Agregados are inserted, not changed; F10 saves the row still being typed.
+            NovaNaGrade(Grade("painelAgregados"), "agregado", "P3", "qtde", "2");
+            Tecla(Keys.F10);
+            Clica("BtAtualizar");
+            Assert.Empty(dialogos.Mensagens);
+            Assert.Equal(new[] { "CX 12" }, Mostra(Grade("painelMedidasConversao"), "unidade").Zip(Mostra(Grade("painelMedidasConversao"), "fator"), (u, f) => u + " " + decimal.Parse(f).ToString("0")));
+            Assert.Equal(new[] { "77" }, Mostra(Grade("PainelFornecedor"), "fornecedor"));
+            Assert.Equal(new[] { "QUALIDADE TOTAL", "MEIO AMBIENTE" }, Mostra(Grade("painelCertificado"), "descricao"));
+            Assert.Equal(new[] { "P3" }, Mostra(Grade("painelSimilar"), "produto_similar"));
+            Assert.Equal(new[] { "P3" }, Mostra(Grade("painelAgregados"), "agregado"));
+            Assert.Equal("1|P1|P3|2", Banco.Valor("select empresa||'|'||produto||'|'||agregado||'|'||trim_scale(qtde) from enge_produto_agregado"));
         }
 
         [Fact]
@@ -169,23 +249,6 @@ namespace DorriRia.Tests
                 dialogos.Respostas.Enqueue("No");
                 nova.Close();
             }
-        }
-
-        [Fact]
-        public void Guias_de_detalhe_listam_e_gravam_as_linhas_do_produto_atual()
-        {
-            var ds = Campo<DataSet>("ds");
-            var certificados = (CurrencyManager)tela.BindingContext[ds, "enge_produto.certificado"];
-            Assert.Equal(1, certificados.Count);
-            Assert.Equal("ISO-1", ((DataRowView)certificados.Current)["certificado"]);
-            var estoque = (CurrencyManager)tela.BindingContext[ds, "enge_produto.estoque_total"];
-            Assert.Equal(7m, ((DataRowView)estoque.Current)["qtde"]);
-            var similares = (CurrencyManager)tela.BindingContext[ds, "enge_produto.similar"];
-            similares.AddNew();
-            ((DataRowView)similares.Current)["produto_similar"] = "P3";
-            similares.EndCurrentEdit();
-            Clica("BtGravar");
-            Assert.Equal("1|P1|P3", Banco.Valor("select empresa||'|'||produto||'|'||produto_similar from enge_produto_similar"));
         }
     }
 }
