@@ -428,13 +428,13 @@ Public Class TelasTests
             Dim antes As Control = f.ActiveControl
             Dialogos.Chama(f, "OnKeyDown", New KeyEventArgs(Keys.Enter))
             Assert.NotSame(antes, f.ActiveControl)
-            Dialogos.Campo(Of C1.Win.C1InputPanel.InputButton)(f, "BtGravarCidade").PerformClick()
+            Aperta(f, "BtGravarCidade")
             Assert.Equal("CAMPINAS 35 SE", ErpValor("select descricao||' '||estado||' '||regiao from sist_cidade where codigo = 100"))
             ' The print shows what the grid shows: the state's name, whole.
             Dim pagina As String = ImprimeEmPdf(Sub() Aperta(f, "BtImprimirCidade"))
             Assert.Contains("[" & f.Text & "]", Dialogos.Mensagens)
             Assert.Matches("CAMPINAS +SAO PAULO +SUDESTE", pagina)
-            Assert.True(Dialogos.Campo(Of DataGridView)(f, "c1TDBGridCidade").Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.DataPropertyName.ToLower() = "pib").Visible)
+            Assert.True(cidades.Columns(IndiceDa(cidades, "pib")).Visible)
         Finally
             f.Close()
         End Try
@@ -585,8 +585,8 @@ Public Class TelasTests
                         End Function
         Dim f As Form = Abre("Tabelas do Produto")
         Try
-            Dialogos.Campo(Of C1.Win.C1InputPanel.InputButton)(f, "BtImprimirColecao").PerformClick()
-            Dialogos.Campo(Of C1.Win.C1InputPanel.InputButton)(f, "BtImprimirGrupoSubGrupo").PerformClick()
+            Aperta(f, "BtImprimirColecao")
+            Aperta(f, "BtImprimirGrupoSubGrupo")
             Assert.Equal({"Coleções e suas linhas", f.Text, "", "Coleção" & vbTab & "Nome da coleção" & vbTab & "Linha" & vbTab & "Descrição da linha",
                           "4" & vbTab & "INVERNO" & vbTab & "L1" & vbTab & "LISA"}, relatorio("rel0182"))
             Assert.Equal("20" & vbTab & "FIXADORES" & vbTab & "7890010000014" & vbTab & "A" & vbTab & "PARAFUSOS", relatorio("rel0121").Skip(4).Single())
