@@ -70,13 +70,13 @@ namespace ClasseBelvebex
             }
         }
 
+        /// <summary>Points (1/72 inch) of a screen pixel (1/96 inch).</summary>
+        const float Pontos = 72f / 96f;
+
         /// <summary>
         /// Prints the grid as it shows (visible columns, their captions and widths) under a header
         /// with the company and branch and the title, in a print preview; True prints portrait.
         /// </summary>
-        /// <summary>Points (1/72 inch) of a screen pixel (1/96 inch).</summary>
-        const float Pontos = 72f / 96f;
-
         public void ImprimeGrade(C1TrueDBGrid grade, int empresa, int filial, string titulo, bool retrato)
         {
             string nomeEmpresa = DBRetornaValor("select fantasia||' ('||empresa||'/'||filial||')' from sist_empresa where empresa = :p0 and filial = :p1", empresa, filial);
