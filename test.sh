@@ -8,6 +8,12 @@ database/carrega.sh || exit 1
 pgrep -x cupsd >/dev/null || cupsd || exit 1
 for i in $(seq 30); do lpstat -r >/dev/null 2>&1 && break; sleep 1; done
 lpstat -p PDF >/dev/null 2>&1 || { lpadmin -p PDF -v cups-pdf:/ -E -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd 2>/dev/null && lpadmin -d PDF; } || exit 1
+# Text set without ligatures: the PDF keeps a ligature ("fi") as a glyph without its letters, and it reads back cut.
+cat > /etc/fonts/conf.d/99-sem-ligaduras.conf <<'FIM' || exit 1
+<?xml version="1.0"?>
+<!DOCTYPE fontconfig SYSTEM "fonts.dtd">
+<fontconfig><match target="font"><edit name="fontfeatures" mode="append"><string>liga off</string></edit></match></fontconfig>
+FIM
 dotnet build Belvebex.slnx -nologo -v q -clp:ErrorsOnly || exit 1
 pacotes=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')
 runner="$pacotes/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"

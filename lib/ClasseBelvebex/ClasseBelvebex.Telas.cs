@@ -70,11 +70,8 @@ namespace ClasseBelvebex
             }
         }
 
-        /// <summary>Points (1/72 inch) of a screen pixel (1/96 inch).</summary>
-        const float Pontos = 72f / 96f;
-
         /// <summary>
-        /// Prints the grid as it shows (visible columns, their captions and widths) under a header
+        /// Prints the grid as it shows (visible columns, their captions and texts) under a header
         /// with the company and branch and the title, in a print preview; True prints portrait.
         /// </summary>
         public void ImprimeGrade(C1TrueDBGrid grade, int empresa, int filial, string titulo, bool retrato)
@@ -93,26 +90,34 @@ namespace ClasseBelvebex
                 // Drawn in points: on Mono's printer, text placed in hundredths of an inch lands as if they were points.
                 e.Graphics.PageUnit = GraphicsUnit.Point;
                 var margem = new RectangleF(e.MarginBounds.X * .72f, e.MarginBounds.Y * .72f, e.MarginBounds.Width * .72f, e.MarginBounds.Height * .72f);
-                // Columns and text shrink together to the page's width, so every value prints whole.
-                float escala = Math.Min(1f, margem.Width / (Pontos * Math.Max(1, colunas.Sum(c => grade.Splits[0].DisplayColumns[c.DataField].Width))));
-                Font fonte = new Font(grade.Font.FontFamily, grade.Font.Size * escala, grade.Font.Style), negrito = new Font(fonte, FontStyle.Bold);
-                Font cabecalho = new Font(grade.Font, FontStyle.Bold);
-                float y = margem.Top, x0 = margem.Left, altura = fonte.GetHeight(e.Graphics) + 2;
-                e.Graphics.DrawString(nomeEmpresa, cabecalho, Brushes.Black, x0, y); y += cabecalho.GetHeight(e.Graphics) + 2;
-                e.Graphics.DrawString(titulo, cabecalho, Brushes.Black, x0, y); y += cabecalho.GetHeight(e.Graphics) * 1.5f;
+                // Each column as wide as its caption or widest value as this printer measures them, and a gap; the
+                // rows shrink as a whole to the page's width (a font made smaller sets each letter on whole
+                // points), so every value prints whole.
+                Font fonte = grade.Font, negrito = new Font(grade.Font, FontStyle.Bold);
+                float[] larguras = colunas.Select((c, i) => linhas.Select(l => e.Graphics.MeasureString(l[i], fonte).Width).Concat(new[] { e.Graphics.MeasureString(c.Caption, negrito).Width }).Max() + fonte.GetHeight(e.Graphics) / 2).ToArray();
+                float escala = Math.Min(1f, margem.Width / Math.Max(1, larguras.Sum()));
+                float y = margem.Top, altura = fonte.GetHeight(e.Graphics) + 2;
+                e.Graphics.DrawString(nomeEmpresa, negrito, Brushes.Black, margem.Left, y); y += negrito.GetHeight(e.Graphics) + 2;
+                e.Graphics.DrawString(titulo, negrito, Brushes.Black, margem.Left, y); y += negrito.GetHeight(e.Graphics) * 1.5f;
+                // Scaled, not moved: Mono's preview moves text by a translation taken in other units.
+                e.Graphics.ScaleTransform(escala, escala);
+                float fim = margem.Bottom / escala;
+                y /= escala;
                 Action<string[], Font> linha = (celulas, f) =>
                 {
-                    float x = x0;
+                    float x = margem.Left / escala;
                     for (int c = 0; c < colunas.Count; c++)
                     {
-                        var area = new RectangleF(x, y, grade.Splits[0].DisplayColumns[colunas[c].DataField].Width * Pontos * escala, altura);
-                        e.Graphics.DrawString(celulas[c], f, Brushes.Black, area);
-                        x += area.Width;
+                        // Drawn at a point: in the preview, Mono clips text given a box away.
+                        e.Graphics.DrawString(celulas[c], f, Brushes.Black, x, y);
+                        x += larguras[c];
                     }
                     y += altura;
                 };
                 linha(colunas.Select(c => c.Caption).ToArray(), negrito);
-                while (proxima < linhas.Count && y + altura < margem.Bottom) linha(linhas[proxima++], fonte);
+                while (proxima < linhas.Count && y + altura < fim) linha(linhas[proxima++], fonte);
+                // Mono's printer keeps one Graphics for every page.
+                e.Graphics.ResetTransform();
                 e.HasMorePages = proxima < linhas.Count;
             };
             using (var previa = new PrintPreviewDialog { Document = doc, Text = titulo })

@@ -422,31 +422,38 @@ namespace C1.Win.C1FlexGrid
                 var margem = new RectangleF(e.MarginBounds.X * .72f, e.MarginBounds.Y * .72f, e.MarginBounds.Width * .72f, e.MarginBounds.Height * .72f);
                 Font fonteCab = PrintParameters.HeaderFont ?? Font, fonteRod = PrintParameters.FooterFont ?? Font;
                 float y = margem.Top, x0 = margem.Left;
-                // Columns (screen pixels, 1/96 inch, 3/4 of a point) and text shrink together to the page's
-                // width, so every value prints whole.
-                float escala = Math.Min(1f, margem.Width / (.75f * Math.Max(1, colunas.Sum(c => c.Width))));
-                Font fonte = new Font(Font.FontFamily, Font.Size * escala, Font.Style);
+                // Each column as wide as its widest text as this printer measures it, and a gap; the rows shrink
+                // as a whole to the page's width (a font made smaller sets each letter on whole points), so
+                // every value prints whole.
+                float[] larguras = colunas.Select((c, i) => texto.Max(l => e.Graphics.MeasureString(l[i], Font).Width) + Font.GetHeight(e.Graphics) / 2).ToArray();
+                float escala = Math.Min(1f, margem.Width / Math.Max(1, larguras.Sum()));
                 foreach (string linha in (header ?? "").Split('\n')) { e.Graphics.DrawString(linha.Replace("\t", "   "), fonteCab, Brushes.Black, x0, y); y += fonteCab.GetHeight(e.Graphics); }
                 y += 4;
-                float alturaLinha = fonte.GetHeight(e.Graphics) + 2;
+                float alturaLinha = Font.GetHeight(e.Graphics) + 2;
+                float limite = margem.Bottom - fonteRod.GetHeight(e.Graphics);
+                // Scaled, not moved: Mono's preview moves text by a translation taken in other units.
+                e.Graphics.ScaleTransform(escala, escala);
+                float fim = limite / escala;
+                y /= escala;
                 Action<string[]> desenha = celulas =>
                 {
-                    float x = x0;
+                    float x = x0 / escala;
                     for (int c = 0; c < colunas.Count; c++)
                     {
-                        var area = new RectangleF(x, y, colunas[c].Width * .75f * escala, alturaLinha);
-                        e.Graphics.DrawString(celulas[c], fonte, Brushes.Black, area);
-                        x += area.Width;
+                        // Drawn at a point: in the preview, Mono clips text given a box away.
+                        e.Graphics.DrawString(celulas[c], Font, Brushes.Black, x, y);
+                        x += larguras[c];
                     }
                     y += alturaLinha;
                 };
-                float limite = margem.Bottom - fonteRod.GetHeight(e.Graphics);
                 int porPagina = 1;
-                for (float yy = y + 2 * alturaLinha; yy + alturaLinha < limite; yy += alturaLinha) porPagina++;
+                for (float yy = y + 2 * alturaLinha; yy + alturaLinha < fim; yy += alturaLinha) porPagina++;
                 int paginas = Math.Max(1, (texto.Count - 2 + porPagina) / porPagina);
                 pagina++;
                 desenha(texto[0]);
-                while (proxima < texto.Count && y + alturaLinha < limite) desenha(texto[proxima++]);
+                while (proxima < texto.Count && y + alturaLinha < fim) desenha(texto[proxima++]);
+                // Mono's printer keeps one Graphics for every page.
+                e.Graphics.ResetTransform();
                 foreach (string linha in (footer ?? "").Split('\n').Reverse())
                     e.Graphics.DrawString(string.Format(linha, pagina, paginas).Replace("\t", "   "), fonteRod, Brushes.Black, x0, limite);
                 e.HasMorePages = proxima < texto.Count;

@@ -222,14 +222,18 @@ Public Class TelasTests
     Public Sub Contas_a_receber_imprime_a_guia_e_procura_o_cliente_pelo_nome()
         Dim f As Form = AbreContasReceber()
         Try
-            ' Values print whole though the columns shrink to the page.
+            ' The preview shows the header, every row and the footer.
             Erp("update crec_titulo set saldo = 12000 where titulo = 'T1'")
-            Dialogos.Campo(Of Button)(f, "BtGerarConsulta_1").PerformClick()
-            Dialogos.Campo(Of Button)(f, "bt_expandir").PerformClick()
-            Dim pagina As String = ImprimeEmPdf(Sub() Dialogos.Campo(Of Button)(f, "BtImprimir_1").PerformClick())
-            Assert.Equal({"[rel0952]"}, Dialogos.Mensagens)
+            Clica(f, "BtGerarConsulta_1", "bt_expandir", "BtImprimir_1")
+            Assert.Equal(11, LinhasNaPrevia())
+            ' Values and captions print whole though the columns shrink to the page.
+            Erp("update sist_correntista set nome = 'COMERCIAL DE FERRAGENS E PARAFUSOS SAO JOAO LTDA' where codigo = 10")
+            Clica(f, "BtGerarConsulta_1", "bt_expandir")
+            Dim pagina As String = ImprimeEmPdf(Sub() Clica(f, "BtImprimir_1"))
+            Assert.Equal({"[rel0952]", "[rel0952]"}, Dialogos.Mensagens)
             Assert.Contains("12.150,00", pagina)
-            Assert.Matches("T1 .* 12.000,00", pagina)
+            Assert.Matches("2025/março +T1 +10/03/2025 +01/03/2025 +COMERCIAL DE FERRAGENS E PARAFUSOS SAO JOAO LTDA .* 12.000,00", pagina)
+            Assert.Matches("nota_fiscal .* filial", pagina)
 
             Dialogos.Campo(Of TextBox)(f, "tbCliente").Text = "b"
             Dim clientes As ComboBox = Dialogos.Campo(Of ComboBox)(f, "cbCliente")
@@ -321,6 +325,22 @@ Public Class TelasTests
         Using texto As Process = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
             Return texto.StandardOutput.ReadToEnd()
         End Using
+    End Function
+
+    ''' <summary>The lines of text on the first page of the last print preview, drawn as Mono's preview draws it.</summary>
+    Private Function LinhasNaPrevia() As Integer
+        Dim previa As New Drawing.Printing.PreviewPrintController()
+        Dialogos.Previa.PrintController = previa
+        Dialogos.Previa.Print()
+        Dim pagina As Drawing.Bitmap = CType(previa.GetPreviewPageInfo()(0).Image, Drawing.Bitmap)
+        Dim linhas As Integer = 0
+        Dim antes As Boolean = False
+        For y As Integer = 0 To pagina.Height - 1
+            Dim tinta As Boolean = Enumerable.Range(0, pagina.Width).Any(Function(x) pagina.GetPixel(x, y).R < 128)
+            If tinta AndAlso Not antes Then linhas += 1
+            antes = tinta
+        Next
+        Return linhas
     End Function
 
     ''' <summary>Exports through the button, saving in a new folder as the user answers the dialog, and reads the sheet.</summary>
@@ -416,7 +436,7 @@ Public Class TelasTests
     Public Sub Cidades_tomam_o_estado_e_a_regiao_das_listas_imprimem_e_enter_passa_ao_campo_seguinte()
         Erp("delete from sist_cidade; delete from sist_estado_cfop; delete from sist_estado; delete from coml_regiao; " &
             "insert into sist_estado (codigo, descricao, sigla) values (33, 'RIO DE JANEIRO', 'RJ'), (35, 'SAO PAULO', 'SP'); " &
-            "insert into coml_regiao values ('NE', 'NORDESTE'), ('SE', 'SUDESTE'); insert into sist_cidade (codigo, descricao) values (100, 'CAMPINAS'), (101, 'LIMEIRA')")
+            "insert into coml_regiao values ('NE', 'NORDESTE'), ('SE', 'SUDESTE'); insert into sist_cidade (codigo, descricao) values (3509502, 'CAMPINAS'), (3526902, 'LIMEIRA')")
         Dim f As Form = Abre("Ruas, Bairros, Cidades, Regiões, UF e paises")
         Try
             Dim cidades As DataGridView = Dialogos.Campo(Of DataGridView)(f, "c1TDBGridCidade")
@@ -429,11 +449,12 @@ Public Class TelasTests
             Dialogos.Chama(f, "OnKeyDown", New KeyEventArgs(Keys.Enter))
             Assert.NotSame(antes, f.ActiveControl)
             Aperta(f, "BtGravarCidade")
-            Assert.Equal("CAMPINAS 35 SE", ErpValor("select descricao||' '||estado||' '||regiao from sist_cidade where codigo = 100"))
-            ' The print shows what the grid shows: the state's name, whole.
+            Assert.Equal("CAMPINAS 35 SE", ErpValor("select descricao||' '||estado||' '||regiao from sist_cidade where codigo = 3509502"))
+            ' The print shows what the grid shows, whole: the 7-digit code, the state's name and the captions.
             Dim pagina As String = ImprimeEmPdf(Sub() Aperta(f, "BtImprimirCidade"))
             Assert.Contains("[" & f.Text & "]", Dialogos.Mensagens)
-            Assert.Matches("CAMPINAS +SAO PAULO +SUDESTE", pagina)
+            Assert.Matches("3509502 +CAMPINAS +SAO PAULO +SUDESTE", pagina)
+            Assert.Matches("Código IBGE .* Concorrentes", pagina)
             Assert.True(cidades.Columns(IndiceDa(cidades, "pib")).Visible)
         Finally
             f.Close()
@@ -632,6 +653,7 @@ Public Class TelasTests
             Assert.Equal("Cadastro salvo com sucesso", Dialogos.Mensagens.Last())
             Aperta(f, "BtImprimirTipoProduto")
             Assert.Contains("[" & f.Text & "]", Dialogos.Mensagens)
+            Assert.Equal(4, LinhasNaPrevia())
             Assert.Equal("PRODUTO 1|4 INVERNO,5 VERAO|20 7890010000014 1 S,21 7890010000021 1 S|1 20 A PARAFUSOS S", ErpValor("select (select t.descricao||' '||e.estoque from enge_produto_tipo t, enge_produto_tipo_estoque e where e.tipo = t.codigo)||'|'||" &
                 "(select string_agg(codigo||' '||nome, ',' order by codigo) from enge_colecao)||'|'||(select string_agg(codigo||' '||codigo_barra||' '||empresa||' '||ativo, ',' order by codigo) from admm_grupo)||'|'||" &
                 "(select empresa||' '||grupo||' '||sub_grupo||' '||nome||' '||ativo from admm_sub_grupo) from dual"))
@@ -798,9 +820,14 @@ Public Class TelasTests
     Public Sub Multinivel_imprime_e_exporta_a_grade()
         Dim f As Form = AbreMultinivel()
         Try
-            Clica(f, "btCalculaPlanos", "btConsultaPlanos", "btImprimir")
+            ' The commissions print with their text whole.
+            Erp("update sist_correntista set nome = 'COMERCIO DE MATERIAIS ELETRICOS MARINGA LTDA' where codigo = 40")
+            Clica(f, "btCalculaPlanos", "btCalculoComissao", "btConsultaComissoes")
+            Dim pagina As String = ImprimeEmPdf(Sub() Clica(f, "btImprimir"))
             Assert.Equal("[rel2183]", Dialogos.Mensagens.Last())
+            Assert.Matches("M2 .* BRUNO .* OURO .* 15,00 .* COMERCIO DE MATERIAIS ELETRICOS MARINGA LTDA", pagina)
 
+            Clica(f, "btConsultaPlanos")
             Dim folha = Exporta(f, "BtExportarExcel_1", "rel2183.xls")
             Assert.Equal("Relatório exportado com sucesso", Dialogos.Mensagens.Last())
             Assert.Equal(3, folha.LastRowNum + 1)

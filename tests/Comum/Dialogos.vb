@@ -12,6 +12,8 @@ Friend NotInheritable Class Dialogos
     Public ReadOnly Respostas As New Queue(Of String)
     ''' <summary>Set, a print preview is printed with its print button before it is closed.</summary>
     Public Imprime As Boolean
+    ''' <summary>The document of the last print preview shown.</summary>
+    Public Previa As Drawing.Printing.PrintDocument
     Private WithEvents Relogio As New Timer() With {.Interval = 150}
 
     Public Sub New()
@@ -27,6 +29,7 @@ Friend NotInheritable Class Dialogos
                 Mensagens.Add("[" & f.Text & "]")
             ElseIf TypeOf f Is PrintPreviewDialog Then
                 Mensagens.Add("[" & f.Text & "]")
+                Previa = CType(f, PrintPreviewDialog).Document
                 If Imprime Then
                     Dim barra As ToolBar = f.Controls.OfType(Of ToolBar)().First()
                     Chama(barra, "OnButtonClick", New ToolBarButtonClickEventArgs(barra.Buttons.Cast(Of ToolBarButton)().First(Function(b) Equals(b.Tag, 0))))
