@@ -266,8 +266,8 @@ namespace DorriRia
                 cbAtivo.SelectedValue = linha == null ? null : linha["data_inativo"] is DBNull ? "S" : "N";
                 cbGrupoSubGrupo.SelectedValue = linha == null ? "" : Convert.ToString(linha["grupo"]).PadRight(4) + Convert.ToString(linha["sub_grupo"]).PadRight(4);
                 cbColecaoLinha.SelectedValue = linha == null ? "" : Convert.ToString(linha["colecao"]).PadRight(4) + Convert.ToString(linha["linha"]);
-                cbMaterial.SelectedValue = cbMaterialCodigo.SelectedValue;
-                cbClassifFiscal.SelectedValue = cbClassifCodigo.SelectedValue;
+                cbMaterial.SelectedValue = linha == null ? null : linha["material"];
+                cbClassifFiscal.SelectedValue = linha == null ? null : linha["classif_fiscal"];
                 byte[] foto = linha == null ? null : fotos.ContainsKey(Convert.ToString(linha["produto"])) ? fotos[Convert.ToString(linha["produto"])] : linha["foto"] as byte[];
                 prodFoto.Image = foto == null ? null : Image.FromStream(new MemoryStream(foto));
                 prodTipoEmbalagem_TextChanged(prodTipoEmbalagem, EventArgs.Empty);

@@ -668,6 +668,9 @@ namespace C1.Win.C1TrueDBGrid
 
         protected override void OnMouseDown(MouseEventArgs e)
         {
+            // A click takes the focus, as ComponentOne's grid does: Mono's, once a cell was typed and the grid left, leaves it
+            // where it was, and the keys typed go there.
+            if (e.Button == MouseButtons.Left && !ContainsFocus) Focus();
             base.OnMouseDown(e);
             if (e.Button != MouseButtons.Left || !LinhaNova().Contains(e.Location)) return;
             foreach (DataGridViewColumn c in ColunasDaGrade)
@@ -685,9 +688,18 @@ namespace C1.Win.C1TrueDBGrid
 
         protected override bool ProcessKeyPreview(ref Message m)
         {
-            if (m.Msg == 0x100 && (Keys)(int)m.WParam == Keys.Down && ModifierKeys == Keys.None && IsCurrentCellInEditMode && DaUltimaLinha()) return true;
+            Keys tecla = (Keys)(int)m.WParam;
+            if (m.Msg == 0x100 && tecla == Keys.Down && ModifierKeys == Keys.None && IsCurrentCellInEditMode && DaUltimaLinha()) return true;
+            // A key typed in a cell that is not one of the grid's own reaches the screen first (its KeyPreview), as
+            // under Windows; Mono's grid hands the keys its cell's editor wants to the editor alone.
+            var editor = EditingControl as IDataGridViewEditingControl;
+            if (m.Msg == 0x100 && editor != null && Parent != null && !TeclasDaGrade.Contains(tecla) && editor.EditingControlWantsInputKey(tecla | ModifierKeys, false))
+                return (bool)PreviaDoPai.Invoke(Parent, new object[] { m });
             return base.ProcessKeyPreview(ref m);
         }
+
+        static readonly Keys[] TeclasDaGrade = { Keys.Delete, Keys.Down, Keys.End, Keys.Enter, Keys.Escape, Keys.F2, Keys.Home, Keys.Left, Keys.PageDown, Keys.PageUp, Keys.Right, Keys.Space, Keys.Tab, Keys.Up };
+        static readonly MethodInfo PreviaDoPai = typeof(Control).GetMethod("ProcessKeyPreview", BindingFlags.NonPublic | BindingFlags.Instance);
 
         /// <summary>Down on the last row goes on to a new row, where rows may be added.</summary>
         bool DaUltimaLinha()

@@ -382,6 +382,18 @@ Public Class TelasTests
         Next
     End Sub
 
+    ''' <summary>Clicks the control at the point with the mouse and types the text on the keyboard, as its user does.</summary>
+    Private Shared Sub ClicaEDigita(ByVal controle As Control, ByVal ponto As Drawing.Point, ByVal texto As String)
+        ponto = controle.PointToScreen(ponto)
+        For Each acao As String In {"mousemove " & ponto.X & " " & ponto.Y & " click 1", "type """ & texto & """"}
+            Process.Start("xdotool", acao).WaitForExit()
+            For i As Integer = 1 To 40
+                Threading.Thread.Sleep(25)
+                Application.DoEvents()
+            Next
+        Next
+    End Sub
+
     ''' <summary>What the grid shows in the column, row by row.</summary>
     Private Shared Function Mostra(ByVal grade As DataGridView, ByVal coluna As String) As String()
         Return grade.Rows.Cast(Of DataGridViewRow)().Select(Function(r) Convert.ToString(r.Cells(IndiceDa(grade, coluna)).FormattedValue)).ToArray()
@@ -412,11 +424,17 @@ Public Class TelasTests
             Navega(f, "NavSIST_RUA", "apaga")
             Aperta(f, "BtGravarRuas")
             Assert.Equal("1 RUA DAS FLORES", ErpValor("select string_agg(codigo||' '||descricao, ',') from sist_ruas"))
-            Erp("update sist_ruas set descricao = 'RUA DOS IPES' where codigo = 1")
+            Erp("update sist_ruas set descricao = 'RUA DOS IPES' where codigo = 1; insert into sist_ruas (codigo, descricao) values (3, 'RUA DAS PALMEIRAS')")
             Aperta(f, "BtRefreshRuas")
-            Assert.Equal({"RUA DOS IPES"}, Mostra(ruas, "descricao"))
-            Digita(ruas, "descricao", "rua das acacias")
-            Assert.Equal({"RUA DAS ACACIAS"}, Mostra(ruas, "descricao"))
+            Assert.Equal({"RUA DOS IPES", "RUA DAS PALMEIRAS"}, Mostra(ruas, "descricao"))
+            ' A cell typed and saved with Gravar; then one click on a cell of another row takes what is typed.
+            Dim gravar As Control = f.Controls.Find("BtGravarRuas", True).Single()
+            For Each celula As KeyValuePair(Of Integer, String) In {New KeyValuePair(Of Integer, String)(0, "rua das acacias"), New KeyValuePair(Of Integer, String)(1, "rua dos cedros")}
+                Dim area As Drawing.Rectangle = ruas.GetCellDisplayRectangle(IndiceDa(ruas, "descricao"), celula.Key, False)
+                ClicaEDigita(ruas, New Drawing.Point(area.X + area.Width \ 2, area.Y + area.Height \ 2), celula.Value)
+                ClicaEDigita(gravar, New Drawing.Point(gravar.Width \ 2, gravar.Height \ 2), "")
+            Next
+            Assert.Equal("1 RUA DAS ACACIAS,3 RUA DOS CEDROS", ErpValor("select string_agg(codigo||' '||descricao, ',' order by codigo) from sist_ruas"))
             Aperta(f, "BtImprimirRua")
             Assert.Single(Dialogos.Mensagens)
 

@@ -29,10 +29,12 @@ namespace DorriRia.Tests
         {
             Banco.Executa("delete from enge_produto; delete from admm_produto_fornecedor; delete from esto_local_armazenagem; insert into esto_local_armazenagem values (2, 'GALPAO'); delete from esto_estoque; delete from esto_tipo; delete from enge_produto_tipo; delete from sist_unidade; " +
                 "insert into enge_produto_tipo values ('P', 'PRODUTO'); insert into sist_unidade values ('UN', 'UNIDADE'), ('CX', 'CAIXA'); insert into esto_tipo values (1, 'LOJA'); " +
-                "insert into enge_produto (empresa, produto, desc_produto, complemento, tipo_produto, unidade_compra, unidade_uso, tolerancia, data_cadastro, data_inativo, tipo_embalagem, grupo, sub_grupo, comissao) values " +
-                "(1, 'P1', 'PARAFUSO SEXTAVADO', 'ACO', 'P', 'UN', 'UN', 5, to_date('10/01/2025', 'dd/mm/yyyy'), null, 'PA', 10, 'A', 5), " +
-                "(1, 'P2', 'PORCA', 'LATAO', 'P', 'UN', 'UN', 5, to_date('11/01/2025', 'dd/mm/yyyy'), to_date('01/02/2025', 'dd/mm/yyyy'), null, null, null, null), " +
-                "(1, 'P3', 'ARRUELA LISA', 'ACO', 'P', 'CX', 'UN', 5, to_date('10/01/2025', 'dd/mm/yyyy'), null, null, null, null, null); " +
+                "delete from fisc_classificacao_fiscal; insert into fisc_classificacao_fiscal values (1, '73181500', 'PARAFUSOS DE ACO'), (2, '73182200', 'ARRUELAS'); " +
+                "delete from enge_material_tipo; insert into enge_material_tipo (empresa, codigo, descricao) values (1, 10, 'ACO CARBONO'), (1, 20, 'ACO INOX'); " +
+                "insert into enge_produto (empresa, produto, desc_produto, complemento, tipo_produto, unidade_compra, unidade_uso, tolerancia, data_cadastro, data_inativo, tipo_embalagem, grupo, sub_grupo, comissao, classif_fiscal, material) values " +
+                "(1, 'P1', 'PARAFUSO SEXTAVADO', 'ACO', 'P', 'UN', 'UN', 5, to_date('10/01/2025', 'dd/mm/yyyy'), null, 'PA', 10, 'A', 5, 1, 10), " +
+                "(1, 'P2', 'PORCA', 'LATAO', 'P', 'UN', 'UN', 5, to_date('11/01/2025', 'dd/mm/yyyy'), to_date('01/02/2025', 'dd/mm/yyyy'), null, null, null, null, null, null), " +
+                "(1, 'P3', 'ARRUELA LISA', 'ACO', 'P', 'CX', 'UN', 5, to_date('10/01/2025', 'dd/mm/yyyy'), null, null, null, null, null, 2, 20); " +
                 "insert into enge_produto_certificado values (1, 'P1', 'ISO-1', 'QUALIDADE', null), (1, 'P3', 'ISO-3', 'QUALIDADE', null); " +
                 "insert into esto_estoque (empresa, filial, estoque, produto, qtde) values (1, 1, 1, 'P1', 7)");
             Type Programa = typeof(FormProduto).Assembly.GetType("DorriRia.Program");
@@ -57,8 +59,12 @@ namespace DorriRia.Tests
 
         void Clica(string botao) { Campo<InputButton>(botao).PerformClick(); }
 
-        /// <summary>A key pressed on the screen (F6, F8, F10), as the form sees it before its fields.</summary>
-        void Tecla(Keys tecla) { typeof(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic | BindingFlags.Instance).Invoke(tela, new object[] { new KeyEventArgs(tecla) }); }
+        /// <summary>Keys pressed on the keyboard, where the focus is, as its user presses them ("Tab 2 F10").</summary>
+        static void Tecla(string teclas)
+        {
+            Programa.Xdotool("key " + teclas);
+            for (int i = 0; i < 40; i++) { System.Threading.Thread.Sleep(25); Application.DoEvents(); }
+        }
 
         /// <summary>The grid the screen put in the panel, its tab shown as its user shows it.</summary>
         DataGridView Grade(string painel)
@@ -104,7 +110,9 @@ namespace DorriRia.Tests
             Assert.Equal("P3", Texto("prodCodigo"));
             Assert.Equal("CAIXA", Campo<C1Combo>("cbUnidadeCompra").Text);
             Assert.Equal("", Campo<C1Combo>("cbLocalArmazenagem").Text);
+            Assert.Equal(new[] { "ARRUELAS", "ACO INOX" }, new[] { Campo<C1Combo>("cbClassifFiscal").Text, Campo<C1Combo>("cbMaterial").Text });
             Clica("BtPrimeiro");
+            Assert.Equal(new[] { "PARAFUSOS DE ACO", "ACO CARBONO" }, new[] { Campo<C1Combo>("cbClassifFiscal").Text, Campo<C1Combo>("cbMaterial").Text });
             Assert.True(Campo<RadioButton>("RBEmbPallet").Checked);
             Campo<C1TextBox>("TxtCodigoProcurar").Text = "p3";
             Assert.Equal("ARRUELA LISA", Texto("prodDescricao"));
@@ -168,7 +176,7 @@ namespace DorriRia.Tests
             Clica("BtPrimeiro");
             Campo<C1TextBox>("prodNomePopular").Text = "SEXTAVADO";
             Campo<C1TextBox>("prodComissao").Text = "";
-            Tecla(Keys.F10);
+            Tecla("F10");
             Assert.Equal("SEXTAVADO||||", Banco.Valor("select nome_popular||'|'||comissao||'|'||data_inativo||'|'||local_armazenagem||'|'||pei from enge_produto where produto = 'P1'"));
             Assert.Equal("0", Banco.Valor("select count(*) from enge_produto where produto = 'P3' and (nome_popular is not null or data_inativo is not null or local_armazenagem is not null or pei is not null)"));
         }
@@ -182,9 +190,9 @@ namespace DorriRia.Tests
             Digita(certificados, "descricao", "QUALIDADE TOTAL");
             NovaNaGrade(certificados, "certificado", "ISO-9", "descricao", "MEIO AMBIENTE");
             NovaNaGrade(Grade("painelSimilar"), "produto_similar", "P3");
-            // Agregados are inserted, not changed; F10 saves the row still being typed.
-            NovaNaGrade(Grade("painelAgregados"), "agregado", "P3", "qtde", "2");
-            Tecla(Keys.F10);
+            // Agregados are inserted, not changed; F10 pressed in the cell saves the row still being typed.
+            NovaNaGrade(Grade("painelAgregados"), "agregado", "P3");
+            Tecla("Tab 2 F10");
             Clica("BtAtualizar");
             Assert.Empty(dialogos.Mensagens);
             Assert.Equal(new[] { "CX 12" }, Mostra(Grade("painelMedidasConversao"), "unidade").Zip(Mostra(Grade("painelMedidasConversao"), "fator"), (u, f) => u + " " + decimal.Parse(f).ToString("0")));
@@ -193,6 +201,12 @@ namespace DorriRia.Tests
             Assert.Equal(new[] { "P3" }, Mostra(Grade("painelSimilar"), "produto_similar"));
             Assert.Equal(new[] { "P3" }, Mostra(Grade("painelAgregados"), "agregado"));
             Assert.Equal("1|P1|P3|2", Banco.Valor("select empresa||'|'||produto||'|'||agregado||'|'||trim_scale(qtde) from enge_produto_agregado"));
+
+            // F8 pressed in a cell still being typed asks to save it first.
+            NovaNaGrade(Grade("painelAgregados"), "agregado", "P2");
+            Tecla("Tab 3 F8");
+            Assert.Equal(new[] { "Deseja gravar antes de sair? " }, dialogos.Mensagens);
+            Assert.Equal("P2 3,P3 2", Banco.Valor("select string_agg(agregado||' '||trim_scale(qtde), ',' order by agregado) from enge_produto_agregado"));
         }
 
         [Fact]
