@@ -84,17 +84,18 @@ namespace ClasseBelvebex
             var doc = new PrintDocument { DocumentName = titulo };
             doc.DefaultPageSettings.Landscape = !retrato;
             int proxima = 0;
-            doc.BeginPrint += (s, e) => proxima = 0;
+            float[] larguras = null;
+            doc.BeginPrint += (s, e) => { proxima = 0; larguras = null; };
             doc.PrintPage += (s, e) =>
             {
                 // Drawn in points: on Mono's printer, text placed in hundredths of an inch lands as if they were points.
                 e.Graphics.PageUnit = GraphicsUnit.Point;
                 var margem = new RectangleF(e.MarginBounds.X * .72f, e.MarginBounds.Y * .72f, e.MarginBounds.Width * .72f, e.MarginBounds.Height * .72f);
-                // Each column as wide as its caption or widest value as this printer measures them, and a gap; the
-                // rows shrink as a whole to the page's width (a font made smaller sets each letter on whole
-                // points), so every value prints whole.
+                // Each column as wide as its caption or widest value as this printer measures them (once a
+                // print), and a gap; the rows shrink as a whole to the page's width (a font made smaller sets
+                // each letter on whole points), so every value prints whole.
                 Font fonte = grade.Font, negrito = new Font(grade.Font, FontStyle.Bold);
-                float[] larguras = colunas.Select((c, i) => linhas.Select(l => e.Graphics.MeasureString(l[i], fonte).Width).Concat(new[] { e.Graphics.MeasureString(c.Caption, negrito).Width }).Max() + fonte.GetHeight(e.Graphics) / 2).ToArray();
+                larguras = larguras ?? colunas.Select((c, i) => linhas.Select(l => e.Graphics.MeasureString(l[i], fonte).Width).Concat(new[] { e.Graphics.MeasureString(c.Caption, negrito).Width }).Max() + fonte.GetHeight(e.Graphics) / 2).ToArray();
                 float escala = Math.Min(1f, margem.Width / Math.Max(1, larguras.Sum()));
                 float y = margem.Top, altura = fonte.GetHeight(e.Graphics) + 2;
                 e.Graphics.DrawString(nomeEmpresa, negrito, Brushes.Black, margem.Left, y); y += negrito.GetHeight(e.Graphics) + 2;

@@ -414,7 +414,8 @@ namespace C1.Win.C1FlexGrid
             var colunas = Visuais.Cast<DataGridViewColumn>().Where(c => c.Visible).ToList();
             var doc = new PrintDocument { DocumentName = docName };
             int proxima = 1, pagina = 0;
-            doc.BeginPrint += (s, e) => { proxima = 1; pagina = 0; };
+            float[] larguras = null;
+            doc.BeginPrint += (s, e) => { proxima = 1; pagina = 0; larguras = null; };
             doc.PrintPage += (s, e) =>
             {
                 // Drawn in points: on Mono's printer, text placed in hundredths of an inch lands as if they were points.
@@ -422,10 +423,10 @@ namespace C1.Win.C1FlexGrid
                 var margem = new RectangleF(e.MarginBounds.X * .72f, e.MarginBounds.Y * .72f, e.MarginBounds.Width * .72f, e.MarginBounds.Height * .72f);
                 Font fonteCab = PrintParameters.HeaderFont ?? Font, fonteRod = PrintParameters.FooterFont ?? Font;
                 float y = margem.Top, x0 = margem.Left;
-                // Each column as wide as its widest text as this printer measures it, and a gap; the rows shrink
-                // as a whole to the page's width (a font made smaller sets each letter on whole points), so
-                // every value prints whole.
-                float[] larguras = colunas.Select((c, i) => texto.Max(l => e.Graphics.MeasureString(l[i], Font).Width) + Font.GetHeight(e.Graphics) / 2).ToArray();
+                // Each column as wide as its widest text as this printer measures it (once a print), and a gap;
+                // the rows shrink as a whole to the page's width (a font made smaller sets each letter on whole
+                // points), so every value prints whole.
+                larguras = larguras ?? colunas.Select((c, i) => texto.Max(l => e.Graphics.MeasureString(l[i], Font).Width) + Font.GetHeight(e.Graphics) / 2).ToArray();
                 float escala = Math.Min(1f, margem.Width / Math.Max(1, larguras.Sum()));
                 foreach (string linha in (header ?? "").Split('\n')) { e.Graphics.DrawString(linha.Replace("\t", "   "), fonteCab, Brushes.Black, x0, y); y += fonteCab.GetHeight(e.Graphics); }
                 y += 4;
