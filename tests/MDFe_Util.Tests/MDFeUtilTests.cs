@@ -28,13 +28,9 @@ namespace MDFe_Util.Tests
 
         public Ambiente()
         {
-            Roda("openssl", "req -x509 -newkey rsa:2048 -keyout chave.pem -out cert.pem -days 365 -nodes -subj \"/CN=" + Certificado + ":12345678000195\"");
-            Roda("openssl", "pkcs12 -export -out cert.pfx -inkey chave.pem -in cert.pem -passout pass:teste -keypbe PBE-SHA1-3DES -certpbe PBE-SHA1-3DES -macalg sha1");
-            Roda("certmgr", "-importKey -c -p teste My cert.pfx");
-            var loja = new X509Store(StoreName.My, StoreLocation.CurrentUser);
-            loja.Open(OpenFlags.ReadWrite);
-            loja.Add(new X509Certificate2(Path.Combine(Pasta, "cert.pem")));
-            loja.Close();
+            // Mono's key store loses an RSA key whose private exponent is a byte shorter than its modulus
+            // (OpenSSL 3 often makes one): that certificate is taken out and another one made.
+            for (int vez = 0; vez < 20 && !Instala(); vez++) Remove();
             Directory.CreateDirectory(Path.Combine(Pasta, "sefaz", "nfe"));
             sefaz = Programa.Inicia(Pasta, "SefazMDFe.exe", "8090 sefaz");
             System.Threading.Thread.Sleep(1500);
@@ -49,9 +45,29 @@ namespace MDFe_Util.Tests
             }
         }
 
+        bool Instala()
+        {
+            Roda("openssl", "req -x509 -newkey rsa:2048 -keyout chave.pem -out cert.pem -days 365 -nodes -subj \"/CN=" + Certificado + ":12345678000195\"");
+            Roda("openssl", "pkcs12 -export -out cert.pfx -inkey chave.pem -in cert.pem -passout pass:teste -keypbe PBE-SHA1-3DES -certpbe PBE-SHA1-3DES -macalg sha1");
+            Roda("certmgr", "-importKey -c -p teste My cert.pfx");
+            var loja = new X509Store(StoreName.My, StoreLocation.CurrentUser);
+            loja.Open(OpenFlags.ReadWrite);
+            loja.Add(new X509Certificate2(Path.Combine(Pasta, "cert.pem")));
+            loja.Close();
+            loja = new X509Store(StoreName.My, StoreLocation.CurrentUser);
+            loja.Open(OpenFlags.ReadOnly);
+            try { return loja.Certificates.Find(X509FindType.FindBySubjectName, Certificado, false).Cast<X509Certificate2>().Any(c => c.HasPrivateKey); }
+            finally { loja.Close(); }
+        }
+
         public void Dispose()
         {
             if (!sefaz.HasExited) sefaz.Kill();
+            Remove();
+        }
+
+        void Remove()
+        {
             var loja = new X509Store(StoreName.My, StoreLocation.CurrentUser);
             loja.Open(OpenFlags.ReadWrite);
             foreach (X509Certificate2 c in loja.Certificates.Find(X509FindType.FindBySubjectName, Certificado, false)) loja.Remove(c);
