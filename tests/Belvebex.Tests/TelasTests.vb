@@ -382,10 +382,11 @@ Public Class TelasTests
         Next
     End Sub
 
-    ''' <summary>Clicks the control at the point with the mouse and types the text on the keyboard, as its user does.</summary>
+    ''' <summary>Clicks the control at the point with the mouse and types the text (if any) on the keyboard, as its user does.</summary>
     Private Shared Sub ClicaEDigita(ByVal controle As Control, ByVal ponto As Drawing.Point, ByVal texto As String)
         ponto = controle.PointToScreen(ponto)
-        For Each acao As String In {"mousemove " & ponto.X & " " & ponto.Y & " click 1", "type """ & texto & """"}
+        Dim clique As String = "mousemove " & ponto.X & " " & ponto.Y & " click 1"
+        For Each acao As String In If(texto.Length = 0, {clique}, {clique, "type """ & texto & """"})
             Process.Start("xdotool", acao).WaitForExit()
             For i As Integer = 1 To 40
                 Threading.Thread.Sleep(25)
