@@ -35,7 +35,8 @@ namespace ClasseBelvebex
 
         /// <summary>
         /// Saves the pending changes of tabela (or, when it is Nothing, of the adapter's table in ds)
-        /// on the session in one transaction; an error goes to the caller with nothing saved.
+        /// on the session in one transaction; an error goes to the caller with nothing saved, and every
+        /// change still pending for another try (the caller accepts them once Salva returns).
         /// </summary>
         public void Salva(string sessao, OracleDataAdapter adapter, DataSet ds, DataTable tabela)
         {
@@ -54,6 +55,7 @@ namespace ClasseBelvebex
                 try
                 {
                     foreach (OracleCommand c in comandos.Where(c => c != null)) { c.Connection = cn; c.Transaction = tx; }
+                    adapter.AcceptChangesDuringUpdate = false;
                     adapter.Update(tabela.GetChanges() == null ? tabela.Clone() : tabela);
                     tx.Commit();
                 }

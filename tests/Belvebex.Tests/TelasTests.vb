@@ -75,6 +75,7 @@ Public Class TelasTests
     ''' <summary>
     ''' The ERP as Belvebex.exe starts it (Main): a neighbourhood saved with a code that exists fails in
     ''' the screen's handler, reached by a real click on Gravar; the error is shown and the ERP goes on.
+    ''' The good row sent before it stays pending: once the code is mended, the next Gravar saves both.
     ''' </summary>
     <Fact>
     Public Sub Erro_de_uma_tela_e_mostrado_e_o_erp_continua()
@@ -96,22 +97,32 @@ Public Class TelasTests
                     principal.MainMenuStrip.Items.Cast(Of ToolStripMenuItem)().SelectMany(Function(m) m.DropDownItems.Cast(Of ToolStripMenuItem)()).Single(Function(i) i.Text.StartsWith("Ruas")).PerformClick()
                     Dim bairros As DataGridView = Dialogos.Campo(Of DataGridView)(principal.ActiveMdiChild, "c1TDBGridBairro")
                     MostraGuia(bairros)
-                    NovaNaGrade(bairros, "codigo", "1", "descricao", "JARDIM")
-                    Dim gravar As Control = principal.ActiveMdiChild.Controls.Find("BtGravarBairro", True).Single()
-                    Dim ponto As Drawing.Point = gravar.PointToScreen(New Drawing.Point(gravar.Width \ 2, gravar.Height \ 2))
-                    Process.Start("xdotool", "mousemove " & ponto.X & " " & ponto.Y & " click 1").WaitForExit()
+                    NovaNaGrade(bairros, "codigo", "2", "descricao", "JARDIM")
+                    NovaNaGrade(bairros, "codigo", "1", "descricao", "VILA NOVA")
+                    ClicaGravar()
                 ElseIf passo = 2 AndAlso Dialogos.Mensagens.Count > 0 Then
                     passo = 3
                     continua = Global.Belvebex.Belvebex.Default.ActiveMdiChild IsNot Nothing AndAlso Global.Belvebex.Belvebex.Default.ActiveMdiChild.Visible
+                    Digita(Dialogos.Campo(Of DataGridView)(Global.Belvebex.Belvebex.Default.ActiveMdiChild, "c1TDBGridBairro"), "codigo", "3")
+                    ClicaGravar()
+                ElseIf passo = 3 Then
+                    passo = 4
                     Global.Belvebex.Belvebex.Default.Close()
                 End If
             End Sub
         roteiro.Start()
         Global.Belvebex.Belvebex.Main()
         roteiro.Dispose()
-        Assert.Equal(3, passo)
+        Assert.Equal(4, passo)
         Assert.True(continua)
+        Assert.Equal("1 CENTRO,2 JARDIM,3 VILA NOVA", ErpValor("select string_agg(codigo||' '||descricao, ',' order by codigo) from sist_bairro"))
         Assert.Matches("duplicate key value violates unique constraint ""sist_bairro_pkey""", Dialogos.Mensagens.Single())
+    End Sub
+
+    Private Shared Sub ClicaGravar()
+        Dim gravar As Control = Global.Belvebex.Belvebex.Default.ActiveMdiChild.Controls.Find("BtGravarBairro", True).Single()
+        Dim ponto As Drawing.Point = gravar.PointToScreen(New Drawing.Point(gravar.Width \ 2, gravar.Height \ 2))
+        Process.Start("xdotool", "mousemove " & ponto.X & " " & ponto.Y & " click 1").WaitForExit()
     End Sub
 
     ''' <summary>
