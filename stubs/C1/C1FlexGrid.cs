@@ -407,15 +407,19 @@ namespace C1.Win.C1FlexGrid
             return saida;
         }
 
-        /// <summary>Prints the grid's visible cells with the header and footer, shown in a print preview.</summary>
+        /// <summary>
+        /// Prints the grid's visible cells with the header and footer, shown in a print preview: shrunk to the
+        /// page's width with FitToPageWidth, else at the grid's size, the columns that don't fit on further pages.
+        /// </summary>
         public bool PrintGrid(string docName, PrintGridFlags flags, string header, string footer)
         {
             List<string[]> texto = Texto(true);
             var colunas = Visuais.Cast<DataGridViewColumn>().Where(c => c.Visible).ToList();
             var doc = new PrintDocument { DocumentName = docName };
-            int proxima = 1, pagina = 0;
+            int proxima = 1, pagina = 0, grupo = 0;
             float[] larguras = null;
-            doc.BeginPrint += (s, e) => { proxima = 1; pagina = 0; larguras = null; };
+            List<int> grupos = null;
+            doc.BeginPrint += (s, e) => { proxima = 1; pagina = 0; grupo = 0; larguras = null; };
             doc.PrintPage += (s, e) =>
             {
                 // Drawn in points: on Mono's printer, text placed in hundredths of an inch lands as if they were points.
@@ -424,10 +428,21 @@ namespace C1.Win.C1FlexGrid
                 Font fonteCab = PrintParameters.HeaderFont ?? Font, fonteRod = PrintParameters.FooterFont ?? Font;
                 float y = margem.Top, x0 = margem.Left;
                 // Each column as wide as its widest text as this printer measures it (once a print), and a gap;
-                // the rows shrink as a whole to the page's width (a font made smaller sets each letter on whole
-                // points), so every value prints whole.
-                larguras = larguras ?? colunas.Select((c, i) => texto.Max(l => e.Graphics.MeasureString(l[i], Font).Width) + Font.GetHeight(e.Graphics) / 2).ToArray();
-                float escala = Math.Min(1f, margem.Width / Math.Max(1, larguras.Sum()));
+                // fitted, the rows shrink as a whole to the page's width (a font made smaller sets each letter on
+                // whole points), so every value prints whole; else the columns go in groups that fit a page.
+                if (larguras == null)
+                {
+                    larguras = colunas.Select((c, i) => texto.Max(l => e.Graphics.MeasureString(l[i], Font).Width) + Font.GetHeight(e.Graphics) / 2).ToArray();
+                    grupos = new List<int> { 0 };
+                    float ocupada = 0;
+                    for (int c = 0; c < larguras.Length; c++)
+                    {
+                        if (c > 0 && (flags & PrintGridFlags.FitToPageWidth) == 0 && ocupada + larguras[c] > margem.Width) { grupos.Add(c); ocupada = 0; }
+                        ocupada += larguras[c];
+                    }
+                    grupos.Add(larguras.Length);
+                }
+                float escala = (flags & PrintGridFlags.FitToPageWidth) == 0 ? 1f : Math.Min(1f, margem.Width / Math.Max(1, larguras.Sum()));
                 foreach (string linha in (header ?? "").Split('\n')) { e.Graphics.DrawString(linha.Replace("\t", "   "), fonteCab, Brushes.Black, x0, y); y += fonteCab.GetHeight(e.Graphics); }
                 y += 4;
                 float alturaLinha = Font.GetHeight(e.Graphics) + 2;
@@ -439,7 +454,7 @@ namespace C1.Win.C1FlexGrid
                 Action<string[]> desenha = celulas =>
                 {
                     float x = x0 / escala;
-                    for (int c = 0; c < colunas.Count; c++)
+                    for (int c = grupos[grupo]; c < grupos[grupo + 1]; c++)
                     {
                         // Drawn at a point: in the preview, Mono clips text given a box away.
                         e.Graphics.DrawString(celulas[c], Font, Brushes.Black, x, y);
@@ -449,15 +464,18 @@ namespace C1.Win.C1FlexGrid
                 };
                 int porPagina = 1;
                 for (float yy = y + 2 * alturaLinha; yy + alturaLinha < fim; yy += alturaLinha) porPagina++;
-                int paginas = Math.Max(1, (texto.Count - 2 + porPagina) / porPagina);
+                int paginas = Math.Max(1, (texto.Count - 2 + porPagina) / porPagina) * (grupos.Count - 1);
                 pagina++;
                 desenha(texto[0]);
+                int primeira = proxima;
                 while (proxima < texto.Count && y + alturaLinha < fim) desenha(texto[proxima++]);
+                // The same rows again with the next columns, on the next page.
+                if (++grupo < grupos.Count - 1) proxima = primeira; else grupo = 0;
                 // Mono's printer keeps one Graphics for every page.
                 e.Graphics.ResetTransform();
                 foreach (string linha in (footer ?? "").Split('\n').Reverse())
                     e.Graphics.DrawString(string.Format(linha, pagina, paginas).Replace("\t", "   "), fonteRod, Brushes.Black, x0, limite);
-                e.HasMorePages = proxima < texto.Count;
+                e.HasMorePages = grupo > 0 || proxima < texto.Count;
             };
             PrintParameters.PrintDocument = doc;
             using (var previa = new PrintPreviewDialog { Document = doc, Text = docName })

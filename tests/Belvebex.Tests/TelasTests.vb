@@ -233,18 +233,28 @@ Public Class TelasTests
     Public Sub Contas_a_receber_imprime_a_guia_e_procura_o_cliente_pelo_nome()
         Dim f As Form = AbreContasReceber()
         Try
-            ' The preview shows the header, every row and the footer.
+            ' The preview shows the header, every row and the footer (the captions' underscores touch the
+            ' first row), at the grid's size: the columns that don't fit go on to further pages.
             Erp("update crec_titulo set saldo = 12000 where titulo = 'T1'")
             Clica(f, "BtGerarConsulta_1", "bt_expandir", "BtImprimir_1")
-            Assert.Equal(11, LinhasNaPrevia())
-            ' Values and captions print whole though the columns shrink to the page.
+            Dim naPrevia As Integer
+            Assert.Equal(10, LinhasNaPrevia(naPrevia))
+            Assert.Equal(3, naPrevia)
+            ' On paper too, each value and caption whole, and each page counted in the footer.
             Erp("update sist_correntista set nome = 'COMERCIAL DE FERRAGENS E PARAFUSOS SAO JOAO LTDA' where codigo = 10")
             Clica(f, "BtGerarConsulta_1", "bt_expandir")
-            Dim pagina As String = ImprimeEmPdf(Sub() Clica(f, "BtImprimir_1"))
+            Dim paginas As String() = ImprimeEmPdf(Sub() Clica(f, "BtImprimir_1")).Split(ChrW(12)).Where(Function(p) p.Trim().Length > 0).ToArray()
             Assert.Equal({"[rel0952]", "[rel0952]"}, Dialogos.Mensagens)
-            Assert.Contains("12.150,00", pagina)
-            Assert.Matches("2025/março +T1 +10/03/2025 +01/03/2025 +COMERCIAL DE FERRAGENS E PARAFUSOS SAO JOAO LTDA .* 12.000,00", pagina)
-            Assert.Matches("nota_fiscal .* filial", pagina)
+            Assert.Equal(4, paginas.Length)
+            For i As Integer = 0 To 3
+                Assert.Contains("Página " & (i + 1) & " de 4", paginas(i))
+            Next
+            Assert.Matches("2025/março +T1 +10/03/2025 +01/03/2025", paginas(0))
+            Assert.Matches("COMERCIAL DE FERRAGENS E PARAFUSOS SAO JOAO LTDA +REPRES X", paginas(1))
+            Assert.Matches("R\$ +12.000,00 +12.000,00", paginas(2))
+            Assert.Contains("12.150,00", paginas(2))
+            Assert.Contains("nota_fiscal", paginas(2))
+            Assert.Contains("filial", paginas(3))
 
             Dialogos.Campo(Of TextBox)(f, "tbCliente").Text = "b"
             Dim clientes As ComboBox = Dialogos.Campo(Of ComboBox)(f, "cbCliente")
@@ -338,11 +348,12 @@ Public Class TelasTests
         End Using
     End Function
 
-    ''' <summary>The lines of text on the first page of the last print preview, drawn as Mono's preview draws it.</summary>
-    Private Function LinhasNaPrevia() As Integer
+    ''' <summary>The lines of text on the first page of the last print preview, drawn as Mono's preview draws it, and its pages.</summary>
+    Private Function LinhasNaPrevia(Optional ByRef paginas As Integer = 0) As Integer
         Dim previa As New Drawing.Printing.PreviewPrintController()
         Dialogos.Previa.PrintController = previa
         Dialogos.Previa.Print()
+        paginas = previa.GetPreviewPageInfo().Length
         Dim pagina As Drawing.Bitmap = CType(previa.GetPreviewPageInfo()(0).Image, Drawing.Bitmap)
         Dim linhas As Integer = 0
         Dim antes As Boolean = False
