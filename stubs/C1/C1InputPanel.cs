@@ -122,7 +122,8 @@ namespace C1.Win.C1InputPanel
         readonly ToolStrip barra = new ToolStrip { GripStyle = ToolStripGripStyle.Hidden, Dock = DockStyle.None, AutoSize = true };
         readonly ToolStripButton primeiro = new ToolStripButton("|<"), anterior = new ToolStripButton("<"), proximo = new ToolStripButton(">"), ultimo = new ToolStripButton(">|");
         readonly ToolStripButton novo = new ToolStripButton("+"), apaga = new ToolStripButton("-"), aplica = new ToolStripButton("v"), cancela = new ToolStripButton("x");
-        readonly ToolStripTextBox posicao = new ToolStripTextBox { Width = 40 };
+        // Of a fixed width: Mono sizes a tool strip's text box by its box's preferred width, which is none.
+        readonly ToolStripTextBox posicao = new ToolStripTextBox { AutoSize = false, Width = 40, TextBox = { MinimumSize = new Size(40, 0) } };
         readonly ToolStripLabel contagem = new ToolStripLabel();
         object fonte;
         string membro = "";

@@ -273,7 +273,7 @@ namespace C1.Win.C1TrueDBGrid
                 // The source first, then its member: Mono drops a member given before the source.
                 base.DataSource = fonte;
                 base.DataMember = membro;
-                Relacao.SegueOPai(BindingContext, fonte, membro);
+                Relacao.SegueOPai(BindingContext, fonte, membro, this);
             }
             Sincroniza();
         }
@@ -511,25 +511,35 @@ namespace C1.Win.C1TrueDBGrid
         /// A relation's rows follow the parent's current row, once per relation: also when that row's key
         /// changes, as in .NET (a new parent row given its key after the rows were bound), and not while the
         /// parent has no current row (cleared for a refresh): Mono's related manager then throws, and the
-        /// parent's manager stops before its grids hear of the change.
+        /// parent's manager stops before its grids hear of the change. A cell being typed in the rows' grid
+        /// goes into its row first: Mono's grid, still editing, fails as its rows go.
         /// </summary>
-        public static void SegueOPai(BindingContext contexto, object fonte, string membro)
+        public static void SegueOPai(BindingContext contexto, object fonte, string membro, GradeBase grade = null)
         {
             int ponto = membro.LastIndexOf('.');
             if (contexto == null || ponto < 0) return;
             var pai = contexto[fonte, membro.Substring(0, ponto)] as CurrencyManager;
             BindingManagerBase filhas = contexto[fonte, membro];
             MethodInfo segue = filhas.GetType().GetMethod("parent_PositionChanged", BindingFlags.NonPublic | BindingFlags.Instance);
-            object marca;
-            if (pai == null || segue == null || seguidas.TryGetValue(filhas, out marca)) return;
-            seguidas.Add(filhas, pai);
-            var original = (EventHandler)Delegate.CreateDelegate(typeof(EventHandler), filhas, segue);
-            pai.PositionChanged -= original;
-            pai.PositionChanged += (s, e) => { if (pai.Position >= 0) original(s, e); };
-            pai.ListChanged += (s, e) => { if (e.ListChangedType == ListChangedType.ItemChanged && e.NewIndex == pai.Position) original(s, EventArgs.Empty); };
+            List<GradeBase> grades;
+            if (pai == null || segue == null) return;
+            if (!seguidas.TryGetValue(filhas, out grades))
+            {
+                seguidas.Add(filhas, grades = new List<GradeBase>());
+                var original = (EventHandler)Delegate.CreateDelegate(typeof(EventHandler), filhas, segue);
+                EventHandler confirmaESegue = (s, e) =>
+                {
+                    foreach (GradeBase g in grades.Where(g => g.IsCurrentCellInEditMode && g.Gerente() == filhas)) { g.EndEdit(); filhas.EndCurrentEdit(); }
+                    original(s, e);
+                };
+                pai.PositionChanged -= original;
+                pai.PositionChanged += (s, e) => { if (pai.Position >= 0) confirmaESegue(s, e); };
+                pai.ListChanged += (s, e) => { if (e.ListChangedType == ListChangedType.ItemChanged && e.NewIndex == pai.Position) confirmaESegue(s, EventArgs.Empty); };
+            }
+            if (grade != null && !grades.Contains(grade)) grades.Add(grade);
         }
 
-        static readonly System.Runtime.CompilerServices.ConditionalWeakTable<BindingManagerBase, object> seguidas = new System.Runtime.CompilerServices.ConditionalWeakTable<BindingManagerBase, object>();
+        static readonly System.Runtime.CompilerServices.ConditionalWeakTable<BindingManagerBase, List<GradeBase>> seguidas = new System.Runtime.CompilerServices.ConditionalWeakTable<BindingManagerBase, List<GradeBase>>();
     }
 
     /// <summary>A grid cell whose typed text is first turned into the value that text shows (GradeBase.Valor).</summary>
@@ -749,11 +759,22 @@ namespace C1.Win.C1TrueDBGrid
             if (m != null && m.Count > 0) m.EndCurrentEdit();
         }
 
-        /// <summary>Leaving the grid commits the cell and the row being edited, as the screens' buttons expect.</summary>
+        /// <summary>
+        /// Leaving the grid commits the cell and the row being edited, as the screens' buttons expect; and the
+        /// focus goes on to the control the screen made active, where Mono, ending a cell's edit as the focus
+        /// leaves it, leaves the focus nowhere (the keys then reach no control).
+        /// </summary>
         protected override void OnLeave(EventArgs e)
         {
             base.OnLeave(e);
             UpdateData();
+            Form tela = FindForm();
+            if (tela == null || !IsHandleCreated) return;
+            BeginInvoke((Action)(() =>
+            {
+                Control ativo = tela.ActiveControl;
+                if (ativo != null && ativo != this && (Form.ActiveForm == null || !Form.ActiveForm.ContainsFocus)) ativo.Focus();
+            }));
         }
 
         public event ColEventHandler AfterColEdit;

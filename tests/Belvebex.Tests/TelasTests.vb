@@ -527,6 +527,10 @@ Public Class TelasTests
             Navega(f, "NavSIST_ESTADO", "ultimo")
             Assert.Equal({"SP", "RJ", "PR"}.OrderBy(Function(x) x), Mostra(estados, "sigla").OrderBy(Function(x) x))
             Assert.Equal(2, estados.CurrentCell.RowIndex)
+            ' Its navigator shows the row's number, in a box wide enough to read it.
+            Dim posicao As ToolStripTextBox = Dialogos.Campo(Of ToolStripTextBox)(Dialogos.Campo(Of Object)(f, "NavSIST_ESTADO"), "posicao")
+            Assert.Equal("3", posicao.Text)
+            Assert.True(posicao.TextBox.Width > TextRenderer.MeasureText("3", posicao.Font).Width)
         Finally
             f.Close()
         End Try

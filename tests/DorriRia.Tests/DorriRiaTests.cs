@@ -60,9 +60,12 @@ namespace DorriRia.Tests
         void Clica(string botao) { Campo<InputButton>(botao).PerformClick(); }
 
         /// <summary>Keys pressed on the keyboard, where the focus is, as its user presses them ("Tab 2 F10").</summary>
-        static void Tecla(string teclas)
+        static void Tecla(string teclas) { Usuario("key " + teclas); }
+
+        /// <summary>What its user does with the keyboard or the mouse (an xdotool command), and the screen's answer.</summary>
+        static void Usuario(string acao)
         {
-            Programa.Xdotool("key " + teclas);
+            Programa.Xdotool(acao);
             for (int i = 0; i < 40; i++) { System.Threading.Thread.Sleep(25); Application.DoEvents(); }
         }
 
@@ -207,6 +210,33 @@ namespace DorriRia.Tests
             Tecla("Tab 3 F8");
             Assert.Equal(new[] { "Deseja gravar antes de sair? " }, dialogos.Mensagens);
             Assert.Equal("P2 3,P3 2", Banco.Valor("select string_agg(agregado||' '||trim_scale(qtde), ',' order by agregado) from enge_produto_agregado"));
+        }
+
+        [Fact]
+        public void F6_num_detalhe_em_edicao_e_depois_de_gravar_por_ele_comeca_um_produto_sem_perder_a_linha()
+        {
+            // F6 pressed in a certificate's cell still being typed begins a product; the row stays P1's and F10 saves it.
+            NovaNaGrade(Grade("painelCertificado"), "certificado", "ISO-9");
+            Tecla("Tab M A F6");
+            Assert.Contains("P1 ISO-9 MA", Campo<DataSet>("ds").Tables["certificado"].Rows.Cast<DataRow>().Select(r => r["produto"] + " " + r["certificado"] + " " + r["descricao"]));
+            Assert.Equal(new[] { "", "de 3" }, new[] { Texto("prodCodigo"), Tela.Campo<ToolStripLabel>(Campo<InputDataNavigator>("NavEnge_produto"), "contagem").Text });
+            Campo<C1TextBox>("prodCodigo").Text = "P9";
+            Campo<C1TextBox>("prodDescricao").Text = "REBITE";
+            Campo<C1Combo>("CBTipoProduto").SelectedValue = "P";
+            Campo<C1Combo>("cbUnidadeCompra").SelectedValue = "UN";
+            Campo<C1Combo>("cbUnidadeUso").SelectedValue = "UN";
+            Campo<C1TextBox>("prodTolerancia").Text = "2";
+            Tecla("F10");
+            // Gravar clicked with a cell being typed saves it, and F6 then begins another product.
+            NovaNaGrade(Grade("painelCertificado"), "certificado", "ISO-7");
+            Tecla("Tab N");
+            Control gravar = Tela.Campo<CheckBox>(Campo<InputButton>("BtGravar"), "botao");
+            var ponto = gravar.PointToScreen(new System.Drawing.Point(gravar.Width / 2, gravar.Height / 2));
+            Usuario("mousemove " + ponto.X + " " + ponto.Y + " click 1 mousemove restore");
+            Tecla("F6");
+            Assert.Equal("P1 ISO-1 QUALIDADE,P1 ISO-9 MA,P9 ISO-7 N", Banco.Valor("select string_agg(produto||' '||certificado||' '||descricao, ',' order by produto, certificado) from enge_produto_certificado where produto <> 'P3'"));
+            Assert.Equal(new[] { "", "de 4" }, new[] { Texto("prodCodigo"), Tela.Campo<ToolStripLabel>(Campo<InputDataNavigator>("NavEnge_produto"), "contagem").Text });
+            Assert.Empty(dialogos.Mensagens);
         }
 
         [Fact]
