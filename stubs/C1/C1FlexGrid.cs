@@ -416,6 +416,7 @@ namespace C1.Win.C1FlexGrid
             List<string[]> texto = Texto(true);
             var colunas = Visuais.Cast<DataGridViewColumn>().Where(c => c.Visible).ToList();
             var doc = new PrintDocument { DocumentName = docName };
+            bool ajusta = (flags & PrintGridFlags.FitToPageWidth) != 0;
             int proxima = 1, pagina = 0, grupo = 0;
             float[] larguras = null;
             List<int> grupos = null;
@@ -437,12 +438,12 @@ namespace C1.Win.C1FlexGrid
                     float ocupada = 0;
                     for (int c = 0; c < larguras.Length; c++)
                     {
-                        if (c > 0 && (flags & PrintGridFlags.FitToPageWidth) == 0 && ocupada + larguras[c] > margem.Width) { grupos.Add(c); ocupada = 0; }
+                        if (c > 0 && !ajusta && ocupada + larguras[c] > margem.Width) { grupos.Add(c); ocupada = 0; }
                         ocupada += larguras[c];
                     }
                     grupos.Add(larguras.Length);
                 }
-                float escala = (flags & PrintGridFlags.FitToPageWidth) == 0 ? 1f : Math.Min(1f, margem.Width / Math.Max(1, larguras.Sum()));
+                float escala = ajusta ? Math.Min(1f, margem.Width / Math.Max(1, larguras.Sum())) : 1f;
                 foreach (string linha in (header ?? "").Split('\n')) { e.Graphics.DrawString(linha.Replace("\t", "   "), fonteCab, Brushes.Black, x0, y); y += fonteCab.GetHeight(e.Graphics); }
                 y += 4;
                 float alturaLinha = Font.GetHeight(e.Graphics) + 2;

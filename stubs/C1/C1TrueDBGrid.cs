@@ -273,7 +273,7 @@ namespace C1.Win.C1TrueDBGrid
                 // The source first, then its member: Mono drops a member given before the source.
                 base.DataSource = fonte;
                 base.DataMember = membro;
-                Relacao.SegueOPai(BindingContext, fonte, membro, this);
+                Relacao.SegueOPai(BindingContext, fonte, membro, this as C1TrueDBGrid);
             }
             Sincroniza();
         }
@@ -514,22 +514,22 @@ namespace C1.Win.C1TrueDBGrid
         /// parent's manager stops before its grids hear of the change. A cell being typed in the rows' grid
         /// goes into its row first: Mono's grid, still editing, fails as its rows go.
         /// </summary>
-        public static void SegueOPai(BindingContext contexto, object fonte, string membro, GradeBase grade = null)
+        public static void SegueOPai(BindingContext contexto, object fonte, string membro, C1TrueDBGrid grade = null)
         {
             int ponto = membro.LastIndexOf('.');
             if (contexto == null || ponto < 0) return;
             var pai = contexto[fonte, membro.Substring(0, ponto)] as CurrencyManager;
             BindingManagerBase filhas = contexto[fonte, membro];
             MethodInfo segue = filhas.GetType().GetMethod("parent_PositionChanged", BindingFlags.NonPublic | BindingFlags.Instance);
-            List<GradeBase> grades;
+            List<C1TrueDBGrid> grades;
             if (pai == null || segue == null) return;
             if (!seguidas.TryGetValue(filhas, out grades))
             {
-                seguidas.Add(filhas, grades = new List<GradeBase>());
+                seguidas.Add(filhas, grades = new List<C1TrueDBGrid>());
                 var original = (EventHandler)Delegate.CreateDelegate(typeof(EventHandler), filhas, segue);
                 EventHandler confirmaESegue = (s, e) =>
                 {
-                    foreach (GradeBase g in grades.Where(g => g.IsCurrentCellInEditMode && g.Gerente() == filhas)) { g.EndEdit(); filhas.EndCurrentEdit(); }
+                    foreach (C1TrueDBGrid g in grades.Where(g => g.IsCurrentCellInEditMode && g.Gerente() == filhas)) g.UpdateData();
                     original(s, e);
                 };
                 pai.PositionChanged -= original;
@@ -539,7 +539,7 @@ namespace C1.Win.C1TrueDBGrid
             if (grade != null && !grades.Contains(grade)) grades.Add(grade);
         }
 
-        static readonly System.Runtime.CompilerServices.ConditionalWeakTable<BindingManagerBase, List<GradeBase>> seguidas = new System.Runtime.CompilerServices.ConditionalWeakTable<BindingManagerBase, List<GradeBase>>();
+        static readonly System.Runtime.CompilerServices.ConditionalWeakTable<BindingManagerBase, List<C1TrueDBGrid>> seguidas = new System.Runtime.CompilerServices.ConditionalWeakTable<BindingManagerBase, List<C1TrueDBGrid>>();
     }
 
     /// <summary>A grid cell whose typed text is first turned into the value that text shows (GradeBase.Valor).</summary>

@@ -353,8 +353,9 @@ Public Class TelasTests
         Dim previa As New Drawing.Printing.PreviewPrintController()
         Dialogos.Previa.PrintController = previa
         Dialogos.Previa.Print()
-        paginas = previa.GetPreviewPageInfo().Length
-        Dim pagina As Drawing.Bitmap = CType(previa.GetPreviewPageInfo()(0).Image, Drawing.Bitmap)
+        Dim previstas As Drawing.Printing.PreviewPageInfo() = previa.GetPreviewPageInfo()
+        paginas = previstas.Length
+        Dim pagina As Drawing.Bitmap = CType(previstas(0).Image, Drawing.Bitmap)
         Dim linhas As Integer = 0
         Dim antes As Boolean = False
         For y As Integer = 0 To pagina.Height - 1

@@ -59,6 +59,9 @@ namespace DorriRia.Tests
 
         void Clica(string botao) { Campo<InputButton>(botao).PerformClick(); }
 
+        /// <summary>The products' navigator's count ("de 3").</summary>
+        string Contagem() { return Tela.Campo<ToolStripLabel>(Campo<InputDataNavigator>("NavEnge_produto"), "contagem").Text; }
+
         /// <summary>Keys pressed on the keyboard, where the focus is, as its user presses them ("Tab 2 F10").</summary>
         static void Tecla(string teclas) { Usuario("key " + teclas); }
 
@@ -149,7 +152,7 @@ namespace DorriRia.Tests
             Clica("BtAtualizar");
             Assert.Empty(Codigos());
             Assert.Equal(new[] { "", "", "" }, new[] { Texto("prodCodigo"), Texto("prodDescricao"), Texto("prodInativadoEm") });
-            Assert.Equal("de 0", Tela.Campo<ToolStripLabel>(Campo<InputDataNavigator>("NavEnge_produto"), "contagem").Text);
+            Assert.Equal("de 0", Contagem());
         }
 
         string[] Codigos() { return Campo<DataSet>("ds").Tables["enge_produto"].Rows.Cast<DataRow>().Select(r => (string)r["produto"]).ToArray(); }
@@ -219,7 +222,7 @@ namespace DorriRia.Tests
             NovaNaGrade(Grade("painelCertificado"), "certificado", "ISO-9");
             Tecla("Tab M A F6");
             Assert.Contains("P1 ISO-9 MA", Campo<DataSet>("ds").Tables["certificado"].Rows.Cast<DataRow>().Select(r => r["produto"] + " " + r["certificado"] + " " + r["descricao"]));
-            Assert.Equal(new[] { "", "de 3" }, new[] { Texto("prodCodigo"), Tela.Campo<ToolStripLabel>(Campo<InputDataNavigator>("NavEnge_produto"), "contagem").Text });
+            Assert.Equal(new[] { "", "de 3" }, new[] { Texto("prodCodigo"), Contagem() });
             Campo<C1TextBox>("prodCodigo").Text = "P9";
             Campo<C1TextBox>("prodDescricao").Text = "REBITE";
             Campo<C1Combo>("CBTipoProduto").SelectedValue = "P";
@@ -235,7 +238,7 @@ namespace DorriRia.Tests
             Usuario("mousemove " + ponto.X + " " + ponto.Y + " click 1 mousemove restore");
             Tecla("F6");
             Assert.Equal("P1 ISO-1 QUALIDADE,P1 ISO-9 MA,P9 ISO-7 N", Banco.Valor("select string_agg(produto||' '||certificado||' '||descricao, ',' order by produto, certificado) from enge_produto_certificado where produto <> 'P3'"));
-            Assert.Equal(new[] { "", "de 4" }, new[] { Texto("prodCodigo"), Tela.Campo<ToolStripLabel>(Campo<InputDataNavigator>("NavEnge_produto"), "contagem").Text });
+            Assert.Equal(new[] { "", "de 4" }, new[] { Texto("prodCodigo"), Contagem() });
             Assert.Empty(dialogos.Mensagens);
         }
 
