@@ -278,6 +278,12 @@ namespace ExportaBanco
                     // Waits for exp to end before the local user is dropped. The count check after
                     // the import is what confirms that data arrived.
                     processo.WaitForExit();
+                    if (processo.ExitCode != 0)
+                    {
+                        MessageBox.Show("Houve o erro no processo de exportação. Código de saída: " + processo.ExitCode.ToString());
+                        this.Cursor = Cursors.Default;
+                        return;
+                    }
                 }
             }
             catch (Exception error)

@@ -137,6 +137,18 @@ namespace ExportaBanco.Tests
         }
 
         [Fact]
+        public void Processar_para_antes_de_excluir_o_banco_local_quando_o_exp_falha()
+        {
+            // A folder by the dump's name stands in the way: exp can't write the dump.
+            Directory.CreateDirectory("c:belvebexbelvebex.dmp");
+            using (FormExporta form = Abre())
+                Tela.Campo<Button>(form, "BtProcessa").PerformClick();
+
+            Assert.Equal("Houve o erro no processo de exportação. Código de saída: 1", dialogos.Mensagens.Last());
+            Assert.Equal("antiga", Tabelas("NOTEBOOK", "notebook"));
+        }
+
+        [Fact]
         public void Processar_substitui_o_banco_local_pelo_do_servidor_e_copia_os_objetos()
         {
             using (FormExporta form = Abre())
