@@ -101,6 +101,7 @@ namespace webservice
                     cn.Dispose();
                     cn.Close();
                     writer.Close();
+                    return;
                 }
                 command.Dispose();
                 cn.Dispose();
@@ -139,6 +140,7 @@ namespace webservice
                     cn.Dispose();
                     cn.Close();
                     writer.Close();
+                    return;
                 }
                 command.Dispose();
                 cn.Dispose();
@@ -170,6 +172,7 @@ namespace webservice
                     cn.Dispose();
                     cn.Close();
                     writer.Close();
+                    return;
                 }
                 command.Dispose();
                 cn.Dispose();
@@ -178,6 +181,7 @@ namespace webservice
             catch
             {
                 writer.Close();
+                return;
             }
             // Trailer is "099" plus the body line count in ten digits: 37 lines give
             // "0990000000037".
@@ -262,6 +266,7 @@ namespace webservice
                     cn.Dispose();
                     cn.Close();
                     writer.Close();
+                    return;
                 }
                 command.Dispose();
                 cn.Dispose();
@@ -346,6 +351,7 @@ namespace webservice
                     cn.Dispose();
                     cn.Close();
                     writer.Close();
+                    return;
                 }
                 command.Dispose();
                 cn.Dispose();
@@ -354,6 +360,7 @@ namespace webservice
             catch
             {
                 writer.Close();
+                return;
             }
             string s = num.ToString("D10");
             str = "099" + s;
@@ -536,7 +543,7 @@ namespace webservice
                             // surcharge are 0. The double is printed in the current culture and
                             // any decimal comma is turned into a dot for SQL, so 123,45 becomes
                             // 123.45.
-                            str = " insert into coml_cupom (EMPRESA, FILIAL, SEQUENCIA, CLIENTE, VALOR_PAGAR, " + "  VALOR_PAGO, TROCO, NOME_MAQUINA, NUMERO_SERIE_IMPRESSORA, NUMERO_CUPOM, " + "  LOGIN, SITUACAO, DESCONTO, ACRESCIMO, EMISSAO, " + "  PEDIDO, APRESENTACAO_CUPOM" + "  ) values(" + this._empresa + "," + this._filial + "," + num4 + "," + num5 + "," + num6.ToString().Replace(",", ".") + "," + num6.ToString().Replace(",", ".") + ", 0, 'CAIXA', '0', :cupom, " + " 25, to_number(" + str10 + "), 0, 0, to_date(:emissao,'ddmmyyyy'), :pedido, null)";
+                            str = " insert into coml_cupom (EMPRESA, FILIAL, SEQUENCIA, CLIENTE, VALOR_PAGAR, " + "  VALOR_PAGO, TROCO, NOME_MAQUINA, NUMERO_SERIE_IMPRESSORA, NUMERO_CUPOM, " + "  LOGIN, SITUACAO, DESCONTO, ACRESCIMO, EMISSAO, " + "  PEDIDO, APRESENTACAO_CUPOM" + "  ) values(" + this._empresa + "," + this._filial + "," + num4 + "," + num5 + "," + num6.ToString().Replace(",", ".") + "," + num6.ToString().Replace(",", ".") + ", 0, 'CAIXA', '0', :cupom, " + " " + this._usuario + ", to_number(" + str10 + "), 0, 0, to_date(:emissao,'ddmmyyyy'), :pedido, null)";
                             conexao = this.Classe.ConexaoBanco();
                             comando = this.Classe.ConexaoComando(str);
                             comando.Parameters.AddWithValue("cupom", str7);
@@ -1288,6 +1295,7 @@ namespace webservice
                     cn.Dispose();
                     cn.Close();
                     writer.Close();
+                    return;
                 }
                 command.Dispose();
                 cn.Dispose();
@@ -1320,6 +1328,7 @@ namespace webservice
                     cn.Dispose();
                     cn.Close();
                     writer.Close();
+                    return;
                 }
                 command.Dispose();
                 cn.Dispose();
@@ -1354,6 +1363,7 @@ namespace webservice
                         cn.Dispose();
                         cn.Close();
                         writer.Close();
+                        return;
                     }
                     command.Dispose();
                     cn.Dispose();
@@ -1424,6 +1434,7 @@ namespace webservice
                     cn.Dispose();
                     cn.Close();
                     writer.Close();
+                    return;
                 }
                 command.Dispose();
                 cn.Dispose();
@@ -1432,6 +1443,7 @@ namespace webservice
             catch
             {
                 writer.Close();
+                return;
             }
             // Counts 003, 004, 005 and 006 lines. One representative, the customer and three items
             // give 8, so the trailer is "0990000000008".

@@ -131,7 +131,7 @@ namespace webservice.Tests
             Process p = Programa.Inicia(pasta, "webservice.exe", Ambiente + " -c1001 -xS -yD");
             Assert.Equal(1, Programa.ConfirmaAteTerminar(p, 90));
 
-            Assert.Equal("500|25.75|777|1", Banco.Valor("select cliente||'|'||valor_pagar||'|'||numero_cupom||'|'||situacao from coml_cupom where sequencia = 42"));
+            Assert.Equal("500|25.75|777|1|1", Banco.Valor("select cliente||'|'||valor_pagar||'|'||numero_cupom||'|'||situacao||'|'||login from coml_cupom where sequencia = 42"));
             Assert.Equal("P001|2|25", Banco.Valor("select produto||'|'||qtde||'|'||valor_item from coml_cupom_itens where sequencia_cupom = 42"));
             Assert.Equal("01|25.75|15/12/2026", Banco.Valor("select forma_pagto||'|'||valor_pago||'|'||to_char(vencimento,'dd/mm/yyyy') from coml_cupom_forma_pagto where sequencia_cupom = 42"));
             Assert.Equal("RT000005.S01", Banco.Valor("select arquivo from coml_arquivo_ecf where tipo_arquivo = 'RET' and codigo = 5"));
