@@ -291,7 +291,6 @@ Public Class FormMultiCalculo
         Command.CommandType = CommandType.Text
         Try
             myConnection.Open()
-            myReader = Classe.DBReader()
             myReader = Command.ExecuteReader
             While myReader.Read
                 linhafg = ""
@@ -643,7 +642,6 @@ Public Class FormMultiCalculo
         End If
         Try
             myConnection.Open()
-            myReader = Classe.DBReader()
             myReader = Command.ExecuteReader
             While myReader.Read
                 ' A null amount gives empty text, and the conversion throws. The Catch below then
@@ -1160,7 +1158,6 @@ Public Class FormMultiCalculo
             End If
             Try
                 myConnection.Open()
-                myReader = Classe.DBReader()
                 myReader = Command.ExecuteReader
                 While myReader.Read
                     vlr = Convert.ToDouble(myReader("valor_recebido").ToString).ToString("###,###,##0.00")
@@ -1227,7 +1224,6 @@ Public Class FormMultiCalculo
             End If
             Try
                 myConnection.Open()
-                myReader = Classe.DBReader()
                 myReader = Command.ExecuteReader
                 ' A sum over no rows returns one row of nulls. Converting the empty text throws,
                 ' and the inner Catch leaves without adding a totals row.

@@ -648,7 +648,6 @@ namespace ExportaBanco
             try
             {
                 conEntrada.Open();
-                dr = Classe.DBReader();
                 dr = comEntrada.ExecuteReader();
                 while (dr.Read())
                 {

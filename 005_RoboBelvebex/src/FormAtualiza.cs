@@ -608,8 +608,7 @@ namespace RoboBelvebex
             try
             {
                 myConnection.Open();
-                OracleDataReader myReader = Classe.DBReader();
-                myReader = myCommand.ExecuteReader();
+                OracleDataReader myReader = myCommand.ExecuteReader();
                 while (myReader.Read())
                 {
                     retorno = true;
@@ -661,8 +660,7 @@ namespace RoboBelvebex
             try
             {
                 myConnection.Open();
-                OracleDataReader myReader = Classe.DBReader();
-                myReader = myCommand.ExecuteReader();
+                OracleDataReader myReader = myCommand.ExecuteReader();
                 while (myReader.Read())
                 {
                     _cnpj = myReader.GetString(0);
@@ -694,8 +692,7 @@ namespace RoboBelvebex
             try
             {
                 myConnection.Open();
-                OracleDataReader myReader = Classe.DBReader();
-                myReader = myCommand.ExecuteReader();
+                OracleDataReader myReader = myCommand.ExecuteReader();
                 while (myReader.Read())
                 {
                     _chave = myReader.GetString(0);
@@ -729,8 +726,7 @@ namespace RoboBelvebex
             {
                 myConnection.Open();
 
-                OracleDataReader myReader = Classe.DBReader();
-                myReader = myCommand.ExecuteReader();
+                OracleDataReader myReader = myCommand.ExecuteReader();
                 while (myReader.Read())
                 {
                     try

@@ -83,8 +83,7 @@ namespace webservice
                 try
                 {
                     cn.Open();
-                    OracleDataReader reader = this.Classe.DBReader();
-                    reader = command.ExecuteReader();
+                    OracleDataReader reader = command.ExecuteReader();
                     // Expects one sist_empresa row. With none, the header fields stay empty and
                     // the header line is shorter; with several, the last row wins.
                     while (reader.Read())
@@ -122,8 +121,7 @@ namespace webservice
                 try
                 {
                     cn.Open();
-                    OracleDataReader reader2 = this.Classe.DBReader();
-                    reader2 = command.ExecuteReader();
+                    OracleDataReader reader2 = command.ExecuteReader();
                     while (reader2.Read())
                     {
                         str = reader2["linha"].ToString();
@@ -156,8 +154,7 @@ namespace webservice
                 try
                 {
                     cn.Open();
-                    OracleDataReader reader3 = this.Classe.DBReader();
-                    reader3 = command.ExecuteReader();
+                    OracleDataReader reader3 = command.ExecuteReader();
                     while (reader3.Read())
                     {
                         str = reader3["linha"].ToString();
@@ -250,8 +247,7 @@ namespace webservice
                 try
                 {
                     cn.Open();
-                    OracleDataReader reader = this.Classe.DBReader();
-                    reader = command.ExecuteReader();
+                    OracleDataReader reader = command.ExecuteReader();
                     while (reader.Read())
                     {
                         str4 = reader["data_geracao"].ToString();
@@ -284,8 +280,7 @@ namespace webservice
                 try
                 {
                     cn.Open();
-                    OracleDataReader reader2 = this.Classe.DBReader();
-                    reader2 = command.ExecuteReader();
+                    OracleDataReader reader2 = command.ExecuteReader();
                     while (reader2.Read())
                     {
                         // Average cost is truncated to three decimals with the dot removed: 4.5
@@ -421,8 +416,7 @@ namespace webservice
                 try
                 {
                     conexao.Open();
-                    OracleDataReader reader = this.Classe.DBReader();
-                    reader = comando.ExecuteReader();
+                    OracleDataReader reader = comando.ExecuteReader();
                     while (reader.Read())
                     {
                         num = Convert.ToInt32(reader["codigo"].ToString());
@@ -787,8 +781,7 @@ namespace webservice
                 try
                 {
                     cn.Open();
-                    OracleDataReader reader = this.Classe.DBReader();
-                    reader = command.ExecuteReader();
+                    OracleDataReader reader = command.ExecuteReader();
                     while (reader.Read())
                     {
                         // idDocSg keeps only the digits of the order code, and valor is the total
@@ -820,8 +813,7 @@ namespace webservice
                 try
                 {
                     cn.Open();
-                    OracleDataReader reader2 = this.Classe.DBReader();
-                    reader2 = command.ExecuteReader();
+                    OracleDataReader reader2 = command.ExecuteReader();
                     while (reader2.Read())
                     {
                         num8++;
@@ -863,8 +855,7 @@ namespace webservice
                     try
                     {
                         cn.Open();
-                        OracleDataReader reader3 = this.Classe.DBReader();
-                        reader3 = command.ExecuteReader();
+                        OracleDataReader reader3 = command.ExecuteReader();
                         while (reader3.Read())
                         {
                             // idForma is the condition's cond_pagto_cupom, or 1 when that is null.
@@ -989,8 +980,7 @@ namespace webservice
                 try
                 {
                     cn.Open();
-                    OracleDataReader reader = this.Classe.DBReader();
-                    reader = command.ExecuteReader();
+                    OracleDataReader reader = command.ExecuteReader();
                     while (reader.Read())
                     {
                         str2 = str2 + "<pv><idDocSg>" + onlyNumbers(this.v_codigo_pedido) + "</idDocSg>" + "<identificacao>" + onlyNumbers(this.v_codigo_pedido) + "</identificacao><valor>" + valorTotal + "</valor>" + "<tabelaPreco>999</tabelaPreco><observacao1>" + reader["obs"].ToString() + "</observacao1><observacao2>.</observacao2><observacao3>.</observacao3><observacao4>.</observacao4><observacao5>.</observacao5>" + "<tipoPrevenda>P</tipoPrevenda><taxaServico>0</taxaServico>";
@@ -1020,8 +1010,7 @@ namespace webservice
                 try
                 {
                     cn.Open();
-                    OracleDataReader reader2 = this.Classe.DBReader();
-                    reader2 = command.ExecuteReader();
+                    OracleDataReader reader2 = command.ExecuteReader();
                     while (reader2.Read())
                     {
                         num8++;
@@ -1058,8 +1047,7 @@ namespace webservice
                     try
                     {
                         cn.Open();
-                        OracleDataReader reader3 = this.Classe.DBReader();
-                        reader3 = command.ExecuteReader();
+                        OracleDataReader reader3 = command.ExecuteReader();
                         while (reader3.Read())
                         {
                             string str9 = this.Classe.DBRetornaValor("select " + " to_char(nvl(cond_pagto_cupom, 1)) " + " from coml_condicoes_pagto " + " where empresa = " + this._empresa + " and codigo = " + reader3["condicao_pagto"].ToString());
@@ -1279,8 +1267,7 @@ namespace webservice
                 try
                 {
                     cn.Open();
-                    OracleDataReader reader = this.Classe.DBReader();
-                    reader = command.ExecuteReader();
+                    OracleDataReader reader = command.ExecuteReader();
                     while (reader.Read())
                     {
                         str5 = reader["data_geracao"].ToString();
@@ -1311,8 +1298,7 @@ namespace webservice
                 try
                 {
                     cn.Open();
-                    OracleDataReader reader2 = this.Classe.DBReader();
-                    reader2 = command.ExecuteReader();
+                    OracleDataReader reader2 = command.ExecuteReader();
                     while (reader2.Read())
                     {
                         // 003 line: representative 10 + name 30 + "A", 44 characters.
@@ -1344,8 +1330,7 @@ namespace webservice
                     try
                     {
                         cn.Open();
-                        OracleDataReader reader3 = this.Classe.DBReader();
-                        reader3 = command.ExecuteReader();
+                        OracleDataReader reader3 = command.ExecuteReader();
                         while (reader3.Read())
                         {
                             string str14 = string.Empty;
@@ -1381,8 +1366,7 @@ namespace webservice
                 try
                 {
                     cn.Open();
-                    OracleDataReader reader4 = this.Classe.DBReader();
-                    reader4 = command.ExecuteReader();
+                    OracleDataReader reader4 = command.ExecuteReader();
                     while (reader4.Read())
                     {
                         str8 = this.Classe.DBRetornaValor("select " + " replace(ltrim(to_char(trunc(nvl(b.custo_medio,0),'3'),'999999999.999')),'.','') from cust_produto_compra b" + "  where b.produto = '" + reader4["produto"].ToString().Replace("'", "''") + "' and b.empresa = " + this._empresa + " and b.filial = " + this._filial + " and rownum = 1" + "  order by ultima_atualizacao desc ");

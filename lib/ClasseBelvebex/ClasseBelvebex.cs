@@ -75,12 +75,6 @@ namespace ClasseBelvebex
             return new OracleCommand(sql);
         }
 
-        /// <summary>The callers replace it with ExecuteReader's reader.</summary>
-        public OracleDataReader DBReader()
-        {
-            return null;
-        }
-
         /// <summary>First column of the first row as text; "" when there is no row, a NULL or an error.</summary>
         public string DBRetornaValor(string sql, params object[] valores)
         {
