@@ -737,6 +737,7 @@ Public Class Form0031
 
 
         c1TDBGridCidade.Font = fontGridOriginal
+        fontGridOriginal2.Dispose()
 
     End Sub
 
