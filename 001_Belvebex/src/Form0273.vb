@@ -54,9 +54,15 @@ Public Class Form0273
         adapterCpagBorderoFormaLancto.SelectCommand.Parameters(":codigo").Value = DBNull.Value
 
         ' Preenche must run before the regions below, since they read tables and columns that only
-        ' exist after Fill. When a Fill fails, Preenche only shows a message, and the ds.Tables
-        ' lookup for that table below returns Nothing.
+        ' exist after Fill. When a Fill fails, Preenche only shows a message and the table is
+        ' missing, so the form closes instead of setting up the grids.
         Preenche()
+        If ds.Tables("crec_cobranca") Is Nothing OrElse ds.Tables("crec_titulo_situacao") Is Nothing _
+            OrElse ds.Tables("crec_alinea") Is Nothing OrElse ds.Tables("cpag_titulo_tipo") Is Nothing _
+            OrElse ds.Tables("cpag_bordero_forma_lancto") Is Nothing Then
+            Me.BeginInvoke(New MethodInvoker(AddressOf Me.Close))
+            Exit Sub
+        End If
 
 #Region "Tipo cobrança"
 
