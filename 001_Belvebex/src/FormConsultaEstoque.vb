@@ -314,7 +314,7 @@ Public Class FormConsultaEstoque
                                                 ByVal e As C1.Win.C1TrueDBGrid.FetchCellStyleEventArgs)
 
         Dim myStyle As C1.Win.C1TrueDBGrid.Style = New C1.Win.C1TrueDBGrid.Style
-        Dim myFont As Font = New Font(myStyle.Font, FontStyle.Bold)
+        Static myFont As Font = New Font(myStyle.Font, FontStyle.Bold)
         Dim qtde, minimo, maximo As Double
 
         ' A cell that is empty or not numeric leaves its value at 0. If the maximum is 0, any
@@ -325,19 +325,19 @@ Public Class FormConsultaEstoque
 
         ' -- compara com estoque
         Try
-            qtde = Convert.ToDouble(Me.c1TDBGridEstoque(e.Row, 7).ToString)
+            qtde = Convert.ToDouble(Me.c1TDBGridEstoque(e.Row, 5).ToString)
         Catch
         End Try
 
         ' -- compara com estoque minimo
         Try
-            minimo = Convert.ToDouble(Me.c1TDBGridEstoque(e.Row, 8).ToString)
+            minimo = Convert.ToDouble(Me.c1TDBGridEstoque(e.Row, 10).ToString)
         Catch
         End Try
 
 
         Try
-            maximo = Convert.ToDouble(Me.c1TDBGridEstoque(e.Row, 9).ToString)
+            maximo = Convert.ToDouble(Me.c1TDBGridEstoque(e.Row, 11).ToString)
         Catch
         End Try
 
@@ -578,6 +578,7 @@ Public Class FormConsultaEstoque
             End If
 
         Catch
+            Me.Cursor = Cursors.Default
             MessageBox.Show("Não foi possível exportar a planilha. Verifique se você tem permissão na pasta selecionada")
         End Try
 
