@@ -175,6 +175,7 @@ Public Class FormTabelasPCP
         ' Nothing, which is why VerificaGravacao checks sair before touching them.
         If sair = True Then
             Me.Hide()
+            If defaultInstance Is Me Then defaultInstance = Nothing
             Me.Dispose()
             Me.Close()
             Exit Sub
