@@ -27,6 +27,7 @@ Module retorno
             ' buscar o representante do usuário que inseriu
             sql_usuarios = "Select idrepresentante from usuarios where username = '" & MySqlHelper.EscapeString(usuario) & "'"
             dr = conn_mysql.mysql_getDataReader(sql_usuarios)
+            repres = ""
             Try
                 dr.Read()
                 repres = dr("idrepresentante")
@@ -34,6 +35,7 @@ Module retorno
                 MsgBox("Erro ao buscar representante!" & ex.Message & "'" & usuario & "'")
             End Try
             dr.Close()
+            If repres = "" Then Continue For
 
             If sem_representante = True Then
                 sql_oracle = "update coml_pedido_online set origem = 'W', repres = " & repres & _

@@ -105,6 +105,16 @@ Public Class PedidoWebTests
         Assert.Equal("900:2,1001:8,1002:8,1003:2", WebValor("select group_concat(idpedido, ':', idstatus order by idpedido) from pedidos"))
     End Sub
 
+    ''' <summary>A user with no representative on the site: the order waits there, and takes no other order's representative.</summary>
+    <Fact>
+    Public Sub Pedido_de_usuario_sem_representante_fica_no_site()
+        Web("delete from usuarios where username = 'joao'; update pedidos set idstatus = 4 where idpedido = 1002")
+        Clica("Button2")
+        Assert.Contains(Dialogos.Mensagens, Function(m) m.StartsWith("Erro ao buscar representante!") AndAlso m.EndsWith("'joao'"))
+        Assert.Equal("", ErpValor("select repres from coml_pedido_online where pedido = 1002"))
+        Assert.Equal("4", WebValor("select idstatus from pedidos where idpedido = 1002"))
+    End Sub
+
     <Fact>
     Public Sub Estados_vao_para_o_site()
         Clica("btEstados")
