@@ -374,8 +374,7 @@ Public Class FormConsultaEstoque
 
         If Not controle Then
             ' The load pass filters on a fixed product code only, so Fill still creates the
-            ' "produtos_estoque" table and its columns before both grids bind to it at 880 and
-            ' 914.
+            ' "produtos_estoque" table and its columns before both grids bind to it in Load.
             _condicao = "and a.produto = '----0000000'"
         Else
 
