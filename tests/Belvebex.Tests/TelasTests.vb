@@ -75,7 +75,7 @@ Public Class TelasTests
     ''' <summary>
     ''' The ERP as Belvebex.exe starts it (Main): a neighbourhood saved with a code that exists fails in
     ''' the screen's handler, reached by a real click on Gravar; the error is shown and the ERP goes on.
-    ''' The good row sent before it stays pending: once the code is mended, the next Gravar saves both.
+    ''' The good row sent before it stays pending: once its code is changed, the next Gravar saves both.
     ''' </summary>
     <Fact>
     Public Sub Erro_de_uma_tela_e_mostrado_e_o_erp_continua()
