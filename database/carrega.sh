@@ -1,6 +1,6 @@
 #!/bin/bash
 # Starts PostgreSQL 15 and MariaDB where they are down and (re)creates the web shop's database
-# taltavex1 (003, root over TCP with the password conn_mysql.vb gives) and the database stand-in: the orafce setup of
+# taltavex1 (003, root over TCP with the password pedidoweb.exe.config gives) and the database stand-in: the orafce setup of
 # stubs/OracleClient in the databases "belvebex" (the server) and "notebook" (a notebook's local
 # copy, filled by 004), the DBA login "system", the role and schema "belvebex", its tables and seed.
 set -e

@@ -4,11 +4,11 @@ Imports MySql.Data.MySqlClient
 Module conn_mysql
 
     ''' <summary>
-    ''' Built once, when the module is first used, from the form's IpMysql; later changes to the
-    ''' address don't reach it. Connect Timeout 28800 s is 8 hours; Command Timeout 128800 s is
-    ''' about 35.8 hours.
+    ''' Built once, when the module is first used, from the form's IpMysql and the user and password
+    ''' in the program's .config file; later changes to the address don't reach it. Connect Timeout
+    ''' 28800 s is 8 hours; Command Timeout 128800 s is about 35.8 hours.
     ''' </summary>
-    Private connstr As String = "Database=taltavex1;Data Source=" & Atualiza.IpMysql & ";User Id=root;Password=<password>; Connect Timeout=28800; Command Timeout=128800"
+    Private connstr As String = "Database=taltavex1;Data Source=" & Atualiza.IpMysql & ";User Id=" & Configuration.ConfigurationManager.AppSettings("UsuarioMysql") & ";Password=" & Configuration.ConfigurationManager.AppSettings("SenhaMysql") & "; Connect Timeout=28800; Command Timeout=128800"
 
     ''' <summary>
     ''' Tables, readers and non-queries each get their own connection, so a reader left open on
