@@ -396,6 +396,12 @@ Public Class FormMultiCalculo
             End Try
 
         Next
+        ' The listing keeps the representative, manager, title and order filters, while the deletes
+        ' below take the whole competence, so titles generated outside the filters count too.
+        If Classe.DBRetornaValor("select count(*) from coml_multi_plano_comissao where empresa = :p0 and filial = :p1 and competencia = :p2 and titulo_comissao is not null",
+                                 _Empresa, _Filial, New Date(pdCompComissao.Value.Year, pdCompComissao.Value.Month, 1)) <> "0" Then
+            gera_titulo = "S"
+        End If
         If gera_titulo = "S" Then
             resposta = MessageBox.Show("Existem titulos gerados para a competencia " + pdCompComissao.Value.ToString("MM/yyyy") + ". " + Chr(10) _
                   + "Deseja excluir os titulos a pagar, e estornar as comissões ? ", "Reabrir Competência", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1)
