@@ -606,9 +606,9 @@ Public Class FormTabelasProduto
             ' from the database, and each later one is the previous plus one. Example: rows at -1,
             ' -2 and -3 with max(codigo) = 40 become 41, 42 and 43.
             For ncol As Integer = 0 To ds.Tables("enge_colecao").Rows.Count - 1
-                ' A null or empty codigo cannot be converted and throws. The catch below only
-                ' reports it, so the remaining rows keep their codes and the update still runs.
-                If Convert.ToDecimal(ds.Tables("enge_colecao").Rows(ncol).Item("codigo").ToString) < 1 Then
+                ' A deleted row has no codigo to read and is passed over. A null or empty codigo
+                ' cannot be converted and throws; the catch below reports it and nothing more is saved.
+                If ds.Tables("enge_colecao").Rows(ncol).RowState <> DataRowState.Deleted AndAlso Convert.ToDecimal(ds.Tables("enge_colecao").Rows(ncol).Item("codigo").ToString) < 1 Then
                     If proxmovecode = 0 Then
                         ' nvl turns an empty table into 0, so the first collection ever saved gets
                         ' code 1.
@@ -627,6 +627,7 @@ Public Class FormTabelasProduto
 
         Catch ex As Exception
             MessageBox.Show(ex.ToString)
+            Exit Sub
         End Try
         ' Collections must be written before lines so that each line's colecao already exists when
         ' the line is inserted.
