@@ -711,11 +711,14 @@ Public Class TelasTests
             Navega(f, "NavEnge_colecao", "proximo")
             NovaNaGrade(colecoes, "nome", "PRIMAVERA")
             Assert.Equal({"OUTONO", "VERAO", "PRIMAVERA"}, Mostra(colecoes, "nome"))
+            ' A collection deleted in the same save leaves the new one its real code.
+            Navega(f, "NavEnge_colecao", "primeiro")
+            Navega(f, "NavEnge_colecao", "apaga")
             Dialogos.Mensagens.Clear()
             Dialogos.Respostas.Enqueue("Yes")
             f.Close()
             Assert.Equal({"Deseja gravar antes de sair? ", "Cadastro salvo com sucesso"}, Dialogos.Mensagens)
-            Assert.Equal("6 PRIMAVERA", ErpValor("select codigo||' '||nome from enge_colecao where codigo = 6"))
+            Assert.Equal("5 VERAO,6 PRIMAVERA", ErpValor("select string_agg(codigo||' '||nome, ',' order by codigo) from enge_colecao"))
         Finally
             f.Close()
         End Try
@@ -812,6 +815,13 @@ Public Class TelasTests
             Assert.Equal("1|51|15|10/04/2025", ErpValor("select titulo||'|'||fornecedor||'|'||valor_titulo||'|'||to_char(vencto, 'dd/mm/yyyy') from cpag_titulo"))
             Clica(f, "btConsultaComissoes")
             Assert.Equal({"M1|50|O|", "M1|51|O|", "M2|51|G|1"}, Grade(f, 1, 5, 16, 17))
+
+            ' Reopening while the listing shows only ANA still warns of BRUNO's title.
+            Dialogos.Campo(Of C1.Win.C1List.C1Combo)(f, "cbRepres").SelectedValue = 50
+            Dialogos.Mensagens.Clear()
+            Dialogos.Respostas.Enqueue("No")
+            Clica(f, "btReabrirComissoes")
+            Assert.StartsWith("Existem titulos gerados para a competencia 03/2025.", Dialogos.Mensagens.Single())
         Finally
             f.Close()
         End Try
