@@ -386,7 +386,8 @@ namespace RoboBelvebex
                                             try
                                             {
                                                 string arquivoAmbiente = @"c:\Belvebex\oracle\bin\plus80w.exe";
-                                                System.Diagnostics.Process.Start(arquivoAmbiente, "-silent " + Classe.DBUsuario + "/" + Classe.DBSenha + "@" + Classe.DBBanco + " @" + appDirectory + "baixados\\SQL\\" + NomeDoArquivo);
+                                                Process sqlplus = System.Diagnostics.Process.Start(arquivoAmbiente, "-silent " + Classe.DBUsuario + "/" + Classe.DBSenha + "@" + Classe.DBBanco + " @" + appDirectory + "baixados\\SQL\\" + NomeDoArquivo);
+                                                while (!sqlplus.WaitForExit(100)) Application.DoEvents();
                                             }
                                             catch
                                             {
@@ -395,7 +396,6 @@ namespace RoboBelvebex
                                             }
 
                                             this.Refresh();
-                                            Thread.Sleep(12000);
                                             bool Atualizado = VerificaAtualizacaoSQL(NomeDoArquivo.ToLower());
                                             GravarLogArquivo("Retorno do Teste se já foi executado o arquivo: " + NomeDoArquivo.ToLower() + ". Retorno: " + Atualizado.ToString());
                                             if (Atualizado)
